@@ -1,0 +1,57 @@
+Partial Class Rovio
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents Submit As System.Windows.Forms.Button
+    Friend WithEvents lblIPaddress As System.Windows.Forms.Label
+    Friend WithEvents Button11SetHome As System.Windows.Forms.Button
+    Friend WithEvents Label28RovioStatus As System.Windows.Forms.Label
+    Friend WithEvents PictureBox23 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox22 As System.Windows.Forms.PictureBox
+    Friend WithEvents CheckBoxIRradar As System.Windows.Forms.CheckBox
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents dlgColor As System.Windows.Forms.ColorDialog
+    Friend WithEvents lblColor As System.Windows.Forms.Label
+    Friend WithEvents cboColor As System.Windows.Forms.ComboBox
+    Friend WithEvents cboTextColor As System.Windows.Forms.ComboBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtbxPassword As System.Windows.Forms.TextBox
+    Friend WithEvents btnLogin As System.Windows.Forms.Button
+    Friend WithEvents txtIpAddress As System.Windows.Forms.TextBox
+    Friend WithEvents txtPort As System.Windows.Forms.TextBox
+    Friend WithEvents labelTimerGadgets As System.Windows.Forms.Label
+    Friend WithEvents hsTimerGadgets As System.Windows.Forms.HScrollBar
+    Friend WithEvents Label_TimerVideo As System.Windows.Forms.Label
+    Friend WithEvents labelTimerMove As System.Windows.Forms.Label
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents HScrollBarTimerVideo As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBarTimerMove As System.Windows.Forms.HScrollBar
+    Friend WithEvents ckbDefaultMPEG As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents TimerSecurityCamera As System.Windows.Forms.Timer
+    Friend WithEvents ProgressBar1WIFI As System.Windows.Forms.ProgressBar
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents ProgressBarNav As System.Windows.Forms.ProgressBar
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents ToolTip2 As System.Windows.Forms.ToolTip
+    Friend WithEvents TrackBar1 As System.Windows.Forms.TrackBar
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents cbCharge As System.Windows.Forms.CheckBox
+    Friend WithEvents cbJoyStickMode As System.Windows.Forms.CheckBox
+    Friend WithEvents tbCharge As System.Windows.Forms.TextBox
+    Friend WithEvents TrackBar2 As System.Windows.Forms.TrackBar
+    Friend WithEvents lblHeadPosition2 As System.Windows.Forms.Label
+    Friend WithEvents cbInvertVideo As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents ckbVideoMode As System.Windows.Forms.CheckBox
+    Friend WithEvents lblBumperSticker As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents tbxBumperSticker As System.Windows.Forms.TextBox
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Button14 As System.Windows.Forms.Button
+    Friend WithEvents txtPicDir As System.Windows.Forms.TextBox
+    Friend WithEvents T2 As System.Windows.Forms.Timer
+    Friend WithEvents txtbxUser As System.Windows.Forms.TextBox
+End Class

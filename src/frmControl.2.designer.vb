@@ -1,0 +1,56 @@
+Partial Class frmControl
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cbShowWeb As System.Windows.Forms.CheckBox
+    Friend WithEvents txtbxUser As System.Windows.Forms.TextBox
+    Friend WithEvents txtbxPassword As System.Windows.Forms.TextBox
+    Friend WithEvents btnLogin As System.Windows.Forms.Button
+    Friend WithEvents txtIpAddress As System.Windows.Forms.TextBox
+    Friend WithEvents lblRecordStatus As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents txtPort As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents cbSound As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbVideoMode As System.Windows.Forms.CheckBox
+    Friend WithEvents ckbDefaultMPEG As System.Windows.Forms.CheckBox
+    Friend WithEvents butSettings As System.Windows.Forms.Button
+    Friend WithEvents cbStatus As System.Windows.Forms.CheckBox
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents timerMove As System.Windows.Forms.Timer
+    Friend WithEvents btDebug2 As System.Windows.Forms.Button
+    Friend WithEvents cbMotionDetectOn As System.Windows.Forms.CheckBox
+    Friend WithEvents lblLevel As System.Windows.Forms.Label
+    Friend WithEvents tbBrightness As System.Windows.Forms.TrackBar
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents lblTime As System.Windows.Forms.Label
+    Friend WithEvents lblHeadPosition As System.Windows.Forms.Label
+    Friend WithEvents lblLow As System.Windows.Forms.Label
+    Friend WithEvents TrackBar2 As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBar1 As System.Windows.Forms.TrackBar
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents ProgressBarNav As System.Windows.Forms.ProgressBar
+    Friend WithEvents ProgressBar1WIFI As System.Windows.Forms.ProgressBar
+    Friend WithEvents Label28RovioStatus As System.Windows.Forms.Label
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents btClose As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents lblVersionNumber As System.Windows.Forms.Label
+    Friend WithEvents lblBright As System.Windows.Forms.Label
+    Friend WithEvents TimerGadgets As System.Windows.Forms.Timer
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents pbf As System.Windows.Forms.PictureBox
+    Friend WithEvents pbForward As System.Windows.Forms.PictureBox
+End Class

@@ -1,0 +1,7 @@
+Partial Public Class frmControl
+    Inherits System.Windows.Forms.Form
+
+#Region "Definitions"
+#End Region
+
+End Class

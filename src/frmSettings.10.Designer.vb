@@ -1,0 +1,49 @@
+Partial Class frmSettings
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tbSq6P11 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq6P10 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq6P9 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq6P8 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq6P7 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq6P6 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq6P5 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq6P4 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq6P3 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq6P2 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq6P1 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq5P16 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq5P15 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq5P14 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq5P13 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq5P12 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq5P11 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq5P10 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq5P9 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq5P8 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq5P7 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq5P6 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq5P5 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq5P4 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq5P3 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq5P2 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq5P1 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq4P16 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq4P15 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq4P14 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq4P13 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq4P12 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq4P11 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq4P10 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq4P9 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq4P8 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq4P7 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq4P6 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq4P5 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq4P4 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq4P3 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq4P2 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq4P1 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq3P16 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq3P15 As System.Windows.Forms.TextBox
+End Class

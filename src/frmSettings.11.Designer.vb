@@ -1,0 +1,55 @@
+Partial Class frmSettings
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tbSq3P14 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq3P13 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq3P12 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq3P11 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq3P10 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq3P9 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq3P8 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq3P7 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq3P6 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq3P5 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq3P4 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq3P3 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq3P2 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq3P1 As System.Windows.Forms.TextBox
+    Friend WithEvents cbPat8 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbPat7 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbPat6 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbPat5 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbPat4 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbPat3 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbPat2 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbPat1 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbPrePat1 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbPrePat14 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbPrePat13 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbPrePat12 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbPrePat11 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbPrePat10 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbPrePat9 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbPrePat8 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbPrePat7 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbPrePat6 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbPrePat5 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbPrePat4 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbPrePat3 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbPrePat2 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents btApplyBrightnessSettings As System.Windows.Forms.Button
+    Friend WithEvents tbBrightness6 As System.Windows.Forms.TextBox
+    Friend WithEvents tbBrightness5 As System.Windows.Forms.TextBox
+    Friend WithEvents tbBrightness4 As System.Windows.Forms.TextBox
+    Friend WithEvents tbBrightness3 As System.Windows.Forms.TextBox
+    Friend WithEvents tbBrightness2 As System.Windows.Forms.TextBox
+    Friend WithEvents tbBrightness1 As System.Windows.Forms.TextBox
+    Friend WithEvents tbBrightnessDefautl6 As System.Windows.Forms.TextBox
+End Class

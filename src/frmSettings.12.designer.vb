@@ -1,0 +1,55 @@
+Partial Class frmSettings
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tbBrightnessDefautl5 As System.Windows.Forms.TextBox
+    Friend WithEvents tbBrightnessDefautl4 As System.Windows.Forms.TextBox
+    Friend WithEvents tbBrightnessDefautl3 As System.Windows.Forms.TextBox
+    Friend WithEvents tbBrightnessDefautl2 As System.Windows.Forms.TextBox
+    Friend WithEvents tbBrightnessDefautl As System.Windows.Forms.TextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents tbRovioBrightness As System.Windows.Forms.TrackBar
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents HelpProvider1 As System.Windows.Forms.HelpProvider
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Public WithEvents cboRender As System.Windows.Forms.ComboBox
+    Friend WithEvents lblFrameRate As System.Windows.Forms.Label
+    Friend WithEvents cbTextOverlayOFF As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents rbRenderer4 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbRenderer3 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbRenderer2 As System.Windows.Forms.RadioButton
+    Friend WithEvents rbRenderer1 As System.Windows.Forms.RadioButton
+    Friend WithEvents cbNightMode As System.Windows.Forms.CheckBox
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents gbNightMode As System.Windows.Forms.GroupBox
+    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents TimerLightsOnMoving As System.Windows.Forms.CheckBox
+    Friend WithEvents lblsettingsMAC As System.Windows.Forms.Label
+    Friend WithEvents lblVideoMustBeOn As System.Windows.Forms.Label
+    Friend WithEvents cbLightOffWhenCharging As System.Windows.Forms.CheckBox
+    Friend WithEvents pbarMotion As System.Windows.Forms.ProgressBar
+    Friend WithEvents tbGmailUser As System.Windows.Forms.TextBox
+    Friend WithEvents tbGmailPassword As System.Windows.Forms.TextBox
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents tbMailAddress As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents TunerChannel As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tbTunerVolumeFU As System.Windows.Forms.TrackBar
+    Friend WithEvents tbTunerVolume As System.Windows.Forms.TrackBar
+    Friend WithEvents lblCMDsent As System.Windows.Forms.Label
+    Friend WithEvents cbMotionDetectOnStartup As System.Windows.Forms.CheckBox
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmSettings
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RadioButton2_Res As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton3_Res As System.Windows.Forms.RadioButton
+    Friend WithEvents cbInvertJPG As System.Windows.Forms.CheckBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents tabFeatures As System.Windows.Forms.TabPage
+    Friend WithEvents cbShowStatus As System.Windows.Forms.CheckBox
+    Friend WithEvents cbAutoLogin As System.Windows.Forms.CheckBox
+    Friend WithEvents cbSaveUserPassword As System.Windows.Forms.CheckBox
+    Friend WithEvents tbCharge As System.Windows.Forms.TextBox
+    Friend WithEvents cbCharge As System.Windows.Forms.CheckBox
+    Friend WithEvents cbJoyStickMode As System.Windows.Forms.CheckBox
+    Friend WithEvents cbTimeDateonScreen As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxIRradar As System.Windows.Forms.CheckBox
+    Friend WithEvents Button4_Reset As System.Windows.Forms.Button
+    Friend WithEvents tabMotionDetection As System.Windows.Forms.TabPage
+    Friend WithEvents cbSecurityCam As System.Windows.Forms.CheckBox
+    Friend WithEvents cbSecuritySendEmail As System.Windows.Forms.CheckBox
+    Friend WithEvents tbSecurityPathVideoFile As System.Windows.Forms.TextBox
+    Friend WithEvents tbWaitBeforeSendNextPic As System.Windows.Forms.TextBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents cbSecurityNewFileHr As System.Windows.Forms.CheckBox
+    Friend WithEvents cbSecurityRecord As System.Windows.Forms.CheckBox
+    Friend WithEvents cbSecurityShowDetection As System.Windows.Forms.CheckBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents cbSecurityAudibleOn As System.Windows.Forms.CheckBox
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents tbMotionSens As System.Windows.Forms.TrackBar
+    Friend WithEvents PictureBox13 As System.Windows.Forms.PictureBox
+    Friend WithEvents tabTuning As System.Windows.Forms.TabPage
+    Friend WithEvents labelTimerLights As System.Windows.Forms.Label
+    Friend WithEvents hsRunLights As System.Windows.Forms.HScrollBar
+    Friend WithEvents Label_TimerVideo As System.Windows.Forms.Label
+    Friend WithEvents labelTimerMove As System.Windows.Forms.Label
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents HScrollBarTimerVideo As System.Windows.Forms.HScrollBar
+    Friend WithEvents HScrollBarTimerMove As System.Windows.Forms.HScrollBar
+    Friend WithEvents labelTimerGadgets As System.Windows.Forms.Label
+    Friend WithEvents hsTimerGadgets As System.Windows.Forms.HScrollBar
+    Friend WithEvents Button11SetHome As System.Windows.Forms.Button
+    Friend WithEvents btApplyTuning As System.Windows.Forms.Button
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+End Class

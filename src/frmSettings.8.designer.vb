@@ -1,0 +1,52 @@
+Partial Class frmSettings
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown8DockingTimeout As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown7ManualTurnSpeed As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown6HomingTurnSpeed As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown5DriveTurnSpeed As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown4_ManualDriveSpeed As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown3_Reverse_Speed As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown2_Forward_Speed As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDown1_LeftRightSpeed As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tabHelp As System.Windows.Forms.TabPage
+    Friend WithEvents PictureBox14 As System.Windows.Forms.PictureBox
+    Friend WithEvents Button16 As System.Windows.Forms.Button
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents lblLEDStxt As System.Windows.Forms.Label
+    Friend WithEvents HScrollBar4 As System.Windows.Forms.HScrollBar
+    Friend WithEvents cbLed0 As System.Windows.Forms.CheckBox
+    Friend WithEvents gbLED As System.Windows.Forms.GroupBox
+    Friend WithEvents tbSq1P1 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq2P16 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq2P15 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq2P14 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq2P13 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq2P12 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq2P11 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq2P10 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq2P9 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq2P8 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq2P7 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq2P6 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq2P5 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq2P4 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq2P3 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq2P2 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq2P1 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq1P16 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq1P15 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq1P14 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq1P13 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq1P12 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq1P11 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq1P10 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq1P9 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq1P8 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq1P7 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq1P6 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq1P5 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq1P4 As System.Windows.Forms.TextBox
+End Class

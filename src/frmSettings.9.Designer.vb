@@ -1,0 +1,51 @@
+Partial Class frmSettings
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents tbSq1P3 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq1P2 As System.Windows.Forms.TextBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents lblLedTips As System.Windows.Forms.Label
+    Friend WithEvents cbBlueLights As System.Windows.Forms.CheckBox
+    Friend WithEvents lblChargeTime As System.Windows.Forms.Label
+    Friend WithEvents btSetChargeTime As System.Windows.Forms.Button
+    Friend WithEvents cbBlueLightsON As System.Windows.Forms.CheckBox
+    Friend WithEvents btRefreshPaths As System.Windows.Forms.Button
+    Friend WithEvents lblMac As System.Windows.Forms.Label
+    Friend WithEvents tbSq8P7 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq8P16 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq8P15 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq8P14 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq8P13 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq8P12 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq8P11 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq8P10 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq8P9 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq8P8 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq8P6 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq8P5 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq8P4 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq8P3 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq8P2 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq8P1 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq7P16 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq7P15 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq7P14 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq7P13 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq7P12 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq7P11 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq7P10 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq7P9 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq7P8 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq7P7 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq7P6 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq7P5 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq7P4 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq7P3 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq7P2 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq7P1 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq6P16 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq6P15 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq6P14 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq6P13 As System.Windows.Forms.TextBox
+    Friend WithEvents tbSq6P12 As System.Windows.Forms.TextBox
+End Class
