@@ -19,7 +19,7 @@ Partial Public Class frmControl
     ''' example, "a=5|b=12|" with "b=" gives "12" and returns 12. If the field or its "|" is
     ''' missing, the result is -1.
     ''' </summary>
-    Private Function WowweeStringValue(ByVal TheField As String, ByVal TheStatusString As String) As Int32
+    Friend Function WowweeStringValue(ByVal TheField As String, ByVal TheStatusString As String) As Int32
         Dim FindStart = InStr(TheStatusString, TheField)
         If (FindStart > 0) Then
             Dim FindSemicolon = InStr(FindStart, TheStatusString, "|")
