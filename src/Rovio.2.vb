@@ -29,7 +29,7 @@ Partial Public Class Rovio
 
 #Region " Code added to add UserControl to a forms namespace "
 
-    Private WithEvents RO As RovioFunctions
+    Private WithEvents RO As New RovioFunctions
 
 
     Private ReadOnly Property RovioHttpAddress() As String

@@ -116,7 +116,7 @@ Partial Public Class frmSettings
     ''' this field holds at that moment. Assigning a new RovioFunctions moves those handlers to it,
     ''' and setting RO to Nothing detaches them without any error.
     ''' </summary>
-    Friend WithEvents RO As RovioFunctions
+    Friend WithEvents RO As New RovioFunctions
     ''' <summary>
     ''' BrightnessString is Nothing until something assigns it, so code that reads it first must
     ''' allow for that.

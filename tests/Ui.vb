@@ -1,0 +1,86 @@
+Imports System.Threading
+Imports Project_Rovio
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the program's forms on one UI thread with a message loop, as the program runs them, and
+''' starts the robot stand-in on a free port of 127.0.0.1.
+''' </summary>
+Public Module Ui
+    Private Host As Form
+    Private Server As RobotStandIn.RobotServer
+    Public Const RobotUser As String = "tester"
+    Public Const RobotPassword As String = "secret"
+
+    Private Sub EnsureStarted()
+        If Host IsNot Nothing Then Return
+        Dim Ready As New ManualResetEvent(False)
+        Dim T As New Thread(Sub()
+                                Host = New Form()
+                                Dim h = Host.Handle
+                                Ready.Set()
+                                Application.Run()
+                            End Sub)
+        T.IsBackground = True
+        T.SetApartmentState(ApartmentState.STA)
+        T.Start()
+        Ready.WaitOne()
+        Dim L As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        L.Start()
+        Dim Port = CType(L.LocalEndpoint, Net.IPEndPoint).Port
+        L.Stop()
+        Server = New RobotStandIn.RobotServer(Port, RobotUser, RobotPassword, "02:00:00:00:00:01")
+        Server.Start()
+    End Sub
+
+    ''' <summary>The robot stand-in the program talks to.</summary>
+    Public ReadOnly Property Robot As RobotStandIn.RobotServer
+        Get
+            EnsureStarted()
+            Return Server
+        End Get
+    End Property
+
+    ''' <summary>Runs Action on the UI thread.</summary>
+    Public Sub Run(ByVal Action As Action)
+        EnsureStarted()
+        Host.Invoke(Action)
+    End Sub
+
+    Public Function Run(Of T)(ByVal Func As Func(Of T)) As T
+        EnsureStarted()
+        Return CType(Host.Invoke(Func), T)
+    End Function
+
+    ''' <summary>Lets the UI thread handle its messages and timers for Milliseconds.</summary>
+    Public Sub Pump(ByVal Milliseconds As Integer)
+        Run(Sub()
+                Dim Until = Now.AddMilliseconds(Milliseconds)
+                Do While Now < Until
+                    Application.DoEvents()
+                    Thread.Sleep(10)
+                Loop
+            End Sub)
+    End Sub
+
+    ''' <summary>The program's main window, as My.Application creates it.</summary>
+    Public ReadOnly Property Main As frmControl
+        Get
+            Return Run(Function() Project_Rovio.My.MyProject.Forms.frmControl)
+        End Get
+    End Property
+
+    ''' <summary>Types the stand-in's address and the user into the login window and presses Login.</summary>
+    Public Sub Login(Optional ByVal Password As String = RobotPassword)
+        Run(Sub()
+                Dim f = Project_Rovio.My.MyProject.Forms.frmControl
+                f.Show()
+                f.txtIpAddress.Text = "127.0.0.1"
+                f.txtPort.Text = CStr(Robot.Port)
+                f.txtbxUser.Text = RobotUser
+                f.txtbxPassword.Text = Password
+                f.btnLogin.PerformClick()
+            End Sub)
+    End Sub
+End Module
