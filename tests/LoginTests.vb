@@ -3,10 +3,8 @@ Imports Project_Rovio
 Public Class LoginTests
     <Fact>
     Public Sub LoginReadsVersionMacAndTuningAndStartsTheControls()
-        Ui.Robot.ClearRequests()
-        Ui.Login()
-        Ui.Pump(1500)
-        Dim Sent = Ui.Robot.Requests
+        Ui.EnsureLoggedIn()
+        Dim Sent = Ui.LoginRequests
         Assert.Contains(Sent, Function(r) r.Contains("GetVer.cgi"))
         Assert.Contains(Sent, Function(r) r.Contains("GetMac.cgi"))
         Assert.Contains(Sent, Function(r) r.Contains("action=16"))
@@ -18,5 +16,24 @@ Public Class LoginTests
                    Assert.Equal(1, Var.SignOn)
                    Assert.Equal("Rovio Commander II", f.Text)
                End Sub)
+    End Sub
+End Class
+
+Public Class RequestErrorTests
+    <Fact>
+    Public Sub AWrongPasswordEndsInTheRetryCancelBox()
+        Ui.EnsureLoggedIn()
+        Dim Seen As New Collections.Generic.List(Of String)
+        Dim Answering = Ui.AnswerMessageBoxes(DialogResult.Retry, Seen)
+        Ui.Run(Sub()
+                   Dim Saved = Var.UserPassword
+                   Var.UserPassword = "wrong"
+                   Dim Reply As String = "none"
+                   Ui.Main.WowweeRovioRequest(Var.IP_Address & "/GetMac.cgi", Reply)
+                   Var.UserPassword = Saved
+                   Assert.Equal("none", Reply)
+               End Sub)
+        Ui.Run(Sub() Answering.Stop())
+        Assert.Contains(Seen, Function(t) t.Contains("Retry"))
     End Sub
 End Class

@@ -71,6 +71,40 @@ Public Module Ui
         End Get
     End Property
 
+    Private LoggedIn As Boolean
+    ''' <summary>The requests the robot received during that login.</summary>
+    Public LoginRequests As String()
+
+    ''' <summary>Logs in once; the tests that need a logged-in program share that login.</summary>
+    Public Sub EnsureLoggedIn()
+        If LoggedIn Then Return
+        Robot.ClearRequests()
+        Login()
+        Pump(1500)
+        LoginRequests = Robot.Requests
+        LoggedIn = True
+    End Sub
+
+    ''' <summary>
+    ''' Answers every message box the program shows from now on with Answer (until Stop is called
+    ''' on the returned timer) and collects their texts in Seen.
+    ''' </summary>
+    Public Function AnswerMessageBoxes(ByVal Answer As DialogResult, ByVal Seen As Collections.Generic.List(Of String)) As System.Windows.Forms.Timer
+        Return Run(Function()
+                       Dim T As New System.Windows.Forms.Timer With {.Interval = 100}
+                       AddHandler T.Tick, Sub()
+                                              For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                                  If f.GetType().Name = "MessageBoxForm" AndAlso f.Visible Then
+                                                      Seen.Add(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " " & f.Text)
+                                                      f.DialogResult = Answer
+                                                  End If
+                                              Next
+                                          End Sub
+                       T.Start()
+                       Return T
+                   End Function)
+    End Function
+
     ''' <summary>Types the stand-in's address and the user into the login window and presses Login.</summary>
     Public Sub Login(Optional ByVal Password As String = RobotPassword)
         Run(Sub()
