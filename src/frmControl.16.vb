@@ -19,6 +19,80 @@ Partial Public Class frmControl
         Var.SignOn = 1
         Var.UseKeys = True
         TimerGadgets.Start()
+        timerReboot.Enabled = My.Settings.cbReBoot
+    End Sub
+
+    ''' <summary>
+    ''' Fills the login boxes from the settings saved at the last login (the password only when it
+    ''' is to be kept) and logs in at once when auto-login is on.
+    ''' </summary>
+    Private Sub frmControl_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        If My.Settings.MyIPaddress <> "" Then txtIpAddress.Text = My.Settings.MyIPaddress
+        If My.Settings.MyPort <> "" Then txtPort.Text = My.Settings.MyPort
+        If My.Settings.UserName <> "" Then txtbxUser.Text = My.Settings.UserName
+        If My.Settings.ConfCode <> "" Then tbConfCode.Text = My.Settings.ConfCode
+        If My.Settings.cbPassword And My.Settings.UserPassword <> "" Then
+            txtbxPassword.PasswordChar = "*"c
+            txtbxPassword.Text = My.Settings.UserPassword
+        End If
+        If My.Settings.cbAutoLogin Then autologin()
+    End Sub
+
+    Private Sub butSettings_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles butSettings.Click
+        frmSettings.Show()
+    End Sub
+
+    Private Sub btClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btClose.Click
+        My.Settings.Save()
+        Close()
+    End Sub
+
+    ''' <summary>
+    ''' Resets the light settings and auto-login as F10 and the user name "reset" do.
+    ''' </summary>
+    Private Sub btReset_Settings_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btReset_Settings.Click
+        frmSettings.cbAutoLogin.Checked = False
+        My.Settings.cbAutoLogin = False
+        resetfields()
+        resetleds()
+        My.Settings.Save()
+    End Sub
+
+    Private Sub Debug_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles butDebug.Click, Button5.Click, btDebug2.Click
+        frmDebug.Show()
+    End Sub
+
+    Private Sub cbStatus_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbStatus.CheckedChanged
+        frmSettings.cbShowStatus.Checked = cbStatus.Checked
+    End Sub
+
+    ''' <summary>
+    ''' Reboots the robot every tbReBootTime hours (RebootTime holds the hours times 600; the timer
+    ''' ticks each second).
+    ''' </summary>
+    Private Sub timerReboot_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles timerReboot.Tick
+        Static Seconds As Integer
+        Seconds = Seconds + 1
+        If RebootTime > 0 And Seconds >= RebootTime * 6 Then
+            Seconds = 0
+            WowweeRovioRequest(IP_Address & "/Reboot.cgi", "")
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Sends the robot home once when the battery (ProgressBarBatt, in percent of its Maximum)
+    ''' falls to the level set, and counts the charge time on PBcharge while it charges.
+    ''' </summary>
+    Private Sub BatteryLevel_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimerGadgets.Tick
+        Static SentHome As Boolean
+        Dim Percent As Integer = ProgressBarBatt.Value * 100 \ ProgressBarBatt.Maximum
+        If RO.CurrentlyCharging Then
+            SentHome = False
+            If My.Settings.ChargeOn And PBcharge.Value < PBcharge.Maximum Then PBcharge.Value = PBcharge.Value + 1
+        ElseIf My.Settings.cbGoHomeBatteryLevel And Not SentHome And Percent <= Val(My.Settings.tbGoHomeBatteryLevel) Then
+            SentHome = True
+            WowweeRovioRequest(IP_Address & "/rev.cgi?Cmd=nav&action=13", "")
+        End If
     End Sub
 
     ''' <summary>

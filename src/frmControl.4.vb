@@ -3,7 +3,7 @@ Partial Public Class frmControl
 
   Public WithEvents timerLights As System.Windows.Forms.Timer
 
-  Private Sub TimerGadgets_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub TimerGadgets_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerGadgets.Tick
     RO.GetStatus()
     BattState = RO.BatteryState
     frmStatusWindow.tbStatusWindow.Text = RO.LastStatusString
@@ -58,30 +58,29 @@ Partial Public Class frmControl
       battTotal = 0
     End If
 
+    If RO.CurrentlyCharging Then ProgressBarBatt.Value = 20
     If (Not (RO.CurrentlyCharging)) Then
 
       If BattVal > 108 And BattVal < 112 Then
-
+        ProgressBarBatt.Value = 4
       End If
 
       If BattVal >= 112 And BattVal < 115 Then
-
+        ProgressBarBatt.Value = 8
       End If
       If (BattVal >= 115 And BattVal <= 117) Then
-
+        ProgressBarBatt.Value = 12
       End If
       If (BattVal >= 118 And BattVal < 122) Then
-
+        ProgressBarBatt.Value = 16
       End If
       If BattVal >= 122 Then
-
+        ProgressBarBatt.Value = 20
       End If
 
     End If
 
-    If RO.ObstacleFlag.ToString Then
-
-    End If
+    pbObstacle.Visible = RO.ObstacleFlag
 
     'SIGNAL STRENGTH--------------------------------------------
 

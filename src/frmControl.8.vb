@@ -10,6 +10,8 @@ Partial Public Class frmControl
     ''' need not be open.
     ''' </summary>
     Public Sub LoadEverythingElse()
+        ' The settings form's handlers neither send nor save while its boxes are loaded.
+        Var.loading = 1
 
         frmSettings.tbContrast.Text = My.Settings.tbContrast
         frmSettings.tbBright1.Text = My.Settings.tbBright1
@@ -252,6 +254,7 @@ Partial Public Class frmControl
         ' stored value throws, the method stops before this line and the button stays as it was.
         btTalk.Enabled = True
 
+        Var.loading = 0
     End Sub
 
 End Class

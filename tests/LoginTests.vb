@@ -8,14 +8,55 @@ Public Class LoginTests
         Assert.Contains(Sent, Function(r) r.Contains("GetVer.cgi"))
         Assert.Contains(Sent, Function(r) r.Contains("GetMac.cgi"))
         Assert.Contains(Sent, Function(r) r.Contains("action=16"))
-        Assert.Contains(Sent, Function(r) r.Contains("action=1"))
+        Assert.Contains(Sent, Function(r) r.EndsWith("action=1"))
         Ui.Run(Sub()
                    Dim f = Ui.Main
                    Assert.False(f.btnLogin.Enabled)
                    Assert.True(f.pbForward.Enabled)
                    Assert.Equal(1, Var.SignOn)
-                   Assert.Equal("Rovio Commander II", f.Text)
+                   Assert.True(Var.PRO)
+                   Assert.Equal("020000000001", Var.MacAdress)
+                   Assert.Equal("Rovio Commander II", f.Text.Trim())
                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheLicenceCheckRefusesTheBlockedAddressItLists()
+        Ui.EnsureLoggedIn()
+        Ui.Run(Sub()
+                   Dim f = Ui.Main
+                   Dim Own = Var.MacAdress
+                   Var.MacAdress = "0001361D9E6D"
+                   f.CheckApprovedMAC()
+                   Assert.False(Var.PRO)
+                   Assert.False(Var.Approved)
+                   Assert.Equal("Rovio Commander II Lite", f.Text)
+                   Assert.StartsWith("Time Left", f.lblDemoTime.Text)
+                   Assert.True(f.lblDemoTime.Visible)
+                   Var.MacAdress = Own
+                   f.CheckApprovedMAC()
+                   Assert.True(Var.PRO)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheNextStartFillsTheLoginBoxesAndLogsInWhenAutoLoginIsOn()
+        Ui.EnsureLoggedIn()
+        Ui.Robot.ClearRequests()
+        Ui.Run(Sub()
+                   Project_Rovio.My.Settings.Reload()
+                   Project_Rovio.My.Settings.cbPassword = True
+                   Project_Rovio.My.Settings.cbAutoLogin = True
+                   Dim f As New frmControl()
+                   f.Show()
+                   Assert.Equal("127.0.0.1", f.txtIpAddress.Text)
+                   Assert.Equal(CStr(Ui.Robot.Port), f.txtPort.Text)
+                   Assert.Equal(Ui.RobotUser, f.txtbxUser.Text)
+                   Assert.Equal(Ui.RobotPassword, f.txtbxPassword.Text)
+                   Project_Rovio.My.Settings.cbAutoLogin = False
+                   f.Hide()
+               End Sub)
+        Assert.Contains(Ui.Robot.Requests, Function(r) r.Contains("GetMac.cgi"))
     End Sub
 End Class
 

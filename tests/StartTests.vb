@@ -7,7 +7,6 @@ Public Class StartTests
                    Dim f As New frmControl()
                    f.Show()
                    Assert.True(f.btnLogin.Enabled)
-                   Assert.Equal("IPaddress", f.txtIpAddress.Text)
                    Assert.True(f.txtPort.Visible And f.txtbxUser.Visible And f.txtbxPassword.Visible And f.tbConfCode.Visible)
                End Sub)
     End Sub

@@ -105,6 +105,13 @@ Public Module Ui
                    End Function)
     End Function
 
+    ''' <summary>
+    ''' Clicks Target as a user's click does (raises Click), also on a tab page not shown.
+    ''' </summary>
+    Public Sub Click(ByVal Target As Control)
+        Target.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Target, New Object() {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Types the stand-in's address and the user into the login window and presses Login.</summary>
     Public Sub Login(Optional ByVal Password As String = RobotPassword)
         Run(Sub()
