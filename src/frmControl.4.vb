@@ -3,7 +3,7 @@ Partial Public Class frmControl
 
   Public WithEvents timerLights As System.Windows.Forms.Timer
 
-  Private Sub TimerGadgets_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub TimerGadgets_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerGadgets.Tick
     RO.GetStatus()
     BattState = RO.BatteryState
     frmStatusWindow.tbStatusWindow.Text = RO.LastStatusString
@@ -118,6 +118,12 @@ Partial Public Class frmControl
     If RO.NavSignalStrength >= 7000 And RO.NavSignalStrength < 10000 Then ProgressBarNav.Value = 3
     If RO.NavSignalStrength >= 10000 And RO.NavSignalStrength < 13000 Then ProgressBarNav.Value = 4
     If RO.NavSignalStrength >= 13000 Then ProgressBarNav.Value = 5
+
+    'HEAD POSITION (TrackBar2: 3 up, 2 middle, 1 down)
+    If RO.HeadState <= 115 Then TrackBar2.Value = 3
+    If (RO.HeadState >= 116 And RO.HeadState <= 140) Then TrackBar2.Value = 2
+    If RO.HeadState >= 141 Then TrackBar2.Value = 1
+    FeedMini()
   End Sub
 
   Private Sub frmControl_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
@@ -134,7 +140,7 @@ Partial Public Class frmControl
 
   End Sub
 
-  Private Sub PictureBox2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+  Private Sub PictureBox2_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbForward.MouseDown
     ' Mouse_down = 1 also holds the status label in TimerGadgets_Tick until release.
     Mouse_down = 1
     Speed = frmSettings.NumericUpDown2_Forward_Speed.Value
@@ -142,14 +148,14 @@ Partial Public Class frmControl
     Move_Rovio = 1
   End Sub
 
-  Private Sub PictureBox3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+  Private Sub PictureBox3_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbReverse.MouseDown
     Mouse_down = 1
     Speed = frmSettings.NumericUpDown3_Reverse_Speed.Value
     Direction = "2"
     Move_Rovio = 1
   End Sub
 
-  Private Sub PictureBox3_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+  Private Sub PictureBox3_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbReverse.MouseUp
     ' Release puts Speed and Direction back to "0" and clears Mouse_down and Move_Rovio.
     Mouse_down = 0
     Speed = "0"
@@ -157,7 +163,7 @@ Partial Public Class frmControl
     Move_Rovio = 0
   End Sub
 
-  Private Sub PictureBox2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+  Private Sub PictureBox2_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbForward.MouseUp
     Mouse_down = 0
     Speed = "0"
     Direction = "0"
@@ -167,35 +173,35 @@ Partial Public Class frmControl
   ''' <summary>
   ''' Buttons 4 and 5 use a fixed Speed of "6"; the other drive buttons read it from frmSettings.
   ''' </summary>
-  Private Sub PictureBox4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+  Private Sub PictureBox4_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbRight.MouseDown
     Mouse_down = 1
     Speed = "6"
     Direction = "4"
     Move_Rovio = 1
   End Sub
 
-  Private Sub PictureBox4_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+  Private Sub PictureBox4_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbRight.MouseUp
     Mouse_down = 0
     Speed = "0"
     Direction = "0"
     Move_Rovio = 0
   End Sub
 
-  Private Sub PictureBox5_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+  Private Sub PictureBox5_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbLeft.MouseDown
     Mouse_down = 1
     Speed = "6"
     Direction = "3"
     Move_Rovio = 1
   End Sub
 
-  Private Sub PictureBox5_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+  Private Sub PictureBox5_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbLeft.MouseUp
     Mouse_down = 0
     Speed = "0"
     Direction = "0"
     Move_Rovio = 0
   End Sub
 
-  Private Sub PictureBox6_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+  Private Sub PictureBox6_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbTurnRight.MouseDown
     Mouse_down = 1
     Speed = frmSettings.NumericUpDown1_LeftRightSpeed.Value
     Direction = "6"
@@ -203,28 +209,28 @@ Partial Public Class frmControl
 
   End Sub
 
-  Private Sub PictureBox6_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+  Private Sub PictureBox6_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbTurnRight.MouseUp
     Mouse_down = 0
     Speed = "0"
     Direction = "0"
     Move_Rovio = 0
   End Sub
 
-  Private Sub PictureBox7_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+  Private Sub PictureBox7_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbTurnLeft.MouseDown
     Mouse_down = 1
     Speed = frmSettings.NumericUpDown1_LeftRightSpeed.Value
     Direction = "5"
     Move_Rovio = 1
   End Sub
 
-  Private Sub PictureBox7_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+  Private Sub PictureBox7_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbTurnLeft.MouseUp
     Mouse_down = 0
     Speed = "0"
     Direction = "0"
     Move_Rovio = 0
   End Sub
 
-  Private Sub PictureBox8_Click(ByVal sender As Object, ByVal e As System.EventArgs)
+  Private Sub PictureBox8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pbGoHome.Click
     Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=13"
     WowweeRovioRequest(Cmd, "")
 
@@ -257,9 +263,11 @@ Partial Public Class frmControl
     frmJpeg.pbVideo.Refresh()
   End Sub
 
-  Private Sub PictureBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub PictureBox10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbLamp.Click
     Dim Light As String = "0"
-    ' Light is always "0" here, as with the L key.
+    ' The border records the light state, as in the mini window: a click toggles it.
+    If pbLamp.BorderStyle = BorderStyle.None Then Light = "1"
+    pbLamp.BorderStyle = IIf(Light = "1", BorderStyle.Fixed3D, BorderStyle.None)
     Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=19&LIGHT=" & Light
     WowweeRovioRequest(Cmd, "")
   End Sub
@@ -545,7 +553,7 @@ Partial Public Class frmControl
 
   End Function
 
-  Private Sub PictureBox9_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+  Private Sub PictureBox9_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbStop.MouseDown
     Mouse_down = 1
     Speed = "1"
     Direction = "0"
@@ -561,7 +569,7 @@ Partial Public Class frmControl
 
   End Sub
 
-  Private Sub PictureBox9_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+  Private Sub PictureBox9_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pbStop.MouseUp
     Mouse_down = 0
     Speed = "0"
     Direction = "0"
@@ -654,7 +662,7 @@ Partial Public Class frmControl
 
   End Sub
 
-  Private Sub PictureBox15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub PictureBox15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbDOT1.Click
     ' The drive 18 buttons send speed 5 with angles 3, 7, 11 and 15.7. Angle and Speed are
     ' cleared afterwards so the shared fields do not keep these values.
     Angle = "3"
@@ -666,7 +674,7 @@ Partial Public Class frmControl
     Speed = ""
   End Sub
 
-  Private Sub PictureBox16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub PictureBox16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbDOT2.Click
     Angle = "7"
     Speed = "5"
 
@@ -676,7 +684,7 @@ Partial Public Class frmControl
     Speed = ""
   End Sub
 
-  Private Sub PictureBox17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub PictureBox17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbDOT3.Click
     Angle = "11"
     Speed = "5"
 
@@ -686,7 +694,7 @@ Partial Public Class frmControl
     Speed = ""
   End Sub
 
-  Private Sub PictureBox18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub PictureBox18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbDOT4.Click
     Angle = "15.7"
     Speed = "5"
 
@@ -697,7 +705,7 @@ Partial Public Class frmControl
 
   End Sub
 
-  Private Sub PictureBox21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub PictureBox21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbDOT7.Click
     ' The drive 17 buttons mirror the drive 18 set with the same speed and angles, and clear
     ' Angle and Speed afterwards.
     Angle = "3"
@@ -709,7 +717,7 @@ Partial Public Class frmControl
     Speed = ""
   End Sub
 
-  Private Sub PictureBox20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub PictureBox20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbDOT6.Click
     Angle = "7"
     Speed = "5"
 
@@ -719,7 +727,7 @@ Partial Public Class frmControl
     Speed = ""
   End Sub
 
-  Private Sub PictureBox19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+  Private Sub PictureBox19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbDOT5.Click
     Angle = "11"
     Speed = "5"
 

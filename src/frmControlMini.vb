@@ -466,4 +466,8 @@ Public Class frmControlMini
     Private Sub frmControlMini_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
     End Sub
+
+    Private Sub frmControlMini_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        frmControl.cbMiniControl.Checked = False
+    End Sub
 End Class
