@@ -41,6 +41,17 @@ Public Class frmJpeg
 
     Private WithEvents RO As New RovioFunctions
 
+    ''' <summary>
+    ''' Releasing a key ends a key drive (frmControl.timerMove then sends one stop) and lets the lights
+    ''' timer run again, as in the main and mini windows.
+    ''' </summary>
+    Private Sub frmJpeg_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
+        Var.Move_Rovio = 0
+        Var.key_down = 0
+        Var.Direction = "0"
+        frmControl.timerLights.Enabled = My.Settings.cbled0
+    End Sub
+
     'This form will override the ProcessCmdKey message which is trapping special keys
     'This way it gets all key presses from the keyboard if you have the mouse pointer focued
     'anywhere on the form. This could be moved to enable form key capture also.

@@ -73,18 +73,22 @@ Public Class DriveTests
         Assert.Equal(0, Ui.Robot.Drive)
     End Sub
 
-    <Fact>
-    Public Sub AKeyDrivesUntilItIsReleased()
+    ''' <summary>Holds Key in the program's window Name (its ProcessCmdKey) and releases it (its KeyUp).</summary>
+    <Theory>
+    <InlineData("frmControl")>
+    <InlineData("frmJpeg")>
+    Public Sub AKeyDrivesUntilItIsReleased(ByVal Name As String)
         Start()
+        Dim Window = Function() CType(GetType(Project_Rovio.My.MyProject.MyForms).GetProperty(Name).GetValue(Project_Rovio.My.MyProject.Forms), Form)
         Ui.Run(Sub()
-                   Dim Msg As New Message()
-                   Ui.Main.GetType().GetMethod("ProcessCmdKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Ui.Main, New Object() {Msg, Keys.W})
+                   Dim f = Window()
+                   f.GetType().GetMethod("ProcessCmdKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, New Object() {New Message(), Keys.Left})
                End Sub)
         Ui.Pump(500)
-        Ui.Run(Sub() Raise(Ui.Main, "OnKeyUp", New KeyEventArgs(Keys.W)))
+        Ui.Run(Sub() Raise(Window(), "OnKeyUp", New KeyEventArgs(Keys.Left)))
         Ui.Pump(400)
         Dim Sent = Drives()
-        Assert.True(Sent.Count(Function(r) r.Contains("drive=1&speed=1")) >= 2, String.Join(" ", Sent))
+        Assert.True(Sent.Count(Function(r) r.Contains("drive=5&speed=6")) >= 2, String.Join(" ", Sent))
         Assert.EndsWith("drive=0", Sent.Last())
     End Sub
 
