@@ -54,13 +54,13 @@ Public Class StatusTests
         Ui.Robot.Battery = 110
         Ui.Robot.ClearRequests()
         Ui.Run(Sub()
-                   Settings.tbGoHomeBatteryLevel.Text = "50"
+                   Settings.tbGoHomeBatteryLevel.Text = "85"
                    Settings.cbGoHomeBatteryLevel.Checked = True
                    Settings.tbCharge.Text = "2"
                    Ui.Click(Settings.btSetChargeTime)
                    Assert.Equal(120, Ui.Main.PBcharge.Maximum)
                End Sub)
-        Ui.Pump(5500)
+        Ui.Pump(6500)
         Ui.Run(Sub() Settings.cbGoHomeBatteryLevel.Checked = False)
         Ui.Robot.Battery = 120
         Assert.Contains(Ui.Robot.Requests, Function(r) r.EndsWith("action=13"))
