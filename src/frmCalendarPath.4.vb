@@ -434,7 +434,7 @@ Partial Public Class frmCalendarPath
         If cbPlayDays9.Checked Then
             My.Settings.cbPlayDays9 = cbPlayDays9.Checked
         Else
-            My.Settings.cbPlayDays9 = Not cbPlayDays9.Checked
+            My.Settings.cbPlayDays9 = cbPlayDays9.Checked
         End If
 
         ' Same conversion as slot 5: CInt throws on empty or non-numeric text, and the value times
@@ -470,7 +470,7 @@ Partial Public Class frmCalendarPath
         If cbPlayDays10.Checked Then
             My.Settings.cbPlayDays10 = cbPlayDays10.Checked
         Else
-            My.Settings.cbPlayDays10 = Not cbPlayDays10.Checked
+            My.Settings.cbPlayDays10 = cbPlayDays10.Checked
         End If
 
         My.Settings.tbPlayTimeLeft10 = CInt(tbPlayTimeLeft10.Text)

@@ -60,6 +60,7 @@ Public Class frmRecordPath
             If response = 1 Then
                 Var.Cmd = Var.IP_Address + "/rev.cgi?Cmd=nav&action=21"
                 frmControl.WowweeRovioRequest(Var.Cmd, "")
+                frmControl.GetPathStrings()
             End If
         End If
 
