@@ -13,13 +13,22 @@ Partial Public Class frmControl
     End Function
 
     ''' <summary>
-    ''' Sets the robot control going after login: key control and the status gadgets.
+    ''' Sets the robot control going after login: key control, the status gadgets, the reboot
+    ''' schedule and the path controls with the robot's path list.
     ''' </summary>
     Private Sub Rovio_Main()
         Var.SignOn = 1
         Var.UseKeys = True
         TimerGadgets.Start()
         timerReboot.Enabled = My.Settings.cbReBoot
+        cboPaths.Enabled = True
+        btRecordNewPath.Enabled = True
+        btPlayPath.Enabled = True
+        btPausePath.Enabled = True
+        btStopPath.Enabled = True
+        btDeletePath.Enabled = True
+        btCalendarPath.Enabled = True
+        GetPathStrings()
     End Sub
 
     ''' <summary>

@@ -44,23 +44,11 @@ Partial Public Class frmControl
     End Sub
 
     ''' <summary>
-    ''' Ticks every second once login (CheckApprovedMAC) has started it. The first tick lists the
-    ''' robot's paths and opens the path controls. Each tick counts down the play time of the slot
+    ''' Ticks every second once login (CheckApprovedMAC) has started it. Each tick counts down the play time of the slot
     ''' that runs (then docks and puts its light out as set, rotating on patrol meanwhile), and starts
     ''' each schedule slot that is due, once per occurrence.
     ''' </summary>
     Private Sub TimerPaths_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerPaths.Tick
-        If Not cboPaths.Enabled Then
-            cboPaths.Enabled = True
-            btRecordNewPath.Enabled = True
-            btPlayPath.Enabled = True
-            btPausePath.Enabled = True
-            btStopPath.Enabled = True
-            btDeletePath.Enabled = True
-            btCalendarPath.Enabled = True
-            GetPathStrings()
-        End If
-
         If PathSlot > 0 Then
             PathTimeLeft = PathTimeLeft - 1
             ' Rotates every RotateDelay seconds, but only once the path has stopped playing.

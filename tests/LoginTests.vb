@@ -54,7 +54,7 @@ Public Class LoginTests
                    Assert.Equal(Ui.RobotUser, f.txtbxUser.Text)
                    Assert.Equal(Ui.RobotPassword, f.txtbxPassword.Text)
                    Project_Rovio.My.Settings.cbAutoLogin = False
-                   f.Hide()
+                   f.Close()
                End Sub)
         Assert.Contains(Ui.Robot.Requests, Function(r) r.Contains("GetMac.cgi"))
     End Sub
