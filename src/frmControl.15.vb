@@ -27,6 +27,13 @@ Partial Public Class frmControl
                 ' This setting gates presets, user patterns and the send alike. When it is off,
                 ' nothing below runs, including the flag reset after the send.
                 If My.Settings.cbled0 = True Then
+                    ' "LED off while driving?": while the robot is driven the LEDs are off, and the
+                    ' pattern starts again from its first step afterwards.
+                    If Var.ledShowOn And Var.Move_Rovio = 1 Then
+                        Var.LEDval = 0
+                        Var.LEDs(0) = "000000"
+                        GoTo lightslines
+                    End If
                     ' Preset flags are tested in order and the first one set is played. User
                     ' patterns run only when no preset flag is set. Var.LEDval is shared by every
                     ' preset and user pattern and is not reset when the selection changes, so a

@@ -327,8 +327,7 @@ Partial Public Class frmControl
         My.Settings.cbPat6 = False
         My.Settings.cbPat7 = False
         My.Settings.cbPat8 = False
-        ' Only cbPrePat1 through cbPrePat10 are reset here. cbPrePat11 to cbPrePat14 are loaded
-        ' above but keep their stored values, as do ChargeValue and ChargeOn.
+        ' All fourteen presets are reset here. ChargeValue and ChargeOn keep their stored values.
         My.Settings.cbPrePat1 = False
         My.Settings.cbPrePat2 = False
         My.Settings.cbPrePat3 = False
@@ -339,6 +338,10 @@ Partial Public Class frmControl
         My.Settings.cbPrePat8 = False
         My.Settings.cbPrePat9 = False
         My.Settings.cbPrePat10 = False
+        My.Settings.cbPrePat11 = False
+        My.Settings.cbPrePat12 = False
+        My.Settings.cbPrePat13 = False
+        My.Settings.cbPrePat14 = False
         ' cbled0 is not loaded into the settings screen above, but it is reset along with the
         ' pattern switches.
         My.Settings.cbled0 = False

@@ -169,7 +169,7 @@ Partial Public Class frmSettings
         cbPrePat14.Checked = My.Settings.cbPrePat14
     End Sub
 
-    Private Sub cbShowStatus_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbShowStatus_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbShowStatus.CheckedChanged
         ' frmStatusWindow is the default form instance. After Close disposes it, the next Show
         ' creates a new instance.
         If cbShowStatus.Checked = True Then : frmStatusWindow.Show()

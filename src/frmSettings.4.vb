@@ -4,7 +4,7 @@ Partial Public Class frmSettings
     Private Sub cbBlueLightsON_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbBlueLightsON.CheckedChanged
         ' Nothing happens while loading equals 1: no request is sent and no setting is written.
         ' This lets the box be set from stored state without driving the robot.
-        If Not (loading = 1) Then
+        If Not (loading = 1) And Loaded Then
             If cbBlueLightsON.Checked Then
                 ' Clearing the other two light boxes keeps steady-on the only active light mode.
                 cbLed0.Checked = False
@@ -85,7 +85,8 @@ Partial Public Class frmSettings
     ''' sends when unchecked, and the unchecked branch sends the one it sends when checked. The off
     ''' flag is kept in both the field and the settings.
     ''' </summary>
-    Private Sub cbBlueLights_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbBlueLights_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbBlueLights.CheckedChanged
+        If Not Loaded Then Exit Sub
         If cbBlueLights.Checked Then
             Cmd = IP_Address & "/mcu?parameters=114D4D00010053485254000100011A000000"
             frmControl.WowweeRovioRequest(Cmd, "")

@@ -3989,6 +3989,485 @@ Namespace My
                 Me("UserPassword") = value
             End Set
         End Property
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property CheckBox2() As Boolean
+            Get
+                Return CType(Me("CheckBox2"),Boolean)
+            End Get
+            Set
+                Me("CheckBox2") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property cbTextOverlayOFF() As Boolean
+            Get
+                Return CType(Me("cbTextOverlayOFF"),Boolean)
+            End Get
+            Set
+                Me("cbTextOverlayOFF") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property ChkUseVideoCap() As Boolean
+            Get
+                Return CType(Me("ChkUseVideoCap"),Boolean)
+            End Get
+            Set
+                Me("ChkUseVideoCap") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property ChkUseAudioCap() As Boolean
+            Get
+                Return CType(Me("ChkUseAudioCap"),Boolean)
+            End Get
+            Set
+                Me("ChkUseAudioCap") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property cbSecurityCam() As Boolean
+            Get
+                Return CType(Me("cbSecurityCam"),Boolean)
+            End Get
+            Set
+                Me("cbSecurityCam") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property cbSecuritySendEmail() As Boolean
+            Get
+                Return CType(Me("cbSecuritySendEmail"),Boolean)
+            End Get
+            Set
+                Me("cbSecuritySendEmail") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property cbSecurityNewFileHr() As Boolean
+            Get
+                Return CType(Me("cbSecurityNewFileHr"),Boolean)
+            End Get
+            Set
+                Me("cbSecurityNewFileHr") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property cbSecurityShowDetection() As Boolean
+            Get
+                Return CType(Me("cbSecurityShowDetection"),Boolean)
+            End Get
+            Set
+                Me("cbSecurityShowDetection") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property cbSecurityAudibleOn() As Boolean
+            Get
+                Return CType(Me("cbSecurityAudibleOn"),Boolean)
+            End Get
+            Set
+                Me("cbSecurityAudibleOn") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property cbSecurityRecord() As Boolean
+            Get
+                Return CType(Me("cbSecurityRecord"),Boolean)
+            End Get
+            Set
+                Me("cbSecurityRecord") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property rbRenderer1() As Boolean
+            Get
+                Return CType(Me("rbRenderer1"),Boolean)
+            End Get
+            Set
+                Me("rbRenderer1") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property rbRenderer2() As Boolean
+            Get
+                Return CType(Me("rbRenderer2"),Boolean)
+            End Get
+            Set
+                Me("rbRenderer2") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property rbRenderer3() As Boolean
+            Get
+                Return CType(Me("rbRenderer3"),Boolean)
+            End Get
+            Set
+                Me("rbRenderer3") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property rbRenderer4() As Boolean
+            Get
+                Return CType(Me("rbRenderer4"),Boolean)
+            End Get
+            Set
+                Me("rbRenderer4") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property RadioButton1() As Boolean
+            Get
+                Return CType(Me("RadioButton1"),Boolean)
+            End Get
+            Set
+                Me("RadioButton1") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property RadioButton2() As Boolean
+            Get
+                Return CType(Me("RadioButton2"),Boolean)
+            End Get
+            Set
+                Me("RadioButton2") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property RadioButton3() As Boolean
+            Get
+                Return CType(Me("RadioButton3"),Boolean)
+            End Get
+            Set
+                Me("RadioButton3") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>  _
+        Public Property RadioButton4() As Boolean
+            Get
+                Return CType(Me("RadioButton4"),Boolean)
+            End Get
+            Set
+                Me("RadioButton4") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("-1")>  _
+        Public Property cboDevice() As Integer
+            Get
+                Return CType(Me("cboDevice"),Integer)
+            End Get
+            Set
+                Me("cboDevice") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("-1")>  _
+        Public Property cboVideoInput() As Integer
+            Get
+                Return CType(Me("cboVideoInput"),Integer)
+            End Get
+            Set
+                Me("cboVideoInput") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("-1")>  _
+        Public Property cboVideoFormat() As Integer
+            Get
+                Return CType(Me("cboVideoFormat"),Integer)
+            End Get
+            Set
+                Me("cboVideoFormat") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("-1")>  _
+        Public Property cboVideoCompressor() As Integer
+            Get
+                Return CType(Me("cboVideoCompressor"),Integer)
+            End Get
+            Set
+                Me("cboVideoCompressor") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("-1")>  _
+        Public Property cboAudioCompressor() As Integer
+            Get
+                Return CType(Me("cboAudioCompressor"),Integer)
+            End Get
+            Set
+                Me("cboAudioCompressor") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("-1")>  _
+        Public Property cboaudioinput() As Integer
+            Get
+                Return CType(Me("cboaudioinput"),Integer)
+            End Get
+            Set
+                Me("cboaudioinput") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("-1")>  _
+        Public Property cboaudioinputD() As Integer
+            Get
+                Return CType(Me("cboaudioinputD"),Integer)
+            End Get
+            Set
+                Me("cboaudioinputD") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("UserName@gmail.com")>  _
+        Public Property tbGmailUser() As String
+            Get
+                Return CType(Me("tbGmailUser"),String)
+            End Get
+            Set
+                Me("tbGmailUser") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Password")>  _
+        Public Property tbGmailPassword() As String
+            Get
+                Return CType(Me("tbGmailPassword"),String)
+            End Get
+            Set
+                Me("tbGmailPassword") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("YourName@gmail.com")>  _
+        Public Property tbMailAddress() As String
+            Get
+                Return CType(Me("tbMailAddress"),String)
+            End Get
+            Set
+                Me("tbMailAddress") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("YourName@gmail.com")>  _
+        Public Property tbMailAddress2() As String
+            Get
+                Return CType(Me("tbMailAddress2"),String)
+            End Get
+            Set
+                Me("tbMailAddress2") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("YourName@gmail.com")>  _
+        Public Property tbMailAddress3() As String
+            Get
+                Return CType(Me("tbMailAddress3"),String)
+            End Get
+            Set
+                Me("tbMailAddress3") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property tbSecurityPathVideoFile() As String
+            Get
+                Return CType(Me("tbSecurityPathVideoFile"),String)
+            End Get
+            Set
+                Me("tbSecurityPathVideoFile") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("5")>  _
+        Public Property tbWaitBeforeSendNextPic() As String
+            Get
+                Return CType(Me("tbWaitBeforeSendNextPic"),String)
+            End Get
+            Set
+                Me("tbWaitBeforeSendNextPic") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("400")>  _
+        Public Property hsRunLights() As Integer
+            Get
+                Return CType(Me("hsRunLights"),Integer)
+            End Get
+            Set
+                Me("hsRunLights") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("400")>  _
+        Public Property HScrollBar4() As Integer
+            Get
+                Return CType(Me("HScrollBar4"),Integer)
+            End Get
+            Set
+                Me("HScrollBar4") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1000")>  _
+        Public Property hsTimerGadgets() As Integer
+            Get
+                Return CType(Me("hsTimerGadgets"),Integer)
+            End Get
+            Set
+                Me("hsTimerGadgets") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("200")>  _
+        Public Property HScrollBarTimerMove() As Integer
+            Get
+                Return CType(Me("HScrollBarTimerMove"),Integer)
+            End Get
+            Set
+                Me("HScrollBarTimerMove") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("200")>  _
+        Public Property HScrollBarTimerVideo() As Integer
+            Get
+                Return CType(Me("HScrollBarTimerVideo"),Integer)
+            End Get
+            Set
+                Me("HScrollBarTimerVideo") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("1")>  _
+        Public Property tbTunerVolume() As Integer
+            Get
+                Return CType(Me("tbTunerVolume"),Integer)
+            End Get
+            Set
+                Me("tbTunerVolume") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+        Public Property tbMotionSens() As Integer
+            Get
+                Return CType(Me("tbMotionSens"),Integer)
+            End Get
+            Set
+                Me("tbMotionSens") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("5")>  _
+        Public Property TunerChannel() As Integer
+            Get
+                Return CType(Me("TunerChannel"),Integer)
+            End Get
+            Set
+                Me("TunerChannel") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
