@@ -36,6 +36,7 @@ Public Class RobotServer
     Public Drive, Speed As Integer          ' last drive command
     Public Angle As Double
     Public HomeSet As Boolean
+    Public IrOn As Boolean = True           ' IR obstacle radar
     Public Resolution As Integer = 2
     Public Compression As Integer = 1
     Public FrameRate As Integer = 25
@@ -253,9 +254,11 @@ Public Class RobotServer
                     Case 13 : HeadPosition = HeadMiddle
                     Case Else : Charging = 0 ' moving takes it off the dock
                 End Select
-            Case 19 ' headlight, or the side lights
+            Case 19 ' headlight, IR radar, or the side lights
                 If a.ContainsKey("LIGHT") Then
                     LightOn = Num(a, "LIGHT", 0) = 1
+                ElseIf a.ContainsKey("IR") Then
+                    IrOn = Num(a, "IR", 0) = 1
                 Else
                     LightLeft = Num(a, "Left", LightLeft)
                     LightRight = Num(a, "Right", LightRight)

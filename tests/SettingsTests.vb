@@ -1,0 +1,215 @@
+Imports Project_Rovio
+
+''' <summary>
+''' The settings window and the robot's lights, used through frmSettings' own controls while
+''' logged in to the robot stand-in.
+''' </summary>
+Public Class SettingsTests
+    Private Const Led As String = "mcu?parameters=114D4D00010053485254000100011A"
+
+    Private Shared ReadOnly Property Settings As Project_Rovio.My.MySettings
+        Get
+            Return Project_Rovio.My.MySettings.Default
+        End Get
+    End Property
+
+    Private Shared ReadOnly Property Form As frmSettings
+        Get
+            Return Project_Rovio.My.MyProject.Forms.frmSettings
+        End Get
+    End Property
+
+    ''' <summary>The LED requests the robot received, from "mcu?" on.</summary>
+    Private Shared Function Leds() As String()
+        Return Ui.Robot.Requests.Where(Function(r) r.Contains(Led)).Select(Function(r) r.Substring(r.IndexOf(Led))).ToArray()
+    End Function
+
+    ''' <summary>A user's click or scroll: the control's protected OnClick / OnScroll.</summary>
+    Private Shared Sub Raise(ByVal C As Control, ByVal Name As String, ByVal E As EventArgs)
+        C.GetType().GetMethod(Name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, New Type() {E.GetType()}, Nothing).Invoke(C, New Object() {E})
+    End Sub
+
+    ''' <summary>Logged in, no preset or user pattern chosen, fast LEDs, robot off its dock.</summary>
+    Private Shared Sub LightsReady()
+        Ui.EnsureLoggedIn()
+        Ui.Robot.Charging = 0
+        Ui.Pump(1200)
+        Ui.Run(Sub()
+                   For N As Integer = 1 To 14
+                       Settings("cbPrePat" & N) = False
+                   Next
+                   For N As Integer = 1 To 8
+                       Settings("cbPat" & N) = False
+                   Next
+                   Form.TimerLightsOnMoving.Checked = False
+                   Form.cbLed0.Checked = False
+                   Raise(Form.HScrollBar4, "OnScroll", New ScrollEventArgs(ScrollEventType.EndScroll, 100))
+               End Sub)
+        Ui.Robot.ClearRequests()
+    End Sub
+
+    <Fact>
+    Public Sub APresetIsChosenAloneKeptAndSentAsItsLedRequest()
+        LightsReady()
+        Ui.Run(Sub()
+                   Raise(Form.cbPrePat12, "OnClick", EventArgs.Empty)
+                   Raise(Form.cbPrePat3, "OnClick", EventArgs.Empty)
+                   Assert.False(Form.cbPrePat12.Checked)
+                   Assert.True(Form.cbLed0.Checked)
+               End Sub)
+        Ui.Pump(600)
+        Ui.Run(Sub()
+                   Settings.Reload()
+                   Assert.True(Settings.cbPrePat3 And Settings.cbled0)
+                   Assert.False(Settings.cbPrePat12)
+               End Sub)
+        ' Preset 3 starts with "120000".
+        Assert.Contains(Led & "120000", Leds())
+    End Sub
+
+    <Fact>
+    Public Sub ASequenceStepIsKeptAsTypedAndReplayedAtTheChosenSpeed()
+        LightsReady()
+        Ui.Run(Sub()
+                   Form.tbSq8P1.Text = "3C"
+                   Form.tbSq8P2.Text = "xx"
+                   Raise(Form.cbPat8, "OnClick", EventArgs.Empty)
+                   Form.cbLed0.Checked = True
+                   Assert.Equal(100, Ui.Main.timerLights.Interval)
+                   Settings.Reload()
+                   Assert.Equal("3C", Settings.tbsq8p1)
+                   Assert.True(Settings.cbPat8)
+               End Sub)
+        Ui.Pump(800)
+        Assert.Contains(Led & "3C0000", Leds())
+    End Sub
+
+    <Fact>
+    Public Sub TheLedsGoOffWhileDrivingWhenAsked()
+        LightsReady()
+        Ui.Run(Sub()
+                   Raise(Form.cbPrePat3, "OnClick", EventArgs.Empty)
+                   Form.TimerLightsOnMoving.Checked = True
+                   Var.Move_Rovio = 1
+               End Sub)
+        Ui.Pump(500)
+        Ui.Run(Sub()
+                   Var.Move_Rovio = 0
+                   Form.TimerLightsOnMoving.Checked = False
+               End Sub)
+        Assert.Equal("114D4D00010053485254000100011A000000", Ui.Robot.LastLed.Substring(0, 36))
+        Assert.Contains(Led & "000000", Leds())
+    End Sub
+
+    <Fact>
+    Public Sub BlueLightsOffAndOnAreSentAndKept()
+        LightsReady()
+        Ui.Run(Sub()
+                   Form.cbBlueLights.Checked = True
+                   Settings.Reload()
+                   Assert.True(Settings.cbBlueLightsOff)
+                   Form.cbBlueLights.Checked = False
+                   Form.cbBlueLightsON.Checked = True
+                   Settings.Reload()
+                   Assert.True(Settings.cbBlueLightsON)
+                   Assert.False(Settings.cbled0)
+                   Form.cbBlueLightsON.Checked = False
+               End Sub)
+        Assert.Equal({Led & "000000", Led & "ff0000", Led & "ff0000", Led & "000000"}, Leds())
+    End Sub
+
+    <Fact>
+    Public Sub ResetLedsClearsEverySequenceAndPreset()
+        LightsReady()
+        Ui.Run(Sub()
+                   Form.tbSq5P4.Text = "aa"
+                   Settings.cbPrePat14 = True
+                   GetType(frmControl).GetMethod("resetleds", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Ui.Main, Nothing)
+                   Assert.Equal("", Settings.tbsq5p4)
+                   Assert.False(Settings.cbPrePat14 Or Settings.cbled0)
+                   Settings.Reload()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RobotOptionsReachTheRobotAndAreKept()
+        Ui.EnsureLoggedIn()
+        Ui.Robot.ClearRequests()
+        Ui.Run(Sub()
+                   Form.CheckBoxIRradar.Checked = True
+                   Raise(Form.CheckBoxIRradar, "OnClick", EventArgs.Empty)
+                   Raise(Form.Button11SetHome, "OnClick", EventArgs.Empty)
+                   Form.cbJoyStickMode.Checked = True
+                   Form.NumericUpDown1_LeftRightSpeed.Value = 7
+                   Assert.Equal(7, Var.LeftRightSpeed)
+                   Settings.Reload()
+                   Assert.False(Settings.cbIRon)
+                   Assert.True(Settings.cbJoyStick)
+                   Form.cbJoyStickMode.Checked = False
+               End Sub)
+        Assert.False(Ui.Robot.IrOn)
+        Assert.True(Ui.Robot.HomeSet)
+        Assert.Contains(Ui.Robot.Requests, Function(r) r.EndsWith("rev.cgi?Cmd=nav&action=14"))
+    End Sub
+
+    <Fact>
+    Public Sub TimerSpeedsAreKeptAndAStoredSpeedOutOfRangeIsClamped()
+        Ui.EnsureLoggedIn()
+        Ui.Run(Sub()
+                   Raise(Form.HScrollBarTimerMove, "OnScroll", New ScrollEventArgs(ScrollEventType.EndScroll, 300))
+                   Assert.Equal(300, Ui.Main.timerMove.Interval)
+                   Form.CheckBox2.Checked = True
+                   Assert.Equal(10, Ui.Main.timerMove.Interval)
+                   Form.CheckBox2.Checked = False
+                   Settings.Reload()
+                   Assert.Equal(300, Settings.HScrollBarTimerMove)
+                   Settings.HScrollBarTimerMove = 5
+                   Using F As New frmSettings()
+                       Assert.Equal(10, F.HScrollBarTimerMove.Value)
+                   End Using
+                   Raise(Form.HScrollBarTimerMove, "OnScroll", New ScrollEventArgs(ScrollEventType.EndScroll, 200))
+                   ' A charge time below 0 is refused.
+                   Form.tbCharge.Text = "-5"
+                   Raise(Form.btSetChargeTime, "OnClick", EventArgs.Empty)
+                   Assert.Equal(CStr(Settings.ChargeValue), Form.tbCharge.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ProgramOptionsAreKeptAfterAReload()
+        Ui.EnsureLoggedIn()
+        Ui.Run(Sub()
+                   Form.cbAutoLogin.Checked = True
+                   Form.cbSaveUserPassword.Checked = True
+                   Form.cbSaveUserPassword.Checked = False
+                   Form.txtPicDir.Text = "/tmp/pictures"
+                   Form.cbMotionDetectOnStartup.Checked = True
+                   Form.cbTimeDateonScreen.Checked = True
+                   Form.cbSecurityCam.Checked = True
+                   Form.tbMailAddress2.Text = "me@mail.example"
+                   Form.CodecQuality.Value = 50
+                   Settings.Reload()
+                   Assert.True(Settings.cbAutoLogin And Settings.cbMotionDetectOnStartup And Settings.ost And Settings.cbSecurityCam)
+                   Assert.False(Settings.cbPassword)
+                   Assert.Equal("", Settings.UserPassword)
+                   Assert.Equal("/tmp/pictures", Settings.PicDir)
+                   Assert.Equal("me@mail.example", Settings.tbMailAddress2)
+                   Assert.Equal(50, Project_Rovio.My.MyProject.Forms.frmVideo.vcx.VideoCodecQuality)
+                   Form.cbAutoLogin.Checked = False
+                   Form.cbMotionDetectOnStartup.Checked = False
+                   Form.cbSecurityCam.Checked = False
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StickersLeadToDonateAndTheMacIsCopied()
+        Ui.EnsureLoggedIn()
+        Ui.Run(Sub()
+                   Raise(Form.PictureBox13, "OnClick", EventArgs.Empty)
+                   Assert.True(Project_Rovio.My.MyProject.Forms.Donate.Visible)
+                   Project_Rovio.My.MyProject.Forms.Donate.Close()
+                   Raise(Form.buttCpyMac, "OnClick", EventArgs.Empty)
+                   Assert.Equal("020000000001", Clipboard.GetText())
+               End Sub)
+    End Sub
+End Class
