@@ -441,7 +441,7 @@ Partial Public Class frmControl
                                 Var.LEDs(14) = My.Settings.tbsq1p14
                                 Var.LEDs(15) = My.Settings.tbsq1p15
                                 Var.LEDs(16) = My.Settings.tbsq1p16
-                            Loop While Var.LEDs(Var.LEDval) = "xx" Or Var.LEDs(Var.LEDval) = ""
+                            Loop While (Var.LEDs(Var.LEDval) = "xx" Or Var.LEDs(Var.LEDval) = "") And Var.cbpat1playtime
                         Else
                             ' A pattern that is switched off, or has finished its pass, gets its
                             ' play flag cleared here. This is what lets the all-cleared test after
@@ -470,7 +470,7 @@ Partial Public Class frmControl
                                     Var.LEDs(14) = My.Settings.tbsq2p14
                                     Var.LEDs(15) = My.Settings.tbsq2p15
                                     Var.LEDs(16) = My.Settings.tbsq2p16
-                                Loop While Var.LEDs(Var.LEDval) = "xx" Or Var.LEDs(Var.LEDval) = ""
+                                Loop While (Var.LEDs(Var.LEDval) = "xx" Or Var.LEDs(Var.LEDval) = "") And Var.cbpat2playtime
                             Else
                                 Var.cbpat2playtime = False
                                 If My.Settings.cbPat3 = True And Var.cbpat3playtime = True Then
@@ -496,7 +496,7 @@ Partial Public Class frmControl
                                         Var.LEDs(14) = My.Settings.tbsq3p14
                                         Var.LEDs(15) = My.Settings.tbsq3p15
                                         Var.LEDs(16) = My.Settings.tbsq3p16
-                                    Loop While Var.LEDs(Var.LEDval) = "xx" Or Var.LEDs(Var.LEDval) = ""
+                                    Loop While (Var.LEDs(Var.LEDval) = "xx" Or Var.LEDs(Var.LEDval) = "") And Var.cbpat3playtime
                                 Else
                                     Var.cbpat3playtime = False
                                     If My.Settings.cbPat4 = True And Var.cbpat4playtime = True Then
@@ -522,7 +522,7 @@ Partial Public Class frmControl
                                             Var.LEDs(14) = My.Settings.tbsq4p14
                                             Var.LEDs(15) = My.Settings.tbsq4p15
                                             Var.LEDs(16) = My.Settings.tbsq4p16
-                                        Loop While Var.LEDs(Var.LEDval) = "xx" Or Var.LEDs(Var.LEDval) = ""
+                                        Loop While (Var.LEDs(Var.LEDval) = "xx" Or Var.LEDs(Var.LEDval) = "") And Var.cbpat4playtime
                                     Else
                                         Var.cbpat4playtime = False
                                         If My.Settings.cbPat5 = True And Var.cbpat5playtime = True Then
@@ -548,7 +548,7 @@ Partial Public Class frmControl
                                                 Var.LEDs(14) = My.Settings.tbsq5p14
                                                 Var.LEDs(15) = My.Settings.tbsq5p15
                                                 Var.LEDs(16) = My.Settings.tbsq5p16
-                                            Loop While Var.LEDs(Var.LEDval) = "xx" Or Var.LEDs(Var.LEDval) = ""
+                                            Loop While (Var.LEDs(Var.LEDval) = "xx" Or Var.LEDs(Var.LEDval) = "") And Var.cbpat5playtime
                                         Else
                                             Var.cbpat5playtime = False
                                             If My.Settings.cbPat6 = True And Var.cbpat6playtime = True Then
@@ -574,7 +574,7 @@ Partial Public Class frmControl
                                                     Var.LEDs(14) = My.Settings.tbsq6p14
                                                     Var.LEDs(15) = My.Settings.tbsq6p15
                                                     Var.LEDs(16) = My.Settings.tbsq6p16
-                                                Loop While Var.LEDs(Var.LEDval) = "xx" Or Var.LEDs(Var.LEDval) = ""
+                                                Loop While (Var.LEDs(Var.LEDval) = "xx" Or Var.LEDs(Var.LEDval) = "") And Var.cbpat6playtime
                                             Else
                                                 Var.cbpat6playtime = False
                                                 If My.Settings.cbPat7 = True And Var.cbpat7playtime = True Then
@@ -600,7 +600,7 @@ Partial Public Class frmControl
                                                         Var.LEDs(14) = My.Settings.tbsq7p14
                                                         Var.LEDs(15) = My.Settings.tbsq7p15
                                                         Var.LEDs(16) = My.Settings.tbsq7p16
-                                                    Loop While Var.LEDs(Var.LEDval) = "xx" Or Var.LEDs(Var.LEDval) = ""
+                                                    Loop While (Var.LEDs(Var.LEDval) = "xx" Or Var.LEDs(Var.LEDval) = "") And Var.cbpat7playtime
                                                 Else
                                                     Var.cbpat7playtime = False
                                                     If My.Settings.cbPat8 = True And Var.cbpat8playtime = True Then
@@ -626,7 +626,7 @@ Partial Public Class frmControl
                                                             Var.LEDs(14) = My.Settings.tbsq8p14
                                                             Var.LEDs(15) = My.Settings.tbsq8p15
                                                             Var.LEDs(16) = My.Settings.tbsq8p16
-                                                        Loop While Var.LEDs(Var.LEDval) = "xx" Or Var.LEDs(Var.LEDval) = ""
+                                                        Loop While (Var.LEDs(Var.LEDval) = "xx" Or Var.LEDs(Var.LEDval) = "") And Var.cbpat8playtime
                                                     Else
                                                         Var.cbpat8playtime = False
                                                     End If
