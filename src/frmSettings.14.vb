@@ -1,8 +1,8 @@
 Partial Public Class frmSettings
 
     ''' <summary>
-    ''' Keeps the robot's care options (scheduled reboot, going home at a battery level, charge
-    ''' time) as LoadEverythingElse loads them, and starts or stops the reboot timer.
+    ''' Keeps the robot's care options (scheduled reboot, going home at a battery level) as
+    ''' LoadEverythingElse loads them, and starts or stops the reboot timer.
     ''' </summary>
     Private Sub RobotCare_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbReBoot.CheckedChanged, tbReBootTime.TextChanged, cbGoHomeBatteryLevel.CheckedChanged, tbGoHomeBatteryLevel.TextChanged
         If Var.loading = 1 Then Exit Sub
@@ -13,19 +13,6 @@ Partial Public Class frmSettings
         My.Settings.tbGoHomeBatteryLevel = tbGoHomeBatteryLevel.Text
         My.Settings.Save()
         If Var.SignOn = 1 Then frmControl.timerReboot.Enabled = cbReBoot.Checked
-    End Sub
-
-    ''' <summary>
-    ''' Charge mode: the charge time in minutes, counted on the main window's PBcharge bar.
-    ''' </summary>
-    Private Sub btSetChargeTime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btSetChargeTime.Click, cbCharge.CheckedChanged
-        If Var.loading = 1 Then Exit Sub
-        My.Settings.ChargeOn = cbCharge.Checked
-        My.Settings.ChargeValue = Val(tbCharge.Text)
-        My.Settings.Save()
-        frmControl.PBcharge.Value = 0
-        frmControl.PBcharge.Maximum = My.Settings.ChargeValue * 60
-        frmControl.PBcharge.Visible = My.Settings.ChargeValue > 0
     End Sub
 
 End Class

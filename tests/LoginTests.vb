@@ -46,6 +46,7 @@ Public Class LoginTests
         Ui.Run(Sub()
                    Project_Rovio.My.Settings.Reload()
                    Project_Rovio.My.Settings.cbPassword = True
+                   Project_Rovio.My.Settings.UserPassword = Ui.RobotPassword ' as the login saved it
                    Project_Rovio.My.Settings.cbAutoLogin = True
                    Dim f As New frmControl()
                    f.Show()
