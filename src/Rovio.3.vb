@@ -115,7 +115,7 @@ Partial Public Class Rovio
     ''' Reads the robot status once per tick and refreshes the status text, battery, obstacle, Wi-Fi
     ''' and beacon displays.
     ''' </summary>
-    Private Sub TimerGadgets_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TimerGadgets_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles T2.Tick
         Dim BAT As Integer
         Dim AVG As Integer
         RO.GetStatus()
@@ -280,7 +280,7 @@ Partial Public Class Rovio
 
     End Sub
 
-    Private Sub Rovio_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub Rovio_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
         Move_Rovio = 0
         key_down = 0
     End Sub
@@ -469,7 +469,7 @@ Partial Public Class Rovio
     ''' The joystick is read only while neither mouse nor keyboard is driving, so those inputs take
     ''' precedence.
     ''' </summary>
-    Private Sub TimerMove_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TimerMove_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerMove.Tick
         Label27Time.Text = CStr(Now)
 
 
@@ -672,7 +672,7 @@ Partial Public Class Rovio
     ''' <summary>
     ''' Fetches one camera frame per tick, only while PicMode is not None.
     ''' </summary>
-    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerVideo.Tick
         If PicMode <> PictureMode.None Then
             Dim Encoding As String
             Dim df As Image
@@ -696,6 +696,7 @@ Partial Public Class Rovio
 
             ImageName = "PictureBox1"
             request = CType(System.Net.WebRequest.Create(URL), System.Net.HttpWebRequest)
+            frmControl.SetRovioCredentials2(request)
             response = CType(request.GetResponse, System.Net.HttpWebResponse)
             df = Image.FromStream(response.GetResponseStream())
 
@@ -704,6 +705,7 @@ Partial Public Class Rovio
 
             pbVideo.SizeMode = PictureBoxSizeMode.StretchImage
             pbVideo.Image = df
+            If zoomValue > 0 Then pbVideo.Image = ZoomPicture(df)
 
             ' Brightening is skipped when the scroll bar reads 0, and it is applied before
             ' inversion.
