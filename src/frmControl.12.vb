@@ -14,7 +14,7 @@ Partial Public Class frmControl
     ''' Takes no arguments, so every call passes the same fixed literals to SendSMTP8.
     ''' </summary>
     Public Sub screencopy()
-        SendSMTP8("", "Rovio", "", "", "", "", "Rovio Commander Picture", "Rovio snap shot.", "snapshots@mail.example", "C:\Rovio Email Image.jpg")
+        SendSMTP8("", "Rovio", "", "", "", "", "Rovio Commander Picture", "Rovio snap shot.", "snapshots@mail.example", IO.Path.Combine(My.Settings.PicDir, "Rovio Email Image.jpg"))
     End Sub
 
     Public Sub codeerror()

@@ -37,6 +37,7 @@ Partial Public Class frmControl
         pbTurnLeft.Enabled = True
         pbTurnRight.Enabled = True
         cbMotionDetectOn.Enabled = True
+        cbTimeLapsed.Enabled = True
         cbMiniControl.Enabled = True
     End Sub
 

@@ -39,6 +39,20 @@ Public Class frmJpeg
         Return B
     End Function
 
+    ''' <summary>
+    ''' Returns the middle 1/Factor of Source (ZOOM on the main window), which the picture box
+    ''' stretches over its whole size.
+    ''' </summary>
+    Private Function Zoom(ByVal Source As Image, ByVal Factor As Integer) As Bitmap
+        Dim W As Integer = Source.Width \ Factor
+        Dim H As Integer = Source.Height \ Factor
+        Dim B As New Bitmap(W, H)
+        Using G As Graphics = Graphics.FromImage(B)
+            G.DrawImage(Source, New Rectangle(0, 0, W, H), New Rectangle((Source.Width - W) \ 2, (Source.Height - H) \ 2, W, H), GraphicsUnit.Pixel)
+        End Using
+        Return B
+    End Function
+
     Private WithEvents RO As New RovioFunctions
 
     'This form will override the ProcessCmdKey message which is trapping special keys
@@ -409,6 +423,8 @@ Public Class frmJpeg
             If frmControl.tbBrightness.Value <> 0 Then
                 pbVideo.Image = Brighten(pbVideo.Image, frmControl.tbBrightness.Value)
             End If
+            If Var.invertPic = 1 Then pbVideo.Image = Rovio.InvertColors(pbVideo.Image)
+            If frmControl.TrackBar3.Value > 1 Then pbVideo.Image = Zoom(pbVideo.Image, frmControl.TrackBar3.Value)
         Catch ex As Exception
             ' Timer VideoTimer continues to update Rovio image 
 

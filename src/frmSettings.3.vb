@@ -184,6 +184,7 @@ Partial Public Class frmSettings
     ''' </summary>
     Private Sub HScrollBar1_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles HScrollBar1.Scroll
         frmVideo.brightness = HScrollBar1.Value
+        Var.brightness = HScrollBar1.Value
         frmControl.lblLevel.Text = "" & HScrollBar1.Value
         frmControl.tbBrightness.Value = HScrollBar1.Value
         labelBrightness.Text = "Brightness " & HScrollBar1.Value

@@ -50,6 +50,7 @@ Public Class RobotServer
     Public Playing As String = ""           ' path being played, "" when none
     Public Paused As Boolean
     Public ReadOnly Tuning As New Dictionary(Of String, Integer)
+    Public ReadOnly Camera As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) ' Brightness, Contrast, NightMode
 
     Private ReadOnly pathList As New List(Of String)
     Private ReadOnly requestList As New List(Of String)
@@ -180,6 +181,20 @@ Public Class RobotServer
             Case "changeframerate.cgi"
                 FrameRate = Num(a, "Framerate", FrameRate)
                 text = "Framerate = " & FrameRate
+            Case "changebrightness.cgi"
+                Brightness = Num(a, "Brightness", Brightness)
+                text = "Brightness = " & Brightness
+            Case "changespeakervolume.cgi"
+                SpeakerVolume = Num(a, "SpeakerVolume", SpeakerVolume)
+                text = "SpeakerVolume = " & SpeakerVolume
+            Case "changemicvolume.cgi"
+                MicVolume = Num(a, "MicVolume", MicVolume)
+                text = "MicVolume = " & MicVolume
+            Case "setcamera.cgi" ' camera values as two hex digits
+                For Each key As String In a.Keys
+                    Camera(key) = a(key)
+                Next
+                text = String.Join(vbLf, Camera.Select(Function(c) c.Key & " = " & c.Value))
             Case "reboot.cgi"
                 Reboots = Reboots + 1
                 text = "Reboot = " & Reboots
