@@ -122,17 +122,16 @@ Partial Public Class Rovio
     ''' Returns a new Bitmap that the caller must dispose. The passed Image is left untouched and
     ''' undisposed.
     ''' </summary>
-    Public Shared Function InvertColors(ByVal Image As Image) As Image
+    Public Function InvertColors(ByVal Image As Image) As Image
 
         Dim AtributeList As New ImageAttributes()
-        ' The first three rows scale red, green and blue by -1. Row four keeps alpha at 1. Row five
-        ' adds 1, so each channel c becomes 1 - c.
+        ' The first three rows scale red, green and blue by -1. Row four keeps alpha at 1.
         Dim Matrix As ColorMatrix = New ColorMatrix(New Single()() _
            {New Single() {-1, 0, 0, 0, 0}, _
             New Single() {0, -1, 0, 0, 0}, _
             New Single() {0, 0, -1, 0, 0}, _
             New Single() {0, 0, 0, 1, 0}, _
-            New Single() {1, 1, 1, 0, 1}})
+            New Single() {0, 0, 0, 0, 1}})
         AtributeList.SetColorMatrix(Matrix)
         Dim Bitmap As New Bitmap(Image.Width, Image.Height, _
            Imaging.PixelFormat.Format32bppArgb)

@@ -82,7 +82,7 @@ Partial Public Class Rovio
     ''' Changes the passed bitmap in place and returns that same object. Each channel c becomes 255
     ''' - c, so 200 becomes 55.
     ''' </summary>
-    Function Invert(ByVal image As Bitmap, ByVal InvertAlpha As Boolean) As Bitmap
+    Shared Function Invert(ByVal image As Bitmap, ByVal InvertAlpha As Boolean) As Bitmap
         Dim x As Integer
         Dim y As Integer
         For x = 0 To image.Width - 1

@@ -231,7 +231,7 @@ Partial Public Class frmControl
             mciSendString("open new type waveaudio alias talk", Nothing, 0, 0)
             mciSendString("set talk bitspersample 16 channels 1 samplespersec 8000", Nothing, 0, 0)
             mciSendString("record talk", Nothing, 0, 0)
-        Catch ex As DllNotFoundException
+        Catch ex As Exception When TypeOf ex Is DllNotFoundException Or TypeOf ex Is EntryPointNotFoundException
             ' no Windows sound library on this machine: nothing to record
         End Try
     End Sub
@@ -242,7 +242,7 @@ Partial Public Class frmControl
             mciSendString("stop talk", Nothing, 0, 0)
             mciSendString("save talk """ & FileName & """", Nothing, 0, 0)
             mciSendString("close talk", Nothing, 0, 0)
-        Catch ex As DllNotFoundException
+        Catch ex As Exception When TypeOf ex Is DllNotFoundException Or TypeOf ex Is EntryPointNotFoundException
             Exit Sub
         End Try
         If Not File.Exists(FileName) Then Exit Sub
@@ -263,7 +263,7 @@ Partial Public Class frmControl
         My.Settings.cbSound = cbSound.Checked
         Try
             SendMessageW(Me.Handle, WM_APPCOMMAND, Me.Handle, New IntPtr(APPCOMMAND_VOLUME_MUTE))
-        Catch ex As DllNotFoundException
+        Catch ex As Exception When TypeOf ex Is DllNotFoundException Or TypeOf ex Is EntryPointNotFoundException
             ' no Windows user library on this machine: no system mute
         End Try
     End Sub

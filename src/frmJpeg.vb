@@ -423,7 +423,7 @@ Public Class frmJpeg
             If frmControl.tbBrightness.Value <> 0 Then
                 pbVideo.Image = Brighten(pbVideo.Image, frmControl.tbBrightness.Value)
             End If
-            If Var.invertPic = 1 Then pbVideo.Image = Rovio.InvertColors(pbVideo.Image)
+            If Var.invertPic = 1 Then pbVideo.Image = Rovio.Invert(New Bitmap(pbVideo.Image), False)
             If frmControl.TrackBar3.Value > 1 Then pbVideo.Image = Zoom(pbVideo.Image, frmControl.TrackBar3.Value)
         Catch ex As Exception
             ' Timer VideoTimer continues to update Rovio image 

@@ -2,7 +2,7 @@ Partial Public Class frmSettings
     Inherits System.Windows.Forms.Form
 
 #Region " Camera settings on the robot "
-    Private Sub tbRovioBrightness_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbRovioBrightness.ValueChanged
+    Private Sub tbRovioBrightness_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbRovioBrightness.Scroll
         Var.Cmd = Var.IP_Address & "/ChangeBrightness.cgi?Brightness=" & tbRovioBrightness.Value
         frmControl.WowweeRovioRequest(Var.Cmd, "")
     End Sub
@@ -12,12 +12,12 @@ Partial Public Class frmSettings
         frmControl.WowweeRovioRequest(Var.Cmd, "")
     End Sub
 
-    Private Sub tbSpeaker_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbSpeaker.ValueChanged
+    Private Sub tbSpeaker_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbSpeaker.Scroll
         Var.Cmd = Var.IP_Address & "/ChangeSpeakerVolume.cgi?SpeakerVolume=" & tbSpeaker.Value
         frmControl.WowweeRovioRequest(Var.Cmd, "")
     End Sub
 
-    Private Sub tbMic_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbMic.ValueChanged
+    Private Sub tbMic_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbMic.Scroll
         Var.Cmd = Var.IP_Address & "/ChangeMicVolume.cgi?MicVolume=" & tbMic.Value
         frmControl.WowweeRovioRequest(Var.Cmd, "")
     End Sub
@@ -44,7 +44,7 @@ Partial Public Class frmSettings
     ''' <summary>Night mode off is 00, on is FF.</summary>
     Private Sub cbNightMode_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbNightMode.CheckedChanged
         tbNight.Text = If(cbNightMode.Checked, "FF", "00")
-        btNightMode.PerformClick()
+        btNightMode_Click(sender, e)
     End Sub
 #End Region
 
