@@ -112,7 +112,7 @@ Public Class RovioWindowTests
     <Fact>
     Public Sub RecordOnPauseResumeOff()
         Ui.EnsureLoggedIn()
-        Dim File = IO.Path.Combine(IO.Path.GetTempPath(), "rovio-record-test.avi")
+        Dim File = IO.Path.Combine(IO.Path.GetTempPath(), "rovio-record-" & Guid.NewGuid().ToString("N") & ".avi")
         Dim Answering = Ui.Run(Function()
                                    Dim T As New System.Windows.Forms.Timer With {.Interval = 200}
                                    AddHandler T.Tick, Sub() SaveAs(File)
