@@ -179,13 +179,12 @@ Public Class SettingsTests
     Public Sub ProgramOptionsAreKeptAfterAReload()
         Ui.EnsureLoggedIn()
         Ui.Run(Sub()
-                   Form.cbAutoLogin.Checked = True
-                   Form.cbSaveUserPassword.Checked = True
+                   For Each Box In {Form.cbAutoLogin, Form.cbSaveUserPassword, Form.cbMotionDetectOnStartup, Form.cbTimeDateonScreen, Form.cbSecurityCam}
+                       Box.Checked = False ' so that ticking it is a change whatever an earlier test left
+                       Box.Checked = True
+                   Next
                    Form.cbSaveUserPassword.Checked = False
                    Form.txtPicDir.Text = "/tmp/pictures"
-                   Form.cbMotionDetectOnStartup.Checked = True
-                   Form.cbTimeDateonScreen.Checked = True
-                   Form.cbSecurityCam.Checked = True
                    Form.tbMailAddress2.Text = "me@mail.example"
                    Form.CodecQuality.Value = 50
                    Settings.Reload()
