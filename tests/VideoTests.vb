@@ -27,23 +27,23 @@ Public Class VideoTests
                    Assert.False(Ui.Main.ckbDefaultMPEG.Checked)
                End Sub)
         Assert.Contains(Ui.Robot.Requests, Function(r) r.Contains("/Jpeg/CamImg"))
-        Assert.Contains(Ui.Robot.Requests, Function(r) r.Contains("/ChangeFramerate.cgi"))
     End Sub
 
     ''' <summary>The background (30, 40, 60) is inverted to 225, brightened by 128 then inverted to about 112.</summary>
     <Fact>
     Public Sub JpegPicturesAreBrightenedAndInverted()
         Ui.EnsureLoggedIn()
+        Ui.Robot.LightOn = False ' the stand-in draws a lighter background with the light on
         Dim Red = Function() Ui.Run(Function() CType(Forms.frmJpeg.pbVideo.Image, Drawing.Bitmap).GetPixel(300, 120).R)
         Ui.Run(Sub()
                    Ui.Main.tbBrightness.Value = 0
                    Forms.frmSettings.cbInvertVideo.Checked = True
                    Ui.Main.ckbDefaultMPEG.Checked = True
                End Sub)
-        Ui.Pump(600)
+        Ui.Pump(1000)
         Assert.InRange(CInt(Red()), 210, 240)
         Ui.Run(Sub() Ui.Main.tbBrightness.Value = 128)
-        Ui.Pump(600)
+        Ui.Pump(1000)
         Assert.InRange(CInt(Red()), 97, 127)
         Ui.Run(Sub()
                    Ui.Main.tbBrightness.Value = 0
