@@ -63,16 +63,13 @@ End Class
 
 Public Class RequestErrorTests
     <Fact>
-    Public Sub AWrongPasswordEndsInTheRetryCancelBox()
+    Public Sub AStoppedRobotEndsInTheRetryCancelBox()
         Ui.EnsureLoggedIn()
         Dim Seen As New Collections.Generic.List(Of String)
         Dim Answering = Ui.AnswerMessageBoxes(DialogResult.Retry, Seen)
         Ui.Run(Sub()
-                   Dim Saved = Var.UserPassword
-                   Var.UserPassword = "wrong"
                    Dim Reply As String = "none"
-                   Ui.Main.WowweeRovioRequest(Var.IP_Address & "/GetMac.cgi", Reply)
-                   Var.UserPassword = Saved
+                   Ui.Main.WowweeRovioRequest("http://127.0.0.1:1/GetMac.cgi", Reply) ' no robot listens there
                    Assert.Equal("none", Reply)
                End Sub)
         Ui.Run(Sub() Answering.Stop())
