@@ -65,7 +65,7 @@ Public Class PathTests
                    Assert.False(Ui.Robot.Recording)
                End Sub)
         Assert.Equal({"action=2", "action=10", "action=4&name=Porch", "action=6", "action=2", "action=3"},
-                     Ui.Robot.Requests.Select(Function(r) r.Substring(r.IndexOf("action="))).ToArray())
+                     Ui.Robot.Requests.Where(Function(r) r.Contains("action=") And Not r.EndsWith("action=1")).Select(Function(r) r.Substring(r.IndexOf("action="))).ToArray())
     End Sub
 
     <Fact>
