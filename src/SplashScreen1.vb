@@ -1,11 +1,13 @@
 ''' <summary>
-''' The splash shown after login (unless BlockAdd); frmJpeg closes it when it loads.
+''' The splash shown after login (unless BlockAdd). It closes itself after three seconds, or
+''' when frmJpeg loads.
 ''' </summary>
 Public NotInheritable Class SplashScreen1
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents ApplicationTitle As System.Windows.Forms.Label
     Friend WithEvents Version As System.Windows.Forms.Label
+    Private WithEvents CloseTimer As New System.Windows.Forms.Timer With {.Interval = 3000}
 
     Public Sub New()
         Me.ApplicationTitle = New System.Windows.Forms.Label
@@ -28,5 +30,11 @@ Public NotInheritable Class SplashScreen1
     Private Sub SplashScreen1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         ApplicationTitle.Text = My.Application.Info.Title
         Version.Text = "Version " & My.Application.Info.Version.ToString
+        CloseTimer.Start()
+    End Sub
+
+    Private Sub CloseTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseTimer.Tick
+        CloseTimer.Stop()
+        Close()
     End Sub
 End Class

@@ -57,14 +57,19 @@ Partial Public Class frmControl
     End Sub
 
     ''' <summary>
-    ''' Resets the light settings and auto-login as F10 and the user name "reset" do.
+    ''' Resets the light settings as the user name "reset" does (the window then shows no preset
+    ''' ticked) and turns auto-login off.
     ''' </summary>
     Private Sub btReset_Settings_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btReset_Settings.Click
         frmSettings.cbAutoLogin.Checked = False
         My.Settings.cbAutoLogin = False
-        resetfields()
         resetleds()
+        resetfields()
         My.Settings.Save()
+    End Sub
+
+    Private Sub PictureBox8_Donate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PictureBox8.Click
+        Donate.Show()
     End Sub
 
     Private Sub Debug_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles butDebug.Click, Button5.Click, btDebug2.Click

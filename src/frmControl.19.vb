@@ -1,9 +1,9 @@
 Partial Public Class frmControl
     Inherits System.Windows.Forms.Form
 
-    ' The schedule slot whose play time is counting down (0 = none), and the start of the
-    ' occurrence each slot last ran for.
-    Private PathSlot As Integer
+    ' The seconds of play time each schedule slot that started has left (Nothing = none counting
+    ' down), and the start of the occurrence each slot last ran for.
+    Private PathSlotTimeLeft(10) As Integer?
     Private PathSlotRan(10) As Date
 
     Private Sub btRecordNewPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btRecordNewPath.Click
@@ -44,31 +44,36 @@ Partial Public Class frmControl
     End Sub
 
     ''' <summary>
-    ''' Ticks every second once login (CheckApprovedMAC) has started it. Each tick counts down the play time of the slot
-    ''' that runs (then docks and puts its light out as set, rotating on patrol meanwhile), and starts
-    ''' each schedule slot that is due, once per occurrence.
+    ''' Ticks every second once login (CheckApprovedMAC) has started it. Each tick counts down the
+    ''' play time of every slot that runs (each then docks and puts its own light out as set; the
+    ''' robot rotates on patrol meanwhile), and starts each schedule slot that is due, once per
+    ''' occurrence.
     ''' </summary>
     Private Sub TimerPaths_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerPaths.Tick
-        If PathSlot > 0 Then
-            PathTimeLeft = PathTimeLeft - 1
-            ' Rotates every RotateDelay seconds, but only once the path has stopped playing.
-            If PathTimeLeft > 0 And My.Settings.SentryRotate And My.Settings.RotateDelay > 0 AndAlso PathTimeLeft Mod My.Settings.RotateDelay = 0 Then
-                RovioPlayBackStatus()
-                If InStr(RovioPlayStatusCleaned, "state=1") = 0 Then
-                    Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=18&drive=18&speed=5"
-                    WowweeRovioRequest(Cmd, "")
+        Dim Rotate As Boolean
+        For Slot As Integer = 1 To 10
+            If PathSlotTimeLeft(Slot).HasValue Then
+                PathSlotTimeLeft(Slot) = PathSlotTimeLeft(Slot) - 1
+                ' Rotates every RotateDelay seconds, but only once the path has stopped playing.
+                If PathSlotTimeLeft(Slot) > 0 And My.Settings.SentryRotate And My.Settings.RotateDelay > 0 AndAlso PathSlotTimeLeft(Slot) Mod My.Settings.RotateDelay = 0 Then Rotate = True
+                If PathSlotTimeLeft(Slot) <= 0 Then
+                    If My.Settings.cbghome Then
+                        Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=13"
+                        WowweeRovioRequest(Cmd, "")
+                    End If
+                    If My.Settings("cbLightOn" & Slot) Then
+                        Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=19&LIGHT=0"
+                        WowweeRovioRequest(Cmd, "")
+                    End If
+                    PathSlotTimeLeft(Slot) = Nothing
                 End If
             End If
-            If PathTimeLeft <= 0 Then
-                If My.Settings.cbghome Then
-                    Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=13"
-                    WowweeRovioRequest(Cmd, "")
-                End If
-                If My.Settings("cbLightOn" & PathSlot) Then
-                    Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=19&LIGHT=0"
-                    WowweeRovioRequest(Cmd, "")
-                End If
-                PathSlot = 0
+        Next
+        If Rotate Then
+            RovioPlayBackStatus()
+            If InStr(RovioPlayStatusCleaned, "state=1") = 0 Then
+                Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=18&drive=18&speed=5"
+                WowweeRovioRequest(Cmd, "")
             End If
         End If
 
@@ -82,8 +87,7 @@ Partial Public Class frmControl
                 End If
                 Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=7&name=" & My.Settings("PlayDate" & Slot & "Path")
                 WowweeRovioRequest(Cmd, "")
-                PathTimeLeft = CInt(Val(My.Settings("tbPlayTimeLeft" & Slot)) * 60) 'minutes to seconds
-                PathSlot = Slot
+                PathSlotTimeLeft(Slot) = CInt(Val(My.Settings("tbPlayTimeLeft" & Slot)) * 60) 'minutes to seconds
             End If
         Next
     End Sub

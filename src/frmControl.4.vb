@@ -7,7 +7,7 @@ Partial Public Class frmControl
     RO.GetStatus()
     BattState = RO.BatteryState
     frmStatusWindow.tbStatusWindow.Text = RO.LastStatusString
-    frmDebug.Label3.Text = "Battery=" & BatteryState
+    frmDebug.Label3.Text = "Battery=" & BattState
     frmDebug.Label4.Text = IIf(RO.ObstacleFlag, "OBSTACLE", "No obstacle")
 
     ' While a drive button is held with the mouse (Mouse_down = 1), the status label keeps its

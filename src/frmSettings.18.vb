@@ -54,10 +54,12 @@ Partial Public Class frmSettings
     End Sub
 
     Private Sub cboDevice_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cboDevice.SelectedIndexChanged, cboVideoCompressor.SelectedIndexChanged, cboAudioCompressor.SelectedIndexChanged, ChkUseVideoCap.CheckedChanged, ChkUseAudioCap.CheckedChanged
+        If frmSettingLoading = 1 Then Exit Sub
         frmControl.ApplyCaptureChoices()
     End Sub
 
     Private Sub cbTimeDateonScreen_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbTimeDateonScreen.CheckedChanged, cbTextOverlayOFF.CheckedChanged
+        If frmSettingLoading = 1 Then Exit Sub
         My.Settings.ost = cbTimeDateonScreen.Checked
         My.Settings.Save()
         frmControl.SetVideoOverlays()

@@ -40,6 +40,16 @@ Public Class LoginTests
     End Sub
 
     <Fact>
+    Public Sub TheSplashTheLicenceCheckShowsClosesByItself()
+        Ui.EnsureLoggedIn()
+        Ui.Run(Sub()
+                   Ui.Main.CheckApprovedMAC()
+                   Assert.True(Project_Rovio.My.MyProject.Forms.SplashScreen1.Visible)
+               End Sub)
+        Assert.True(Ui.PumpUntil(Function() Application.OpenForms("SplashScreen1") Is Nothing, 6000))
+    End Sub
+
+    <Fact>
     Public Sub TheNextStartFillsTheLoginBoxesAndLogsInWhenAutoLoginIsOn()
         Ui.EnsureLoggedIn()
         Ui.Robot.ClearRequests()

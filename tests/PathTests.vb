@@ -34,6 +34,7 @@ Public Class PathTests
         Next
         Settings.cbghome = False
         Settings.SentryRotate = False
+        Settings.cbLightOn1 = False
     End Sub
 
     <Fact>
@@ -178,32 +179,47 @@ Public Class PathTests
         Settings("tbPlayTimeLeft" & N) = "1"
     End Sub
 
+    ''' <summary>
+    ''' Slot 1 (with its light) and slot 9 (every 2 minutes) start in the same minute; each plays
+    ''' once, the robot rotates only after the path has stopped, then each slot docks after its own
+    ''' time and slot 1 puts its light out. A slot not due does nothing.
+    ''' </summary>
     <Fact>
-    Public Sub ADueSlotRunsOnceWithItsLightThenDocksAndASlotNotDueDoesNot()
+    Public Sub OverlappingSlotsEachRunOnceRotateAfterThePathThenEachDocks()
         HavePath("Gate")
         Ui.Run(Sub()
                    ClearSlots()
                    SetSlot(1, Now, "Gate")
                    Settings.cbLightOn1 = True
-                   SetSlot(2, Now.AddHours(2), "Gate")
+                   Settings.tbPlayTimeLeft1 = "0.1" ' 6 s
+                   Settings.PlayDate9 = Format(Now, "MM dd yyyy")
+                   Settings.PlayTime9 = Format(Now, "HH mm ss")
+                   Settings.PlayDate9Min = "2"
+                   Settings.PlayDate9Path = "Gate"
+                   Settings.tbPlayTimeLeft9 = "0.15" ' 9 s
+                   Settings.cbLightOn9 = False
+                   Settings.cbPlayDays9 = True
+                   SetSlot(2, Now.AddHours(2), "Lane")
                    Settings.cbghome = True
                    Settings.SentryRotate = True
                    Settings.RotateDelay = 1
                End Sub)
         Ui.Robot.ClearRequests()
-        Ui.Pump(2500)
-        Assert.Equal(1, Sent("action=7&name=Gate"))
-        Assert.Equal(1, Sent("LIGHT=1"))
-        Assert.InRange(Var.PathTimeLeft, 55, 59)
+        Assert.True(Ui.PumpUntil(Function() Sent("action=7&name=Gate") = 2))
+        Ui.Pump(1500)
         Assert.Equal(0, Sent("drive=18")) ' still playing
         Ui.Robot.Playing = ""
-        Ui.Run(Sub() Var.PathTimeLeft = 3)
-        Ui.Pump(3500)
+        Assert.True(Ui.PumpUntil(Function() Sent("action=13") = 2))
+        Ui.Pump(1500)
         Ui.Run(Sub() ClearSlots())
-        Assert.Equal(1, Sent("action=7&name=Gate"))
-        Assert.InRange(Sent("drive=18"), 1, 2)
-        Assert.Equal(1, Sent("action=13"))
+        Dim Requests = Ui.Robot.Requests.ToList()
+        Dim FirstRotate = Requests.FindIndex(Function(r) r.Contains("drive=18"))
+        Assert.InRange(FirstRotate, Requests.FindLastIndex(Function(r) r.Contains("action=7&")), Requests.FindIndex(Function(r) r.Contains("action=13")))
+        Assert.Equal(2, Sent("action=7&name=Gate"))
+        Assert.Equal(0, Sent("name=Lane"))
+        Assert.Equal(1, Sent("LIGHT=1"))
         Assert.Equal(1, Sent("LIGHT=0"))
+        Assert.Equal(2, Sent("action=13"))
     End Sub
 
     <Fact>

@@ -119,14 +119,16 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
-    Public Sub ResetLedsClearsEverySequenceAndPreset()
+    Public Sub ResetSettingsClearsEverySequenceAndPresetAndTheWindowShowsNoPreset()
         LightsReady()
         Ui.Run(Sub()
                    Form.tbSq5P4.Text = "aa"
-                   Settings.cbPrePat14 = True
-                   GetType(frmControl).GetMethod("resetleds", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Ui.Main, Nothing)
+                   Raise(Form.cbPrePat14, "OnClick", EventArgs.Empty)
+                   Form.cbPrePat14.Checked = True
+                   Ui.Main.btReset_Settings.PerformClick()
                    Assert.Equal("", Settings.tbsq5p4)
-                   Assert.False(Settings.cbPrePat14 Or Settings.cbled0)
+                   Assert.False(Settings.cbPrePat14 Or Settings.cbled0 Or Settings.cbAutoLogin)
+                   Assert.False(Form.cbPrePat14.Checked)
                    Settings.Reload()
                End Sub)
     End Sub
@@ -201,12 +203,84 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub TheWindowClosedAndOpenedAgainShowsItsValuesAndApplySendsThem()
+        Ui.EnsureLoggedIn()
+        Ui.Robot.Tuning("Reverse") = 6
+        Ui.Run(Sub()
+                   Ui.Click(Form.Button5)
+                   Form.cbAutoLogin.Checked = True
+                   Ui.Main.butSettings.PerformClick()
+                   Form.Close()
+                   Ui.Main.butSettings.PerformClick()
+                   Assert.True(Form.Visible)
+                   Assert.Equal(6D, Form.NumericUpDown3_Reverse_Speed.Value)
+                   Assert.True(Form.cbAutoLogin.Checked)
+                   Form.cbAutoLogin.Checked = False
+                   Ui.Robot.Tuning("Reverse") = 5
+                   Ui.Click(Form.btApplyTuning)
+                   Form.Close()
+               End Sub)
+        Assert.Equal(6, Ui.Robot.Tuning("Reverse"))
+    End Sub
+
+    <Fact>
+    Public Sub SetKeepsItsEmailFieldAndResetVideoPutsTheVideoTimerBack()
+        Ui.EnsureLoggedIn()
+        Ui.Run(Sub()
+                   Form.tbMailAddress3.Text = "guard@mail.example"
+                   Settings.tbMailAddress3 = ""
+                   Ui.Click(Form.Button9)
+                   Form.tbGmailUser.Text = "robot@127.0.0.1:2525"
+                   Settings.tbGmailUser = ""
+                   Ui.Click(Form.Button4)
+                   Settings.Reload()
+                   Assert.Equal("guard@mail.example", Settings.tbMailAddress3)
+                   Assert.Equal("robot@127.0.0.1:2525", Settings.tbGmailUser)
+                   Raise(Form.HScrollBarTimerVideo, "OnScroll", New ScrollEventArgs(ScrollEventType.EndScroll, 900))
+                   Assert.Equal(900, Project_Rovio.My.MyProject.Forms.frmJpeg.timVideo.Interval)
+                   Ui.Click(Form.Button2)
+                   Assert.Equal(200, Project_Rovio.My.MyProject.Forms.frmJpeg.timVideo.Interval)
+                   Settings.Reload()
+                   Assert.Equal(200, Settings.HScrollBarTimerVideo)
+               End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The capture device, compressor choice and overlay switch kept from an earlier run are put
+    ''' back while the settings window is made at the next login; the login goes on.
+    ''' </summary>
+    <Fact>
+    Public Sub AKeptCaptureChoiceDoesNotStopTheNextLogin()
+        Ui.EnsureLoggedIn()
+        Ui.Robot.ClearRequests()
+        Ui.Run(Sub()
+                   Settings.cboDevice = 0
+                   Settings.ChkUseVideoCap = True
+                   Settings.cbTextOverlayOFF = True
+                   Form.Dispose() ' as at a new start: no settings window yet
+                   Dim f As New frmControl()
+                   f.Show()
+                   f.txtbxPassword.Text = Ui.RobotPassword
+                   f.btnLogin.PerformClick()
+                   Assert.Equal(0, Form.cboDevice.SelectedIndex)
+                   Assert.True(Form.ChkUseVideoCap.Checked)
+                   Form.ChkUseVideoCap.Checked = False
+                   Form.cbTextOverlayOFF.Checked = False
+                   f.Close()
+               End Sub)
+        Assert.Contains(Ui.Robot.Requests, Function(r) r.Contains("GetVer.cgi"))
+        Assert.Contains(Ui.Robot.Requests, Function(r) r.Contains("action=16"))
+    End Sub
+
+    <Fact>
     Public Sub StickersLeadToDonateAndTheMacIsCopied()
         Ui.EnsureLoggedIn()
         Ui.Run(Sub()
-                   Raise(Form.PictureBox13, "OnClick", EventArgs.Empty)
-                   Assert.True(Project_Rovio.My.MyProject.Forms.Donate.Visible)
-                   Project_Rovio.My.MyProject.Forms.Donate.Close()
+                   For Each Sticker In New Control() {Form.PictureBox13, Ui.Main.PictureBox8}
+                       Raise(Sticker, "OnClick", EventArgs.Empty)
+                       Assert.True(Project_Rovio.My.MyProject.Forms.Donate.Visible)
+                       Project_Rovio.My.MyProject.Forms.Donate.Close()
+                   Next
                    Raise(Form.buttCpyMac, "OnClick", EventArgs.Empty)
                    Assert.Equal("020000000001", Clipboard.GetText())
                End Sub)

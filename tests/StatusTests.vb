@@ -21,7 +21,7 @@ Public Class StatusTests
                    f.cbStatus.Checked = True
                    Assert.True(Project_Rovio.My.MyProject.Forms.frmStatusWindow.Visible)
                    f.butDebug.PerformClick()
-                   Assert.StartsWith("Battery=", Project_Rovio.My.MyProject.Forms.frmDebug.Label3.Text)
+                   Assert.Equal("Battery=" & Ui.Robot.Battery, Project_Rovio.My.MyProject.Forms.frmDebug.Label3.Text)
                    f.cbStatus.Checked = False
                End Sub)
         Ui.Robot.Charging = 0

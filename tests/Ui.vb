@@ -64,6 +64,22 @@ Public Module Ui
             End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Lets the UI thread run until Condition holds (checked on the UI thread), or at most
+    ''' Milliseconds; returns whether it holds.
+    ''' </summary>
+    Public Function PumpUntil(ByVal Condition As Func(Of Boolean), Optional ByVal Milliseconds As Integer = 20000) As Boolean
+        Return Run(Function()
+                       Dim Until = Now.AddMilliseconds(Milliseconds)
+                       Do Until Condition()
+                           If Now > Until Then Return False
+                           Application.DoEvents()
+                           Thread.Sleep(10)
+                       Loop
+                       Return True
+                   End Function)
+    End Function
+
     ''' <summary>The program's main window, as My.Application creates it.</summary>
     Public ReadOnly Property Main As frmControl
         Get
