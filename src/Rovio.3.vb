@@ -709,14 +709,14 @@ Partial Public Class Rovio
 
             ' Brightening is skipped when the scroll bar reads 0, and it is applied before
             ' inversion.
-            If frmSettings.HScrollBar1.Value = 0 Then
+            If HScrollBar1.Value = 0 Then
             Else
                 pbVideo.Image = Brighten(pbVideo.Image, brightness)
             End If
 
             If invertPic = 1 Then
 
-                pbVideo.Image = InvertColors(pbVideo.Image)
+                pbVideo.Image = Invert(New Bitmap(pbVideo.Image), False)
 
             End If
             labelTimerMove.Text = "Timer2 Move " & CStr(TimerMove.Interval)
@@ -739,7 +739,6 @@ Partial Public Class Rovio
         Speed = NumericUpDown2_Forward_Speed.Value
         Direction = 1
         Move_Rovio = 1
-        PictureBox2.BorderStyle = BorderStyle.Fixed3D
 
     End Sub
 
@@ -748,7 +747,6 @@ Partial Public Class Rovio
         Speed = NumericUpDown3_Reverse_Speed.Value
         Direction = 2
         Move_Rovio = 1
-        PictureBox3.BorderStyle = BorderStyle.Fixed3D
     End Sub
 
     Private Sub PictureBox3_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox3.MouseUp
@@ -775,7 +773,6 @@ Partial Public Class Rovio
         Speed = 6
         Direction = 4
         Move_Rovio = 1
-        PictureBox4.BorderStyle = BorderStyle.Fixed3D
     End Sub
 
     Private Sub PictureBox4_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox4.MouseUp
@@ -792,7 +789,6 @@ Partial Public Class Rovio
         Speed = 6
         Direction = 3
         Move_Rovio = 1
-        PictureBox5.BorderStyle = BorderStyle.Fixed3D
     End Sub
 
 

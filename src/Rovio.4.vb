@@ -26,7 +26,6 @@ Partial Public Class Rovio
       Speed = NumericUpDown1_LeftRightSpeed.Value
       Direction = 6
       Move_Rovio = 1
-      PictureBox6.BorderStyle = BorderStyle.Fixed3D
    End Sub
 
    Private Sub PictureBox6_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox6.MouseUp
@@ -42,7 +41,6 @@ Partial Public Class Rovio
       Speed = NumericUpDown1_LeftRightSpeed.Value
       Direction = 5
       Move_Rovio = 1
-      PictureBox7.BorderStyle = BorderStyle.Fixed3D
    End Sub
 
    Private Sub PictureBox7_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox7.MouseUp
@@ -68,7 +66,7 @@ Partial Public Class Rovio
 #Region "  Day and Night Cameras "
    ' Manages the brightness
    Private Sub HScrollBar1_Scroll(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles HScrollBar1.Scroll
-      brightness = frmControl.tbBrightness.Value
+      brightness = e.NewValue
 
       frmControl.lblLevel.Text = "" & frmControl.tbBrightness.Value
 
@@ -333,7 +331,6 @@ Partial Public Class Rovio
       Speed = 1
       Direction = 0
       Move_Rovio = 1
-      PictureBox9.BorderStyle = BorderStyle.Fixed3D
       ' Press and release send the same two requests in the same order. Only the shared movement
       ' fields differ.
       Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=33"
@@ -361,7 +358,7 @@ Partial Public Class Rovio
    End Sub
 
 #Region "   Reset Rovio "
-   Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
    End Sub
 
    Private Sub Button4_Reset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4_Reset.Click
@@ -548,7 +545,7 @@ Partial Public Class Rovio
 #End Region
 
 #Region "  Fiddle with colors, not used"
-   Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+   Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
    End Sub
 #End Region
 
@@ -564,8 +561,7 @@ Partial Public Class Rovio
          frmVideo.vcx.AudioCodecIndex = cboAudioCompressor.SelectedIndex
          SaveFileDialog1.Filter = "Avi file (*.avi) | *.avi"          'Recording audio and video '
          Dim start As Integer = SaveFileDialog1.ShowDialog()
-         ' ShowDialog returns 1 for OK. On cancel or an empty name the buttons stay as they were,
-         ' yet restartCamRecord below still runs.
+         ' ShowDialog returns 1 for OK. On cancel or an empty name nothing is recorded.
          If start = 1 And SaveFileDialog1.FileName <> "" Then
             frmVideo.vcx.CapFilename = SaveFileDialog1.FileName         ' starts the capture when the Start command is clicked
             frmVideo.vcx.AllocCapFile(30) 'alloc 30 mb there, was over writing files
@@ -580,6 +576,8 @@ Partial Public Class Rovio
             RecordOn.BackColor.Equals("OrangeRed")         'setting the colors of Capture and stopCapture command buttons
             RecordOn.Enabled = False
             RecordOff.Enabled = True
+         Else
+            Return
          End If
       End If
       Debug.Print("2.Am I capturing?" & frmVideo.vcx.IsCapturing)

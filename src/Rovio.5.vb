@@ -3,13 +3,20 @@ Partial Public Class Rovio
     ''' <summary>
     ''' The last step of login: brings up the robot's live video in this window. The window's own
     ''' copies of the login's values take Var's, so its requests go to the robot the login reached;
-    ''' then its picture, drive and status timers start and the window shows.
+    ''' its login fields show that login and its tuning is read from the robot; then its picture,
+    ''' drive and status timers start and the window shows.
     ''' </summary>
     Public Sub VLC()
         IP_Address = Var.IP_Address
         SignOn = Var.SignOn
         invertPic = Var.invertPic
         brightness = Var.brightness
+        txtIpAddress.Text = frmControl.txtIpAddress.Text
+        txtPort.Text = frmControl.txtPort.Text
+        txtbxUser.Text = frmControl.txtbxUser.Text
+        txtbxPassword.PasswordChar = "*"c
+        txtbxPassword.Text = frmControl.txtbxPassword.Text
+        Button5_Click(Button5, EventArgs.Empty)
         TimerVideo.Start()
         TimerMove.Start()
         T2.Start()
@@ -180,6 +187,71 @@ Partial Public Class Rovio
 
     Private Sub PictureBox11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox11.Click, PictureBox13.Click, PictureBox14.Click
         Donate.Show()
+    End Sub
+#End Region
+
+#Region " Login, speed and the options shared with the main and settings windows "
+    ''' <summary>
+    ''' Logs in with this window's fields through the main window's login.
+    ''' </summary>
+    Private Sub btnLogin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLogin.Click
+        frmControl.txtIpAddress.Text = txtIpAddress.Text
+        frmControl.txtPort.Text = txtPort.Text
+        frmControl.txtbxUser.Text = txtbxUser.Text
+        frmControl.txtbxPassword.Text = txtbxPassword.Text
+        frmControl.btnLogin.Enabled = True
+        frmControl.btnLogin.PerformClick()
+    End Sub
+
+    ''' <summary>
+    ''' The speed bar sets the speed the pad's forward, reverse and side buttons send.
+    ''' </summary>
+    Private Sub TrackBar1_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBar1.Scroll
+        NumericUpDown1_LeftRightSpeed.Value = TrackBar1.Value
+        NumericUpDown2_Forward_Speed.Value = TrackBar1.Value
+        NumericUpDown3_Reverse_Speed.Value = TrackBar1.Value
+    End Sub
+
+    Private Sub CheckBoxIRradar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxIRradar.Click
+        frmSettings.CheckBoxIRradar.Checked = CheckBoxIRradar.Checked
+        Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=19&IR=" & If(CheckBoxIRradar.Checked, 1, 0)
+        frmControl.WowweeRovioRequest(Cmd, "")
+    End Sub
+
+    ' The mic and speaker bars send their volume as the settings window's bars do.
+    Private Sub tbrMic_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbrMic.Scroll, tbrSpeaker.Scroll
+        If sender Is tbrMic Then
+            Cmd = IP_Address & "/ChangeMicVolume.cgi?MicVolume=" & tbrMic.Value
+        Else
+            Cmd = IP_Address & "/ChangeSpeakerVolume.cgi?SpeakerVolume=" & tbrSpeaker.Value
+        End If
+        frmControl.WowweeRovioRequest(Cmd, "")
+    End Sub
+
+    ''' <summary>
+    ''' An option of this window that the settings or the main window has under the same name and
+    ''' kind hands its value to that control, whose own handler keeps, sends or opens what it does.
+    ''' </summary>
+    Private Sub SharedOption_Changed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
+        CheckBox2.Click, cbAutoLogin.CheckedChanged, cbBlueLights.CheckedChanged, cbCharge.CheckedChanged, _
+        cbInvertVideo.CheckedChanged, cbJoyStickMode.CheckedChanged, cbSaveUserPassword.CheckedChanged, _
+        cbSecurityAudibleOn.CheckedChanged, cbSecurityCam.CheckedChanged, cbSecurityNewFileHr.CheckedChanged, _
+        cbSecurityRecord.CheckedChanged, cbSecuritySendEmail.CheckedChanged, cbSecurityShowDetection.CheckedChanged, _
+        tbCharge.TextChanged, tbSecurityPathVideoFile.TextChanged, tbWaitBeforeSendNextPic.TextChanged, _
+        tbMotionSens.Scroll, RadioButton1_Res.CheckedChanged, _
+        cbSound.CheckedChanged, ckbDefaultMPEG.CheckedChanged, ckbVideoMode.CheckedChanged, CheckBox6.CheckedChanged
+        Dim Owner As Form = If(frmSettings.Controls.Find(sender.Name, True).Length > 0, frmSettings, frmControl)
+        Dim Same As Object = Owner.Controls.Find(sender.Name, True)(0)
+        If TypeOf sender Is TextBox Then
+            Same.Text = sender.Text
+        ElseIf TypeOf sender Is TrackBar Then
+            Same.Value = sender.Value
+        ElseIf TypeOf sender Is RadioButton Then
+            ' The settings window's resolution buttons act on Click.
+            If sender.Checked Then InvokeOnClick(Same, e)
+        Else
+            Same.Checked = sender.Checked
+        End If
     End Sub
 #End Region
 

@@ -86,10 +86,14 @@ Partial Public Class frmControl
     End Sub
 
     ''' <summary>
-    ''' Ticked (the default), the on-screen stick is hidden and cannot drive.
+    ''' Ticked (the default), the on-screen stick is hidden and cannot drive. The stick lies below
+    ''' the group's designed height (140), so the group grows over what is below it while the stick
+    ''' shows.
     ''' </summary>
     Private Sub cbDisableJoystick_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbDisableJoystick.CheckedChanged
         PanelStick.Visible = Not cbDisableJoystick.Checked
+        GroupBox2.Height = If(cbDisableJoystick.Checked, 140, PanelStick.Bottom + 6)
+        GroupBox2.BringToFront()
         pbStick.Enabled = Not cbDisableJoystick.Checked
         If cbDisableJoystick.Checked And timerStick.Enabled Then PanelStick_MouseUp(PanelStick, Nothing)
     End Sub

@@ -16,13 +16,20 @@ Public Class DriveTests
         Return New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)
     End Function
 
-    ''' <summary>Presses the control, holds it Ms milliseconds, releases it and lets the timers run.</summary>
-    Private Shared Sub Hold(ByVal Target As Control, Optional ByVal Ms As Integer = 500)
+    ''' <summary>
+    ''' Presses the control and holds it until Sent holds, then releases it and lets the timers run
+    ''' until the stop (drive=0) is sent: as long as the machine takes, not a fixed time.
+    ''' </summary>
+    Private Shared Sub Hold(ByVal Target As Control, ByVal Sent As Func(Of Boolean))
         Ui.Run(Sub() Raise(Target, "OnMouseDown", Left()))
-        Ui.Pump(Ms)
+        Ui.PumpUntil(Sent)
         Ui.Run(Sub() Raise(Target, "OnMouseUp", Left()))
-        Ui.Pump(400)
+        Ui.PumpUntil(Function() If(Drives().LastOrDefault(), "").EndsWith("drive=0"))
     End Sub
+
+    Private Shared Function Count(ByVal Part As String) As Integer
+        Return Drives().Count(Function(r) r.Contains(Part))
+    End Function
 
     ''' <summary>The drive requests (action 18) the robot received since the last ClearRequests.</summary>
     Private Shared Function Drives() As String()
@@ -50,7 +57,7 @@ Public Class DriveTests
     Public Sub APadButtonDrivesWhileHeldAndReleaseStops(ByVal Button As String, ByVal Drive As String, ByVal SpeedBox As String)
         Start()
         Dim Speed = Ui.Run(Function() If(SpeedBox = "", "6", CStr(CType(Project_Rovio.My.MyProject.Forms.frmSettings.Controls.Find(SpeedBox, True)(0), NumericUpDown).Value)))
-        Hold(Ui.Run(Function() Ui.Main.Controls.Find(Button, True)(0)))
+        Hold(Ui.Run(Function() Ui.Main.Controls.Find(Button, True)(0)), Function() Count("drive=" & Drive & "&speed=" & Speed) >= 2)
         Dim Sent = Drives()
         Assert.True(Sent.Count(Function(r) r.Contains("drive=" & Drive & "&speed=" & Speed)) >= 2, String.Join(" ", Sent))
         Assert.EndsWith("drive=0", Sent.Last())
@@ -64,7 +71,11 @@ Public Class DriveTests
                    Raise(Ui.Main.pbDOT1, "OnClick", EventArgs.Empty)
                    Raise(Ui.Main.pbDOT6, "OnClick", EventArgs.Empty)
                End Sub)
-        Hold(Ui.Run(Function() Ui.Main.pbStop), 100)
+        Ui.Run(Sub()
+                   Raise(Ui.Main.pbStop, "OnMouseDown", Left())
+                   Raise(Ui.Main.pbStop, "OnMouseUp", Left())
+               End Sub)
+        Ui.Pump(300)
         Dim Sent = Ui.Robot.Requests
         Assert.Contains(Sent, Function(r) r.EndsWith("drive=18&speed=5&angle=3"))
         Assert.Contains(Sent, Function(r) r.EndsWith("drive=17&speed=5&angle=7"))
@@ -84,9 +95,9 @@ Public Class DriveTests
                    Dim f = Window()
                    f.GetType().GetMethod("ProcessCmdKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(f, New Object() {New Message(), Keys.Left})
                End Sub)
-        Ui.Pump(500)
+        Ui.PumpUntil(Function() Count("drive=5&speed=6") >= 2)
         Ui.Run(Sub() Raise(Window(), "OnKeyUp", New KeyEventArgs(Keys.Left)))
-        Ui.Pump(400)
+        Ui.PumpUntil(Function() Drives().Last().EndsWith("drive=0"))
         Dim Sent = Drives()
         Assert.True(Sent.Count(Function(r) r.Contains("drive=5&speed=6")) >= 2, String.Join(" ", Sent))
         Assert.EndsWith("drive=0", Sent.Last())
@@ -99,10 +110,11 @@ Public Class DriveTests
                    Dim f = Ui.Main
                    f.cbDisableJoystick.Checked = False
                    Assert.True(f.PanelStick.Visible)
+                   Assert.True(f.GroupBox2.ClientRectangle.Contains(f.PanelStick.Bounds)) ' whole, not cut off by its group
                    ' the mouse at the top edge of the stick's panel: full speed forward
                    Cursor.Position = f.PanelStick.PointToScreen(New Drawing.Point(f.PanelStick.Width \ 2, 0))
                End Sub)
-        Hold(Ui.Run(Function() Ui.Main.PanelStick))
+        Hold(Ui.Run(Function() Ui.Main.PanelStick), Function() Count("drive=1&speed=1&") > 0)
         Ui.Run(Sub() Ui.Main.cbDisableJoystick.Checked = True)
         Dim Sent = Drives()
         Assert.Contains(Sent, Function(r) r.Contains("drive=1&speed=1&"))
@@ -118,9 +130,9 @@ Public Class DriveTests
                    Cursor.Position = f.PanelStick.PointToScreen(New Drawing.Point(0, f.PanelStick.Height \ 2))
                    Raise(f.PanelStick, "OnMouseDown", Left())
                End Sub)
-        Ui.Pump(500)
+        Ui.PumpUntil(Function() Count("drive=5&") > 0)
         Ui.Run(Sub() Ui.Main.cbDisableJoystick.Checked = True)
-        Ui.Pump(400)
+        Ui.PumpUntil(Function() Drives().Last().EndsWith("drive=0"))
         Dim Sent = Drives()
         Assert.Contains(Sent, Function(r) r.Contains("drive=5&"))
         Assert.EndsWith("drive=0", Sent.Last())
@@ -143,8 +155,7 @@ Public Class DriveTests
         Assert.Equal(RobotStandIn.RobotServer.HeadMiddle, Ui.Robot.HeadPosition)
         ' the head moved by other means: the status poll shows it
         Ui.Robot.HeadPosition = RobotStandIn.RobotServer.HeadDown
-        Ui.Pump(1300)
-        Assert.Equal(1, Ui.Run(Function() Ui.Main.TrackBar2.Value))
+        Assert.True(Ui.PumpUntil(Function() Ui.Main.TrackBar2.Value = 1))
     End Sub
 
     <Fact>
@@ -171,12 +182,11 @@ Public Class DriveTests
         Start()
         Ui.Run(Sub() Ui.Main.cbMiniControl.Checked = True)
         Assert.True(Ui.Run(Function() Mini().Visible))
-        Hold(Ui.Run(Function() Mini().pbForward))
-        Ui.Pump(800)
+        Hold(Ui.Run(Function() Mini().pbForward), Function() Count("drive=1&") > 0)
         Assert.Contains(Drives(), Function(r) r.Contains("drive=1&"))
         Assert.EndsWith("drive=0", Drives().Last())
+        Assert.True(Ui.PumpUntil(Function() Ui.Main.Label28RovioStatus.Text = Mini().lbStatus.Text))
         Ui.Run(Sub()
-                   Assert.Equal(Ui.Main.Label28RovioStatus.Text, Mini().lbStatus.Text)
                    Assert.Equal(Ui.Main.ProgressBarNav.Value, Mini().ProgressBarNav.Value)
                    Mini().Close()
                    Assert.False(Ui.Main.cbMiniControl.Checked)

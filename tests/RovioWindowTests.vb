@@ -25,7 +25,7 @@ Public Class RovioWindowTests
     Public Sub OpensAfterLoginWithTheLivePicture()
         Ui.EnsureLoggedIn()
         Ui.Robot.ClearRequests()
-        Ui.Pump(1000)
+        Assert.True(Ui.PumpUntil(Function() Sent("/Jpeg/CamImg")))
         Ui.Run(Sub()
                    Assert.True(Win.Visible)
                    Assert.Equal(Var.IP_Address, Rovio.IP_Address)
@@ -38,15 +38,22 @@ Public Class RovioWindowTests
     Public Sub PadDrivesRotatesAndStops()
         Ui.EnsureLoggedIn()
         Ui.Robot.ClearRequests()
-        Ui.Run(Sub() Raise(Win.PictureBox2, "OnMouseDown", Mouse()))
-        Ui.Pump(700)
+        Dim Before As IntPtr
+        Ui.Run(Sub()
+                   Before = Win.PictureBox2.Handle
+                   Raise(Win.PictureBox2, "OnMouseDown", Mouse())
+                   Assert.Equal(Before, Win.PictureBox2.Handle) ' a window made anew loses the release under Mono
+               End Sub)
+        Ui.PumpUntil(Function() Sent("drive=1&speed="))
         Ui.Run(Sub() Raise(Win.PictureBox2, "OnMouseUp", Mouse()))
         Assert.True(Sent("drive=1&speed="))
         Ui.Run(Sub() Raise(Win.PictureBox7, "OnMouseDown", Mouse()))
-        Ui.Pump(700)
+        Ui.PumpUntil(Function() Sent("drive=5&speed="))
         Ui.Run(Sub()
                    Raise(Win.PictureBox7, "OnMouseUp", Mouse())
+                   Before = Win.PictureBox9.Handle
                    Raise(Win.PictureBox9, "OnMouseDown", Mouse())
+                   Assert.Equal(Before, Win.PictureBox9.Handle)
                    Raise(Win.PictureBox9, "OnMouseUp", Mouse())
                End Sub)
         Assert.True(Sent("drive=5&speed="))
@@ -65,7 +72,7 @@ Public Class RovioWindowTests
                    Win.Activate()
                    Key(Keys.W)
                End Sub)
-        Ui.Pump(700)
+        Ui.PumpUntil(Function() Sent("drive=1&speed=1"))
         Ui.Run(Sub() Raise(Win, "OnKeyUp", New KeyEventArgs(Keys.W)))
         Assert.True(Sent("drive=1&speed=1"))
         Ui.Run(Sub()
@@ -113,12 +120,7 @@ Public Class RovioWindowTests
     Public Sub RecordOnPauseResumeOff()
         Ui.EnsureLoggedIn()
         Dim File = IO.Path.Combine(IO.Path.GetTempPath(), "rovio-record-" & Guid.NewGuid().ToString("N") & ".avi")
-        Dim Answering = Ui.Run(Function()
-                                   Dim T As New System.Windows.Forms.Timer With {.Interval = 200}
-                                   AddHandler T.Tick, Sub() SaveAs(File)
-                                   T.Start()
-                                   Return T
-                               End Function)
+        Dim Answering = AnswerSaveDialog(File)
         Ui.Run(Sub()
                    Dim w = Win()
                    w.RecordOn.PerformClick()
@@ -134,15 +136,33 @@ Public Class RovioWindowTests
                    Assert.True(w.RecordOn.Enabled)
                    Assert.False(w.RecordOff.Enabled)
                End Sub)
+        ' Record again and cancel the save dialog: nothing is recorded.
+        Dim Cancelling = AnswerSaveDialog(Nothing)
+        Ui.Run(Sub()
+                   Win.RecordOn.PerformClick()
+                   Cancelling.Stop()
+                   Assert.False(Project_Rovio.My.MyProject.Forms.frmVideo.vcx.IsCapturing)
+                   Assert.True(Win.RecordOn.Enabled)
+               End Sub)
     End Sub
 
-    ''' <summary>Types File into the open save dialog and presses its Save button.</summary>
+    ''' <summary>Answers the save dialogs the window opens from now on (until Stop) with File.</summary>
+    Private Shared Function AnswerSaveDialog(ByVal File As String) As System.Windows.Forms.Timer
+        Return Ui.Run(Function()
+                          Dim T As New System.Windows.Forms.Timer With {.Interval = 200}
+                          AddHandler T.Tick, Sub() SaveAs(File)
+                          T.Start()
+                          Return T
+                      End Function)
+    End Function
+
+    ''' <summary>Types File into the open save dialog and presses its Save button (Cancel when File is Nothing).</summary>
     Private Shared Sub SaveAs(ByVal File As String)
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.Visible AndAlso f.GetType().Name = "DialogForm" Then
                 Dim All = Descendants(f)
-                All.First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("*")).Text = File
-                All.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Save").PerformClick()
+                If File IsNot Nothing Then All.First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Text.Contains("*")).Text = File
+                All.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = If(File Is Nothing, "Cancel", "Save")).PerformClick()
             End If
         Next
     End Sub
@@ -156,6 +176,96 @@ Public Class RovioWindowTests
         Return L
     End Function
 
+    ''' <summary>The red of the older window's picture near its top right corner.</summary>
+    Private Shared Function PictureRed() As Integer
+        Return Ui.Run(Function() CType(Win.pbVideo.Image, Bitmap).GetPixel(Win.pbVideo.Image.Width - 3, 3).R)
+    End Function
+
+    ''' <summary>The background (30, 40, 60) is brightened by 150 to about 160, and inverted to 225.</summary>
+    <Fact>
+    Public Sub ItsBrightnessBarBrightensAndInvertPictureInvertsThePicture()
+        Ui.EnsureLoggedIn()
+        Ui.Robot.LightOn = False ' the stand-in draws a lighter background with the light on
+        Ui.Run(Sub()
+                   Win.HScrollBar1.Value = 150
+                   Raise(Win.HScrollBar1, "OnScroll", New ScrollEventArgs(ScrollEventType.EndScroll, 150))
+               End Sub)
+        Assert.True(Ui.PumpUntil(Function() PictureRed() >= 140 AndAlso PictureRed() <= 180))
+        Ui.Run(Sub()
+                   Win.HScrollBar1.Value = 0
+                   Raise(Win.HScrollBar1, "OnScroll", New ScrollEventArgs(ScrollEventType.EndScroll, 0))
+                   Win.CheckBox4.Checked = True
+               End Sub)
+        Dim Inverted = Ui.PumpUntil(Function() PictureRed() >= 210)
+        Ui.Run(Sub() Win.CheckBox4.Checked = False)
+        Assert.True(Inverted)
+    End Sub
+
+    <Fact>
+    Public Sub OpeningShowsTheLoginAndTheRobotsTuningAndItsLoginLogsIn()
+        Ui.EnsureLoggedIn()
+        Ui.Robot.Tuning("Reverse") = 4
+        Ui.Robot.ClearRequests()
+        Ui.Run(Sub()
+                   Dim w = Win()
+                   w.VLC()
+                   Assert.Equal(4D, w.NumericUpDown3_Reverse_Speed.Value)
+                   Assert.Equal("127.0.0.1", w.txtIpAddress.Text)
+                   Assert.Equal(CStr(Ui.Robot.Port), w.txtPort.Text)
+                   Assert.Equal(Ui.RobotUser, w.txtbxUser.Text)
+                   w.txtbxPassword.Text = Ui.RobotPassword
+                   w.btnLogin.PerformClick()
+               End Sub)
+        Ui.Robot.Tuning("Reverse") = 5
+        Assert.True(Sent("GetVer.cgi") And Sent("GetMac.cgi"))
+    End Sub
+
+    <Fact>
+    Public Sub TheSpeedBarSetsThePadsSpeed()
+        Ui.EnsureLoggedIn()
+        Ui.Robot.ClearRequests()
+        Ui.Run(Sub()
+                   Win.TrackBar1.Value = 2
+                   Raise(Win.TrackBar1, "OnScroll", EventArgs.Empty)
+                   Raise(Win.PictureBox3, "OnMouseDown", Mouse())
+               End Sub)
+        Ui.PumpUntil(Function() Sent("drive=2&speed=2"))
+        Ui.Run(Sub() Raise(Win.PictureBox3, "OnMouseUp", Mouse()))
+        Assert.True(Sent("drive=2&speed=2"))
+    End Sub
+
+    ''' <summary>
+    ''' Its options that the settings or the main window has under the same name do what those do:
+    ''' kept, sent to the robot, or the video window opened.
+    ''' </summary>
+    <Fact>
+    Public Sub ItsSharedOptionsActAsTheSameNamedOnes()
+        Ui.EnsureLoggedIn()
+        Ui.Robot.ClearRequests()
+        Ui.Run(Sub()
+                   Dim w = Win()
+                   Dim s = Project_Rovio.My.MyProject.Forms.frmSettings
+                   w.cbSecurityCam.Checked = Not s.cbSecurityCam.Checked
+                   Assert.Equal(w.cbSecurityCam.Checked, Project_Rovio.My.Settings.cbSecurityCam)
+                   w.cbSecurityCam.Checked = False
+                   w.tbWaitBeforeSendNextPic.Text = "7"
+                   Assert.Equal("7", s.tbWaitBeforeSendNextPic.Text)
+                   w.CheckBoxIRradar.Checked = True ' the click unticks it
+                   Raise(w.CheckBoxIRradar, "OnClick", EventArgs.Empty)
+                   w.RadioButton1_Res.Checked = True
+                   w.tbrMic.Value = 12
+                   Raise(w.tbrMic, "OnScroll", EventArgs.Empty)
+                   w.CheckBox6.Checked = True
+                   Assert.True(Project_Rovio.My.MyProject.Forms.frmMediaPlayer.Visible)
+                   w.CheckBox6.Checked = False
+                   Assert.Null(Application.OpenForms("frmMediaPlayer"))
+                   w.RadioButton1_Res.Checked = False
+               End Sub)
+        Assert.True(Sent("action=19&IR=0"))
+        Assert.True(Sent("ChangeResolution.cgi?ResType=0"))
+        Assert.True(Sent("MicVolume=12"))
+    End Sub
+
     <Fact>
     Public Sub StatusBarsShowTheRobotsStatus()
         Ui.EnsureLoggedIn()
@@ -166,7 +276,7 @@ Public Class RovioWindowTests
                    Raise(Win.hsTimerGadgets, "OnScroll", New ScrollEventArgs(ScrollEventType.EndScroll, 100))
                    Assert.Equal(100, Win.T2.Interval)
                End Sub)
-        Ui.Pump(600)
+        Ui.PumpUntil(Function() Win.ProgressBar1WIFI.Value = 3 AndAlso Win.ProgressBarNav.Value = 4)
         Ui.Run(Sub()
                    Assert.Equal(3, Win.ProgressBar1WIFI.Value)
                    Assert.Equal(4, Win.ProgressBarNav.Value)

@@ -33,7 +33,7 @@ Public Class SettingsTests
     Private Shared Sub LightsReady()
         Ui.EnsureLoggedIn()
         Ui.Robot.Charging = 0
-        Ui.Pump(1200)
+        Ui.PumpUntil(Function() Project_Rovio.RovioCommands.RovioFunctions.ChargingState = 0) ' the status poll has seen it
         Ui.Run(Sub()
                    For N As Integer = 1 To 14
                        Settings("cbPrePat" & N) = False
@@ -56,15 +56,12 @@ Public Class SettingsTests
                    Raise(Form.cbPrePat3, "OnClick", EventArgs.Empty)
                    Assert.False(Form.cbPrePat12.Checked)
                    Assert.True(Form.cbLed0.Checked)
-               End Sub)
-        Ui.Pump(600)
-        Ui.Run(Sub()
                    Settings.Reload()
                    Assert.True(Settings.cbPrePat3 And Settings.cbled0)
                    Assert.False(Settings.cbPrePat12)
                End Sub)
         ' Preset 3 starts with "120000".
-        Assert.Contains(Led & "120000", Leds())
+        Assert.True(Ui.PumpUntil(Function() Leds().Contains(Led & "120000")))
     End Sub
 
     <Fact>
@@ -80,8 +77,7 @@ Public Class SettingsTests
                    Assert.Equal("3C", Settings.tbsq8p1)
                    Assert.True(Settings.cbPat8)
                End Sub)
-        Ui.Pump(800)
-        Assert.Contains(Led & "3C0000", Leds())
+        Assert.True(Ui.PumpUntil(Function() Leds().Contains(Led & "3C0000")))
     End Sub
 
     <Fact>
@@ -92,13 +88,13 @@ Public Class SettingsTests
                    Form.TimerLightsOnMoving.Checked = True
                    Var.Move_Rovio = 1
                End Sub)
-        Ui.Pump(500)
+        Dim Sent = Ui.PumpUntil(Function() Leds().Length >= 2)
         Ui.Run(Sub()
                    Var.Move_Rovio = 0
                    Form.TimerLightsOnMoving.Checked = False
                End Sub)
-        Assert.Equal("114D4D00010053485254000100011A000000", Ui.Robot.LastLed.Substring(0, 36))
-        Assert.Contains(Led & "000000", Leds())
+        Assert.True(Sent, String.Format("cbled0={0} charging={1} timer={2} show={3} signon={4} leds={5} user={6}", Settings.cbled0, Project_Rovio.RovioCommands.RovioFunctions.ChargingState, Ui.Main.timerLights.Enabled, Var.ledShowOn, Var.SignOn, Leds().Length, Var.UserName))
+        Assert.True(Leds().Take(2).All(Function(l) l.StartsWith(Led & "000000")), String.Join(" ", Leds())) ' off while moving
     End Sub
 
     <Fact>
@@ -200,27 +196,6 @@ Public Class SettingsTests
                    Form.cbMotionDetectOnStartup.Checked = False
                    Form.cbSecurityCam.Checked = False
                End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub TheWindowClosedAndOpenedAgainShowsItsValuesAndApplySendsThem()
-        Ui.EnsureLoggedIn()
-        Ui.Robot.Tuning("Reverse") = 6
-        Ui.Run(Sub()
-                   Ui.Click(Form.Button5)
-                   Form.cbAutoLogin.Checked = True
-                   Ui.Main.butSettings.PerformClick()
-                   Form.Close()
-                   Ui.Main.butSettings.PerformClick()
-                   Assert.True(Form.Visible)
-                   Assert.Equal(6D, Form.NumericUpDown3_Reverse_Speed.Value)
-                   Assert.True(Form.cbAutoLogin.Checked)
-                   Form.cbAutoLogin.Checked = False
-                   Ui.Robot.Tuning("Reverse") = 5
-                   Ui.Click(Form.btApplyTuning)
-                   Form.Close()
-               End Sub)
-        Assert.Equal(6, Ui.Robot.Tuning("Reverse"))
     End Sub
 
     <Fact>

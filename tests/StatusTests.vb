@@ -12,7 +12,7 @@ Public Class StatusTests
         Ui.EnsureLoggedIn()
         Ui.Robot.Charging = 80
         Ui.Robot.WifiSignal = 185
-        Ui.Pump(1300)
+        Ui.PumpUntil(Function() Ui.Main.Label28RovioStatus.Text = "Status: Docked & Charging" AndAlso Ui.Main.ProgressBar1WIFI.Value = 3)
         Ui.Run(Sub()
                    Dim f = Ui.Main
                    Assert.Equal("Status: Docked & Charging", f.Label28RovioStatus.Text)
@@ -34,14 +34,21 @@ Public Class StatusTests
     End Sub
 
     <Fact>
-    Public Sub TuningIsReadAndApplied()
+    Public Sub TuningIsReadAndAppliedAlsoAfterTheWindowWasClosedAndOpenedAgain()
         Ui.EnsureLoggedIn()
         Ui.Robot.Tuning("Forward") = 7
         Ui.Run(Sub()
                    Ui.Click(Settings.Button5)
                    Assert.Equal(7D, Settings.NumericUpDown2_Forward_Speed.Value)
                    Settings.NumericUpDown1_LeftRightSpeed.Value = 3
+                   Ui.Main.butSettings.PerformClick()
+                   Settings.Close()
+                   Ui.Main.butSettings.PerformClick()
+                   Assert.True(Settings.Visible)
+                   Assert.Equal(7D, Settings.NumericUpDown2_Forward_Speed.Value)
+                   Ui.Robot.Tuning("Forward") = 5
                    Ui.Click(Settings.btApplyTuning)
+                   Settings.Close()
                End Sub)
         Assert.Equal(3, Ui.Robot.Tuning("LeftRight"))
         Assert.Equal(7, Ui.Robot.Tuning("Forward"))
@@ -60,10 +67,9 @@ Public Class StatusTests
                    Ui.Click(Settings.btSetChargeTime)
                    Assert.Equal(120, Ui.Main.PBcharge.Maximum)
                End Sub)
-        Ui.Pump(6500)
+        Assert.True(Ui.PumpUntil(Function() Ui.Robot.Requests.Any(Function(r) r.EndsWith("action=13"))))
         Ui.Run(Sub() Settings.cbGoHomeBatteryLevel.Checked = False)
         Ui.Robot.Battery = 120
-        Assert.Contains(Ui.Robot.Requests, Function(r) r.EndsWith("action=13"))
         Ui.Run(Sub() Project_Rovio.My.Settings.Reload())
         Assert.Equal(2, Project_Rovio.My.Settings.ChargeValue)
     End Sub

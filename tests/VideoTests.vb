@@ -19,7 +19,7 @@ Public Class VideoTests
         Ui.EnsureLoggedIn()
         Ui.Robot.ClearRequests()
         Ui.Run(Sub() Ui.Main.ckbDefaultMPEG.Checked = True)
-        Ui.Pump(800)
+        Ui.PumpUntil(Function() Forms.frmJpeg.pbVideo.Image IsNot Nothing)
         Ui.Run(Sub()
                    Assert.True(Forms.frmJpeg.Visible)
                    Assert.NotNull(Forms.frmJpeg.pbVideo.Image)
@@ -40,11 +40,9 @@ Public Class VideoTests
                    Forms.frmSettings.cbInvertVideo.Checked = True
                    Ui.Main.ckbDefaultMPEG.Checked = True
                End Sub)
-        Ui.Pump(1000)
-        Assert.InRange(CInt(Red()), 210, 240)
+        Assert.True(Ui.PumpUntil(Function() Forms.frmJpeg.pbVideo.Image IsNot Nothing AndAlso Red() >= 210 AndAlso Red() <= 240))
         Ui.Run(Sub() Ui.Main.tbBrightness.Value = 128)
-        Ui.Pump(1000)
-        Assert.InRange(CInt(Red()), 97, 127)
+        Assert.True(Ui.PumpUntil(Function() Red() >= 97 AndAlso Red() <= 127))
         Ui.Run(Sub()
                    Ui.Main.tbBrightness.Value = 0
                    Forms.frmSettings.cbInvertVideo.Checked = False
@@ -60,9 +58,8 @@ Public Class VideoTests
                    Assert.Equal("rtsp://127.0.0.1/webcam", Forms.frmMediaPlayer.MP.URL)
                    Forms.frmMediaPlayer.Button1.PerformClick()
                End Sub)
-        Ui.Pump(1200)
+        Assert.True(Ui.PumpUntil(Function() Forms.frmMediaPlayer.Label1.Text = "Playing rtsp://127.0.0.1/webcam"))
         Ui.Run(Sub()
-                   Assert.Equal("Playing rtsp://127.0.0.1/webcam", Forms.frmMediaPlayer.Label1.Text)
                    Ui.Main.CheckBox6.Checked = False
                End Sub)
     End Sub
@@ -128,14 +125,18 @@ Public Class VideoTests
     Public Sub TimeLapseSavesPicturesAtTheInterval()
         Ui.EnsureLoggedIn()
         Dim Dir = TempDir()
+        Dim Pictures = Function() Directory.GetFiles(Dir, "TimeLapse*.jpg").Select(Function(f) File.GetLastWriteTime(f)).OrderBy(Function(t) t).ToArray()
         Ui.Run(Sub()
                    Project_Rovio.My.MySettingsProperty.Settings.PicDir = Dir
-                   Forms.frmSettings.tbWaitBeforeSendNextPic.Text = "1"
+                   Forms.frmSettings.tbWaitBeforeSendNextPic.Text = "2"
                    Ui.Main.cbTimeLapsed.Checked = True
                End Sub)
-        Ui.Pump(2500)
+        Assert.True(Ui.PumpUntil(Function() Pictures().Length >= 2))
         Ui.Run(Sub() Ui.Main.cbTimeLapsed.Checked = False)
-        Assert.InRange(Directory.GetFiles(Dir, "TimeLapse*.jpg").Length, 1, 3)
+        Dim Saved = Pictures()
+        Assert.True((Saved(1) - Saved(0)).TotalSeconds >= 1.9) ' at most one picture each 2 s
+        Ui.Pump(1500)
+        Assert.Equal(Saved.Length, Pictures().Length) ' none after unticking
     End Sub
 
     ''' <summary>Rule: a recording goes on in a new file when the hour changes, only when that is set.</summary>
@@ -216,9 +217,8 @@ Public Class VideoTests
         Ui.EnsureLoggedIn()
         Ui.Robot.ClearRequests()
         Ui.Run(Sub() Ui.Main.cbMotionDetectOn.Checked = True)
-        Ui.Pump(3500)
+        Assert.True(Ui.PumpUntil(Function() Ui.Robot.Requests.Count(Function(r) r.Contains("/Jpeg/CamImg")) >= 2))
         Ui.Run(Sub() Ui.Main.cbMotionDetectOn.Checked = False)
-        Assert.True(Ui.Robot.Requests.Count(Function(r) r.Contains("/Jpeg/CamImg")) >= 2)
     End Sub
 
     ''' <summary>Talk and mute use Windows libraries; without them the program goes on.</summary>
