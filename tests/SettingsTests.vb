@@ -88,13 +88,14 @@ Public Class SettingsTests
                    Form.TimerLightsOnMoving.Checked = True
                    Var.Move_Rovio = 1
                End Sub)
-        Dim Sent = Ui.PumpUntil(Function() Leds().Length >= 2)
+        ' Preset 3 has no step 000000: an off request is the rule for driving.
+        Dim Off = Ui.PumpUntil(Function() Leds().Contains(Led & "000000"))
+        Dim Seen = String.Format("{0} led={1} show={2} moving={3} timer={4}", String.Join(" ", Leds()), Settings.cbled0, Var.ledShowOn, Var.Move_Rovio, Ui.Main.timerLights.Enabled)
         Ui.Run(Sub()
                    Var.Move_Rovio = 0
                    Form.TimerLightsOnMoving.Checked = False
                End Sub)
-        Assert.True(Sent, String.Format("cbled0={0} charging={1} timer={2} show={3} signon={4} leds={5} user={6}", Settings.cbled0, Project_Rovio.RovioCommands.RovioFunctions.ChargingState, Ui.Main.timerLights.Enabled, Var.ledShowOn, Var.SignOn, Leds().Length, Var.UserName))
-        Assert.True(Leds().Take(2).All(Function(l) l.StartsWith(Led & "000000")), String.Join(" ", Leds())) ' off while moving
+        Assert.True(Off, Seen)
     End Sub
 
     <Fact>

@@ -53,15 +53,15 @@ Public Module Ui
         Return CType(Host.Invoke(Func), T)
     End Function
 
-    ''' <summary>Lets the UI thread handle its messages and timers for Milliseconds.</summary>
+    ''' <summary>
+    ''' Lets the UI thread's own message loop handle its messages and timers for Milliseconds. The
+    ''' wait is on the test's thread: a wait inside a timer's tick (one that calls DoEvents) would
+    ''' keep that timer from ticking again under Mono.
+    ''' </summary>
     Public Sub Pump(ByVal Milliseconds As Integer)
-        Run(Sub()
-                Dim Until = Now.AddMilliseconds(Milliseconds)
-                Do While Now < Until
-                    Application.DoEvents()
-                    Thread.Sleep(10)
-                Loop
-            End Sub)
+        EnsureStarted()
+        Thread.Sleep(Milliseconds)
+        Run(Sub() Application.DoEvents())
     End Sub
 
     ''' <summary>
@@ -69,15 +69,12 @@ Public Module Ui
     ''' Milliseconds; returns whether it holds.
     ''' </summary>
     Public Function PumpUntil(ByVal Condition As Func(Of Boolean), Optional ByVal Milliseconds As Integer = 20000) As Boolean
-        Return Run(Function()
-                       Dim Until = Now.AddMilliseconds(Milliseconds)
-                       Do Until Condition()
-                           If Now > Until Then Return False
-                           Application.DoEvents()
-                           Thread.Sleep(10)
-                       Loop
-                       Return True
-                   End Function)
+        Dim Until = Now.AddMilliseconds(Milliseconds)
+        Do Until Run(Condition)
+            If Now > Until Then Return False
+            Thread.Sleep(20)
+        Loop
+        Return True
     End Function
 
     ''' <summary>The program's main window, as My.Application creates it.</summary>
