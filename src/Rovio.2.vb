@@ -135,9 +135,6 @@ Partial Public Class Rovio
         AtributeList.SetColorMatrix(Matrix)
         Dim Bitmap As New Bitmap(Image.Width, Image.Height, _
            Imaging.PixelFormat.Format32bppArgb)
-        ' Copying the source DPI keeps DrawImage from rescaling the picture.
-        Bitmap.SetResolution(Image.HorizontalResolution, _
-           Image.VerticalResolution)
         Dim Graphic As Graphics = Graphics.FromImage(Bitmap)
         ' The full source rectangle maps onto a target of the same size, so only colors change.
         Graphic.DrawImage(Image, New Rectangle(0, 0, Bitmap.Width, _

@@ -716,7 +716,7 @@ Partial Public Class Rovio
 
             If invertPic = 1 Then
 
-                pbVideo.Image = Invert(New Bitmap(pbVideo.Image), False)
+                pbVideo.Image = InvertColors(pbVideo.Image)
 
             End If
             labelTimerMove.Text = "Timer2 Move " & CStr(TimerMove.Interval)

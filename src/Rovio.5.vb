@@ -212,20 +212,20 @@ Partial Public Class Rovio
         NumericUpDown3_Reverse_Speed.Value = TrackBar1.Value
     End Sub
 
+    ' IR and the mic and speaker bars act through the settings window's own controls and handlers.
     Private Sub CheckBoxIRradar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxIRradar.Click
         frmSettings.CheckBoxIRradar.Checked = CheckBoxIRradar.Checked
-        Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=19&IR=" & If(CheckBoxIRradar.Checked, 1, 0)
-        frmControl.WowweeRovioRequest(Cmd, "")
+        frmSettings.CheckBoxIRradar_Click(sender, e)
     End Sub
 
-    ' The mic and speaker bars send their volume as the settings window's bars do.
-    Private Sub tbrMic_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbrMic.Scroll, tbrSpeaker.Scroll
-        If sender Is tbrMic Then
-            Cmd = IP_Address & "/ChangeMicVolume.cgi?MicVolume=" & tbrMic.Value
-        Else
-            Cmd = IP_Address & "/ChangeSpeakerVolume.cgi?SpeakerVolume=" & tbrSpeaker.Value
-        End If
-        frmControl.WowweeRovioRequest(Cmd, "")
+    Private Sub tbrMic_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbrMic.Scroll
+        frmSettings.tbMic.Value = tbrMic.Value
+        frmSettings.tbMic_Scroll(sender, e)
+    End Sub
+
+    Private Sub tbrSpeaker_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbrSpeaker.Scroll
+        frmSettings.tbSpeaker.Value = tbrSpeaker.Value
+        frmSettings.tbSpeaker_Scroll(sender, e)
     End Sub
 
     ''' <summary>
@@ -240,8 +240,8 @@ Partial Public Class Rovio
         tbCharge.TextChanged, tbSecurityPathVideoFile.TextChanged, tbWaitBeforeSendNextPic.TextChanged, _
         tbMotionSens.Scroll, RadioButton1_Res.CheckedChanged, _
         cbSound.CheckedChanged, ckbDefaultMPEG.CheckedChanged, ckbVideoMode.CheckedChanged, CheckBox6.CheckedChanged
-        Dim Owner As Form = If(frmSettings.Controls.Find(sender.Name, True).Length > 0, frmSettings, frmControl)
-        Dim Same As Object = Owner.Controls.Find(sender.Name, True)(0)
+        Dim Found = frmSettings.Controls.Find(sender.Name, True)
+        Dim Same As Object = If(Found.Length > 0, Found(0), frmControl.Controls.Find(sender.Name, True)(0))
         If TypeOf sender Is TextBox Then
             Same.Text = sender.Text
         ElseIf TypeOf sender Is TrackBar Then

@@ -12,12 +12,12 @@ Partial Public Class frmSettings
         frmControl.WowweeRovioRequest(Var.Cmd, "")
     End Sub
 
-    Private Sub tbSpeaker_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbSpeaker.Scroll
+    Friend Sub tbSpeaker_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbSpeaker.Scroll
         Var.Cmd = Var.IP_Address & "/ChangeSpeakerVolume.cgi?SpeakerVolume=" & tbSpeaker.Value
         frmControl.WowweeRovioRequest(Var.Cmd, "")
     End Sub
 
-    Private Sub tbMic_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbMic.Scroll
+    Friend Sub tbMic_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbMic.Scroll
         Var.Cmd = Var.IP_Address & "/ChangeMicVolume.cgi?MicVolume=" & tbMic.Value
         frmControl.WowweeRovioRequest(Var.Cmd, "")
     End Sub

@@ -46,7 +46,7 @@ Public Class LoginTests
                    Ui.Main.CheckApprovedMAC()
                    Assert.True(Project_Rovio.My.MyProject.Forms.SplashScreen1.Visible)
                End Sub)
-        Assert.True(Ui.PumpUntil(Function() Application.OpenForms("SplashScreen1") Is Nothing, 6000), Ui.Run(Function() String.Join(", ", Application.OpenForms.Cast(Of Form).Select(Function(f) f.Name & If(f.Visible, "", " (hidden)")))))
+        Assert.True(Ui.PumpUntil(Function() Application.OpenForms("SplashScreen1") Is Nothing, 6000))
     End Sub
 
     <Fact>

@@ -90,12 +90,11 @@ Public Class SettingsTests
                End Sub)
         ' Preset 3 has no step 000000: an off request is the rule for driving.
         Dim Off = Ui.PumpUntil(Function() Leds().Contains(Led & "000000"))
-        Dim Seen = String.Format("{0} led={1} show={2} moving={3} timer={4}", String.Join(" ", Leds()), Settings.cbled0, Var.ledShowOn, Var.Move_Rovio, Ui.Main.timerLights.Enabled)
         Ui.Run(Sub()
                    Var.Move_Rovio = 0
                    Form.TimerLightsOnMoving.Checked = False
                End Sub)
-        Assert.True(Off, Seen)
+        Assert.True(Off)
     End Sub
 
     <Fact>

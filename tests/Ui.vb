@@ -61,7 +61,6 @@ Public Module Ui
     Public Sub Pump(ByVal Milliseconds As Integer)
         EnsureStarted()
         Thread.Sleep(Milliseconds)
-        Run(Sub() Application.DoEvents())
     End Sub
 
     ''' <summary>
