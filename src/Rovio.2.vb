@@ -131,7 +131,7 @@ Partial Public Class Rovio
             New Single() {0, -1, 0, 0, 0}, _
             New Single() {0, 0, -1, 0, 0}, _
             New Single() {0, 0, 0, 1, 0}, _
-            New Single() {0, 0, 0, 0, 1}})
+            New Single() {1, 1, 1, 0, 1}})
         AtributeList.SetColorMatrix(Matrix)
         Dim Bitmap As New Bitmap(Image.Width, Image.Height, _
            Imaging.PixelFormat.Format32bppArgb)
