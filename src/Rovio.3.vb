@@ -60,6 +60,8 @@ Partial Public Class Rovio
                 brush = New SolidBrush(Color.FromArgb(-Alpha, 0, 0, 0))
                 gr.FillRectangle(brush, Source.GetBounds(GraphicsUnit.Pixel))
             End If
+            brush.Dispose()
+            gr.Dispose()
 
             Return NewImage
         End If
@@ -210,10 +212,10 @@ Partial Public Class Rovio
         Else
             PictureBox12.Visible = False
         End If
-        ' Wi-Fi bands: below 170 gives 1, 171-180 gives 2, 181-190 gives 3, 191-200 gives 4, and
+        ' Wi-Fi bands: 170 or less gives 1, 171-180 gives 2, 181-190 gives 3, 191-200 gives 4, and
         ' 201 or more gives 5.
         ProgressBar1WIFI.Value = 5
-        If RO.WiFiSignalStrength < 170 And RO.WiFiSignalStrength < 171 Then
+        If RO.WiFiSignalStrength < 171 Then
             ProgressBar1WIFI.Value = 1
         End If
         If RO.WiFiSignalStrength >= 171 And RO.WiFiSignalStrength < 181 Then
@@ -555,10 +557,6 @@ Partial Public Class Rovio
 
                             ' dwButtons is compared with =, so a button acts only when pressed
                             ' alone. Pressing two at once matches nothing.
-                            If MYJOYEX.dwButtons = THUMBNAIL_MIN_SIZE Then 'Home
-                                Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=13"
-                                frmControl.WowweeRovioRequest(Cmd, "")
-                            End If
                             ' The current light state is read from the PictureBox10 border, which
                             ' also shows the new state. The Sleep blocks the UI thread for 100 ms.
                             If MYJOYEX.dwButtons = 2 Then 'Light Button 12
@@ -698,13 +696,17 @@ Partial Public Class Rovio
             request = CType(System.Net.WebRequest.Create(URL), System.Net.HttpWebRequest)
             frmControl.SetRovioCredentials2(request)
             response = CType(request.GetResponse, System.Net.HttpWebResponse)
-            df = Image.FromStream(response.GetResponseStream())
+            Using frame As Image = Image.FromStream(response.GetResponseStream())
+                df = New Bitmap(frame)
+            End Using
 
             response.Close()
 
 
             pbVideo.SizeMode = PictureBoxSizeMode.StretchImage
+            Dim oldFrame As Image = pbVideo.Image
             pbVideo.Image = df
+            If oldFrame IsNot Nothing Then oldFrame.Dispose()
             If zoomValue > 0 Then pbVideo.Image = ZoomPicture(df)
 
             ' Brightening is skipped when the scroll bar reads 0, and it is applied before
@@ -712,11 +714,14 @@ Partial Public Class Rovio
             If HScrollBar1.Value = 0 Then
             Else
                 pbVideo.Image = Brighten(pbVideo.Image, brightness)
+                df.Dispose()
             End If
 
             If invertPic = 1 Then
 
+                Dim shown As Image = pbVideo.Image
                 pbVideo.Image = InvertColors(pbVideo.Image)
+                If Not ReferenceEquals(shown, pbVideo.Image) Then shown.Dispose()
 
             End If
             labelTimerMove.Text = "Timer2 Move " & CStr(TimerMove.Interval)
