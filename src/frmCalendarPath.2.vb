@@ -17,13 +17,13 @@ Partial Public Class frmCalendarPath
         Dim pDateToAddToPath2 As Date
         Dim cDateToAddToPath2 As String
 
-        pDateToAddToPath2 = Nothing
+        pDateToAddToPath2 = DirectCast(sender, DateTimePicker).Value
         cDateToAddToPath2 = pDateToAddToPath2.ToString
 
         ' Both settings are assigned before the single Save call, so the date and its route are
         ' written together.
         My.Settings.PlayDate1 = cDateToAddToPath2
-        My.Settings.PlayDate1Path = cboPaths1.SelectedText
+        My.Settings.PlayDate1Path = cboPaths1.Text
         My.Settings.Save()
 
 
@@ -44,9 +44,9 @@ Partial Public Class frmCalendarPath
         ' The stored list is split on "|", so "|Kitchen|Hall" gives "", "Kitchen" and "Hall". An
         ' empty list gives one empty piece, which leaves every picker empty.
         sPaths = spathAry.Split("|"c)
-        ' Slots 0 to 15 exist but counting starts at 1, so only 15 pieces fit. A 16th piece raises
-        ' IndexOutOfRangeException partway through filling the pickers.
-        ReDim sPathArray(15)
+        ' Counting starts at 1 and slot 0 is unused, so the array gets one slot for every piece
+        ' plus slot 0.
+        ReDim sPathArray(sPaths.Length)
 
         ' All ten pickers are cleared first so that loading the list again does not add duplicate
         ' routes.
@@ -129,14 +129,14 @@ Partial Public Class frmCalendarPath
         Dim x As Integer
         Dim lenName As Integer
         Dim newName As String
-        newName = " "
+        newName = ""
         lenName = Len(pString)
         For x = 1 To lenName
             If Mid(pString, x, 1) <> " " Then
                 newName = newName & Mid(pString, x, 1)
             End If
         Next
-        path = (newName)
+        Return newName
 
     End Function
     Public Sub CleanPathSpaces()
