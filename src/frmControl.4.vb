@@ -89,7 +89,7 @@ Partial Public Class frmControl
     ' The bar starts at 5 and each matching band overwrites it. For example, a strength of 185
     ' falls in 181 to 190 and shows 3. Each value set must lie within the bar's Minimum and
     ' Maximum, or the setter throws.
-    If RO.WiFiSignalStrength < 170 And RO.WiFiSignalStrength < 171 Then
+    If RO.WiFiSignalStrength < 171 Then
       ProgressBar1WIFI.Value = 1
     End If
 
@@ -255,8 +255,7 @@ Partial Public Class frmControl
   End Sub
 
   Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-    frmJpeg.pbVideo.Size.Width.Equals(352)
-    frmJpeg.pbVideo.Size.Height.Equals(288)
+    frmJpeg.pbVideo.Size = New System.Drawing.Size(352, 288)
     Cmd = IP_Address & "/ChangeResolution.cgi?ResType=2"
     WowweeRovioRequest(Cmd, "")
     frmJpeg.pbVideo.Refresh()
@@ -514,10 +513,11 @@ Partial Public Class frmControl
             Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=18&drive=11"
 
             WowweeRovioRequest(Cmd, "")
-            ' PageUp does not set bHandled, so it returns False after both head requests.
+            ' PageUp sets bHandled, so it returns True after both head requests.
             Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=18&drive=0"
 
             WowweeRovioRequest(Cmd, "")
+            bHandled = True
           Case Keys.F10
             Dim Result As Integer = MsgBox("Do you want to Reset Rovio Commander II? This will close Rovio Commander and fix must run away errors.", MsgBoxStyle.SystemModal Or MsgBoxStyle.OkCancel Or MsgBoxStyle.Information, "Message Box")
             ' MsgBox returns 1 for OK. Cancel changes nothing, but the key still counts as
@@ -548,7 +548,7 @@ Partial Public Class frmControl
   End Function
 
   Private Function GetHexColor(ByVal colorObj As System.Drawing.Color) As String
-    Return "#" & Hex(colorObj.R) & Hex(colorObj.G) & Hex(colorObj.B)
+    Return "#" & colorObj.R.ToString("X2") & colorObj.G.ToString("X2") & colorObj.B.ToString("X2")
 
   End Function
 
@@ -591,13 +591,14 @@ Partial Public Class frmControl
     Dim length As Long
     Dim temp1(2) As String
     While True
-      ' Any exception while reading restarts the whole read. The loop ends only after one read
-      ' completes without an exception.
+      ' Any exception while reading ends this tick, and the next tick reads again. The loop
+      ' ends after one read completes without an exception.
       Try
         retdata = ""
+        i1 = 0
 
-        ' Shell starts netstat and returns without waiting for it to finish.
-        Shell("cmd.exe /C netstat -e> ""C:\Load.tmp""", vbHide)
+        ' Shell runs netstat and waits for it to finish.
+        Shell("cmd.exe /C netstat -e> ""C:\Load.tmp""", vbHide, True)
         Dim inputData(12) As String
         FileOpen(2, "c:\Load.tmp", OpenMode.Input)
         While Not EOF(2)
@@ -609,7 +610,8 @@ Partial Public Class frmControl
         FileClose() 'close all files
       Catch ex As Exception
 
-        Continue While
+        FileClose() 'close all files
+        Exit Sub
 
       End Try
 
@@ -619,6 +621,7 @@ Partial Public Class frmControl
     ' Text after the first "Bytes" holds the counter row. Characters 14 to 30 are read as
     ' received and 31 to 46 as sent.
     temp1 = Split(retdata, "Bytes")
+    If temp1.Length < 2 Then Exit Sub
 
     DnLoad = Int(Mid(temp1(1), 14, 17))
 
