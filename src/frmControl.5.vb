@@ -86,9 +86,9 @@ Partial Public Class frmControl
             Dim Request As System.Net.WebRequest = System.Net.WebRequest.Create(URLWithParameters)
             Request.Credentials = New System.Net.NetworkCredential(Var.UserName, Var.UserPassword)
 
-            Dim Response As System.Net.HttpWebResponse = DirectCast(Request.GetResponse(), System.Net.HttpWebResponse)
-            Dim ResponseStream As System.IO.Stream = Response.GetResponseStream()
-            Dim ResponseReader As System.IO.StreamReader = New System.IO.StreamReader(ResponseStream)
+            Using Response As System.Net.HttpWebResponse = DirectCast(Request.GetResponse(), System.Net.HttpWebResponse)
+            Using ResponseStream As System.IO.Stream = Response.GetResponseStream()
+            Using ResponseReader As System.IO.StreamReader = New System.IO.StreamReader(ResponseStream)
             'get any results form
             Dim strResponse As String = ResponseReader.ReadToEnd()
             ' ReturnResponse is ByRef, so the caller's variable receives the whole response body.
@@ -101,14 +101,17 @@ Partial Public Class frmControl
             ResponseReader.Close()
             ResponseStream.Close()
             Response.Close()
+            End Using
+            End Using
+            End Using
         Catch ex As Exception
             Dim MyResponse As Integer
             ' YesNo (4) plus OkCancel (1) adds up to 5, the RetryCancel style, so the box offers
             ' Retry and Cancel.
             MyResponse = MsgBox("Can't connect to your Rovio. Press Retry to try to connect again or Cancel to Exit.", MsgBoxStyle.Information + MsgBoxStyle.YesNo + MsgBoxStyle.OkCancel + MsgBoxStyle.SystemModal, "Message Box")
-            ' Retry only leaves the handler; the failed request is not sent again here.
+            ' Retry sends the failed request again.
             If MyResponse = vbRetry Then
-                'Stop right here
+                WowweeRovioRequest(URLWithParameters, ReturnResponse)
             ElseIf MyResponse = vbCancel Then
                 ' The setting is saved explicitly because End stops the process at once, before
                 ' any automatic save on shutdown.
@@ -145,12 +148,12 @@ Partial Public Class frmControl
 
     Public Sub GetPathSrting(ByVal TheField As String, ByVal ThePathString As String)
         Dim PathString As String() = Nothing
-        ' Slots 1 to 15 are used, so at most 15 fields fit; a 16th would raise
-        ' IndexOutOfRangeException.
+        ' Slots from 1 up are used; the array is resized below to fit every field.
         Dim PathArray(15) As String
         Dim i As Integer
         If Var.UserName = "cam" Then Exit Sub
         PathString = ThePathString.Split("|"c)
+        ReDim PathArray(PathString.Length)
         cboPaths.Items.Clear()
         For Each Item As String In PathString
 

@@ -73,16 +73,19 @@ End Class
 
 Public Class RequestErrorTests
     <Fact>
-    Public Sub AStoppedRobotEndsInTheRetryCancelBox()
+    Public Sub AStoppedRobotEndsInTheRetryCancelBoxAndRetrySendsTheRequestAgain()
         Ui.EnsureLoggedIn()
         Dim Seen As New Collections.Generic.List(Of String)
         Dim Answering = Ui.AnswerMessageBoxes(DialogResult.Retry, Seen)
-        Ui.Run(Sub()
-                   Dim Reply As String = "none"
-                   Ui.Main.WowweeRovioRequest("http://127.0.0.1:1/GetMac.cgi", Reply) ' no robot listens there
-                   Assert.Equal("none", Reply)
-               End Sub)
+        Dim Reply As String = "none"
+        Ui.Run(Sub() Var.UserPassword = "wrong") ' the robot refuses until the password is right again
+        Dim Asking As New Threading.Thread(Sub() Ui.Run(Sub() Ui.Main.WowweeRovioRequest(Var.IP_Address & "/GetMac.cgi", Reply)))
+        Asking.Start()
+        Ui.PumpUntil(Function() Seen.Count > 0)
+        Ui.Run(Sub() Var.UserPassword = Ui.RobotPassword)
+        Assert.True(Asking.Join(20000))
         Ui.Run(Sub() Answering.Stop())
         Assert.Contains(Seen, Function(t) t.Contains("Retry"))
+        Assert.Equal("MAC = " & Ui.Robot.Mac, Reply)
     End Sub
 End Class
