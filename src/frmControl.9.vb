@@ -136,6 +136,7 @@ Partial Public Class frmControl
             resetleds()
             resetfields()
             Me.Close()
+            Exit Sub
         End If
 
         Enable_Buttons()
