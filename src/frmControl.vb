@@ -106,15 +106,15 @@ Partial Public Class frmControl
     ''' Sleep blocks the calling thread for the whole interval. Called on the UI thread, it stops
     ''' painting, input and the Forms timers until it returns.
     ''' </summary>
-    Public Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Long)
+    Public Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
 
 #Region "Aero"
 
     '------------
     ' API support
     '------------
-    Public Declare Function GetPixel Lib "gdi32" (ByVal hdc As Long, ByVal x As Long, ByVal y As Long) As Long
-    Public Declare Function SetPixelV Lib "gdi32" (ByVal hdc As Long, ByVal x As Long, ByVal y As Long, ByVal crColor As Long) As Long
+    Public Declare Function GetPixel Lib "gdi32" (ByVal hdc As IntPtr, ByVal x As Integer, ByVal y As Integer) As Integer
+    Public Declare Function SetPixelV Lib "gdi32" (ByVal hdc As IntPtr, ByVal x As Integer, ByVal y As Integer, ByVal crColor As Integer) As Integer
     ''' <summary>
     ''' GDI handles such as those returned by Bitmap.GetHbitmap are not reclaimed by the garbage
     ''' collector, so each one must be passed here exactly once.
@@ -140,7 +140,7 @@ Partial Public Class frmControl
     ''' current code page do not survive the call. A return of zero means the download completed;
     ''' any other value is an HRESULT error.
     ''' </summary>
-    Private Declare Function URLDownloadToFile Lib "urlmon" Alias "URLDownloadToFileA" (ByVal pCaller As Long, ByVal szURL As String, ByVal szFileName As String, ByVal dwReserved As Long, ByVal lpfnCB As Long) As Long
+    Private Declare Function URLDownloadToFile Lib "urlmon" Alias "URLDownloadToFileA" (ByVal pCaller As IntPtr, ByVal szURL As String, ByVal szFileName As String, ByVal dwReserved As Integer, ByVal lpfnCB As IntPtr) As Integer
     ''' <summary>
     ''' Returns zero on success and a nonzero MCI error code otherwise. Any reply text is written
     ''' into lpstrReturnString, which must already hold at least uReturnLength characters.
