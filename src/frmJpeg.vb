@@ -36,6 +36,8 @@ Public Class frmJpeg
             G.FillRectangle(Brush, Source.GetBounds(GraphicsUnit.Pixel))
         End If
 
+        Brush.Dispose()
+        G.Dispose()
         Return B
     End Function
 
@@ -284,6 +286,7 @@ Public Class frmJpeg
                     frmControl.WowweeRovioRequest(Var.Cmd, "")
                     Var.Cmd = Var.IP_Address + "/rev.cgi?Cmd=nav&action=18&drive=0"
                     frmControl.WowweeRovioRequest(Var.Cmd, "")
+                    handled = True
                 Case Keys.F10
                     MessBoxReturn = MsgBox("Do you want to Reset Rovio Commander II? This will close Rovio Commander and fix must run away errors.", vbOKCancel + MsgBoxStyle.SystemModal + vbInformation, "Message Box")
 
@@ -423,16 +426,23 @@ Public Class frmJpeg
             frmControl.SetRovioCredentials2(request)
 
             Dim response As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
-            imager = Image.FromStream(response.GetResponseStream)
-
-            response.Close()
+            Try
+                Using frame As Image = Image.FromStream(response.GetResponseStream)
+                    imager = New Bitmap(frame)
+                End Using
+            Finally
+                response.Close()
+            End Try
             pbVideo.SizeMode = PictureBoxSizeMode.StretchImage
+            Dim oldImage As Image = pbVideo.Image
             pbVideo.Image = imager
+            If oldImage IsNot Nothing Then oldImage.Dispose()
 
             ' When the slider is at 0, the fetched picture is shown as it came. Any other value
             ' replaces it with the copy made by Brighten.
             If frmControl.tbBrightness.Value <> 0 Then
                 pbVideo.Image = Brighten(pbVideo.Image, frmControl.tbBrightness.Value)
+                imager.Dispose()
             End If
             If Var.invertPic = 1 Then pbVideo.Image = Rovio.Invert(New Bitmap(pbVideo.Image), False)
             If frmControl.TrackBar3.Value > 1 Then pbVideo.Image = Zoom(pbVideo.Image, frmControl.TrackBar3.Value)
@@ -440,6 +450,7 @@ Public Class frmJpeg
             ' Timer VideoTimer continues to update Rovio image 
 
             ''If you get an error throw it as an MSGBOX and try again by increment value 1
+            timVideo.Enabled = False
             MsgBox("Error talking to the Rovio, Timer Video = " & Var.counterror)
             Var.counterror = Var.counterror + 1
             ''If you get an error more than 5 times then Quit APP so it either 
@@ -448,6 +459,7 @@ Public Class frmJpeg
                 Var.counterror = 0
                 End
             End If
+            timVideo.Enabled = True
         End Try
     End Sub
 
