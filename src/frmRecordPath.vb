@@ -16,7 +16,7 @@ Public Class frmRecordPath
             Exit Sub
 
         End If
-        Var.Cmd = Var.IP_Address + "/rev.cgi?Cmd=nav&action=4&name=" + Me.tbPathName.Text
+        Var.Cmd = Var.IP_Address + "/rev.cgi?Cmd=nav&action=4&name=" + System.Uri.EscapeDataString(Me.tbPathName.Text)
         frmControl.WowweeRovioRequest(Var.Cmd, "")
 
         ' Called only after the save request has been sent.
