@@ -50,8 +50,8 @@ Partial Class frmRovioHelp
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(984, 562)
-        Me.Controls.Add(Me.WebBrowser2)
         Me.Controls.Add(Me.WebBrowser1)
+        Me.Controls.Add(Me.WebBrowser2)
         Me.Name = "frmRovioHelp"
         Me.ShowInTaskbar = False
         Me.Text = "Rovio Help"
