@@ -262,7 +262,7 @@ Partial Class frmSettings
         '
         'HelpProvider1
         '
-        Me.HelpProvider1.HelpNamespace = "D:\Rovio Commander Version II - 2008\Project RC\Project Rovio\Resources\help2.htm"
+        Me.HelpProvider1.HelpNamespace = "http://www.help-site.example/help2.htm"
         '
         'frmSettings
         '
