@@ -63,7 +63,7 @@ Partial Public Class frmControl
         New Single() {0, -1, 0, 0, 0},
         New Single() {0, 0, -1, 0, 0},
         New Single() {0, 0, 0, 1, 0},
-        New Single() {0, 0, 0, 0, 1}})
+        New Single() {1, 1, 1, 0, 1}})
         Dim iaAttributes As System.Drawing.Imaging.ImageAttributes = New System.Drawing.Imaging.ImageAttributes()
         iaAttributes.SetColorMatrix(matColorMatrix)
 
@@ -108,6 +108,8 @@ Partial Public Class frmControl
             g.FillRectangle(b, Source.GetBounds( _
                 System.Drawing.GraphicsUnit.Pixel))
         End If
+        b.Dispose()
+        g.Dispose()
         Return Result
     End Function
 
