@@ -114,8 +114,7 @@ Partial Public Class Rovio
    'Tools to disable flickers of lights on Rovio
    Private Sub Button2_Click(ByVal sender As Object,
    ByVal e As System.EventArgs)
-      pbVideo.Size.Width.Equals(352)
-      pbVideo.Size.Height.Equals(288)
+      pbVideo.Size = New System.Drawing.Size(352, 288)
       Cmd = IP_Address & "/ChangeResolution.cgi?ResType=2"
       frmControl.WowweeRovioRequest(Cmd, "")
       pbVideo.Refresh()
@@ -317,11 +316,10 @@ Partial Public Class Rovio
    End Sub
 
    ''' <summary>
-   ''' Hex does not pad, so R=255, G=0, B=10 gives "#FF0A". The result has six digits only when
-   ''' every channel is 16 or more.
+   ''' Each channel takes two digits, so R=255, G=0, B=10 gives "#FF000A".
    ''' </summary>
    Private Function GetHexColor(ByVal colorObj As System.Drawing.Color) As String
-      Return "#" & Hex(colorObj.R) & Hex(colorObj.G) & Hex(colorObj.B)
+      Return "#" & colorObj.R.ToString("X2") & colorObj.G.ToString("X2") & colorObj.B.ToString("X2")
    End Function
 
    ' Moving by pressing the button on the gui
@@ -387,10 +385,9 @@ Partial Public Class Rovio
       Do While True
          Try
             all = ""
-            ' Shell is called with Wait False, so netstat may not have created or finished the
-            ' file when it is opened. Any exception while opening or reading restarts the loop. It
-            ' exits only after a full read.
-            Shell("cmd.exe /C netstat -e> ""C:\Load.tmp""", AppWinStyle.Hide, False)
+            ' Shell waits for netstat to finish writing the file. Any exception while opening or
+            ' reading ends this tick, and the next tick reads again.
+            Shell("cmd.exe /C netstat -e> ""C:\Load.tmp""", AppWinStyle.Hide, True)
             Dim temp(12) As String
             FileOpen(2, "c:\Load.tmp", OpenMode.Input)
             ' temp has slots 0 to 12 and a starts at 0 on each tick, so lines are stored from
@@ -403,12 +400,15 @@ Partial Public Class Rovio
             FileClose()
             Exit Do
          Catch ex As Exception
+            FileClose()
+            Exit Sub
          End Try
       Loop
 
       ' SplitLoad(1) is the text after the first "Bytes" in the netstat output. Received and sent
       ' counts are then cut from fixed columns: characters 14 to 30 and 31 to 46.
       SplitLoad = Split(all, "Bytes")
+      If SplitLoad.Length < 2 Then Exit Sub
 
       DnLoad = Int(Mid(SplitLoad(1), 14, 17))
       UpLoad = Int(Mid(SplitLoad(1), 31, 16))

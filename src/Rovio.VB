@@ -310,20 +310,20 @@ Partial Public Class Rovio
 
 #Region "Global"
 
-    Public Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Long)
+    Public Declare Sub Sleep Lib "kernel32" Alias "Sleep" (ByVal dwMilliseconds As Integer)
 
     Public Declare Function GetPixel Lib "gdi32" Alias "GetPixel" ( _
-    ByVal hdc As Long, _
-    ByVal x As Long, _
-    ByVal y As Long _
-    ) As Long
+    ByVal hdc As IntPtr, _
+    ByVal x As Integer, _
+    ByVal y As Integer _
+    ) As Integer
 
     ' Returns: Nonzero if successful, or 0 otherwise.
     Public Declare Function SetPixelV Lib "gdi32" Alias "SetPixelV" ( _
-    ByVal hdc As Long, _
-    ByVal x As Long, _
-    ByVal y As Long, _
-    ByVal crColor As Long) As Long
+    ByVal hdc As IntPtr, _
+    ByVal x As Integer, _
+    ByVal y As Integer, _
+    ByVal crColor As Integer) As Integer
 
 
     Public Declare Function DeleteObject Lib "gdi32.dll" (ByVal hObject As IntPtr) As Boolean
@@ -337,7 +337,7 @@ Partial Public Class Rovio
 
 #Region "  URLDownloadToFile "
     ' function to download a file from the internet
-    Private Declare Function URLDownloadToFile Lib "urlmon" Alias "URLDownloadToFileA" (ByVal pCaller As Long, ByVal szURL As String, ByVal szFileName As String, ByVal dwReserved As Long, ByVal lpfnCB As Long) As Long
+    Private Declare Function URLDownloadToFile Lib "urlmon" Alias "URLDownloadToFileA" (ByVal pCaller As IntPtr, ByVal szURL As String, ByVal szFileName As String, ByVal dwReserved As Integer, ByVal lpfnCB As IntPtr) As Integer
 #End Region
 
 #Region "Timers"

@@ -201,13 +201,12 @@ Partial Public Class frmCalendarPath
         ' trailing "|" adds an empty route name.
         arrItems = stringPath.Split("|")
         'Load collection into array
-        ReDim arrPath(15)
+        ReDim arrPath(arrItems.Length)
         'Path List are Paths created and stored in Rovio
 
         cboPaths1.Items.Clear()
 
-        ' Indexes 0 to 15 exist and fields are stored from index 1, so a reply with more than 15
-        ' fields throws IndexOutOfRangeException. At most 14 routes reach the list.
+        ' Fields are stored from index 1, and the array has a slot for each of them.
         For Each item As String In arrItems
             count += 1
             arrPath(count) = item

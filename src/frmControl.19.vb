@@ -15,7 +15,7 @@ Partial Public Class frmControl
 
     Private Sub btPlayPath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btPlayPath.Click
         If cboPaths.SelectedIndex < 0 Then Exit Sub
-        Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=7&name=" & cboPaths.Text
+        Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=7&name=" & System.Uri.EscapeDataString(cboPaths.Text)
         WowweeRovioRequest(Cmd, "")
         RovioPlayBackStatus()
     End Sub
@@ -34,7 +34,7 @@ Partial Public Class frmControl
 
     Private Sub btDeletePath_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btDeletePath.Click
         If cboPaths.SelectedIndex < 0 Then Exit Sub
-        Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=5&name=" & cboPaths.Text
+        Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=5&name=" & System.Uri.EscapeDataString(cboPaths.Text)
         WowweeRovioRequest(Cmd, "")
         GetPathStrings()
     End Sub
@@ -85,7 +85,7 @@ Partial Public Class frmControl
                     Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=19&LIGHT=1"
                     WowweeRovioRequest(Cmd, "")
                 End If
-                Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=7&name=" & My.Settings("PlayDate" & Slot & "Path")
+                Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=7&name=" & System.Uri.EscapeDataString(My.Settings("PlayDate" & Slot & "Path") & "")
                 WowweeRovioRequest(Cmd, "")
                 PathSlotTimeLeft(Slot) = CInt(Val(My.Settings("tbPlayTimeLeft" & Slot)) * 60) 'minutes to seconds
             End If
