@@ -45,6 +45,12 @@ Public Class PathTests
                    Dim f = Ui.Main
                    Assert.True(f.cboPaths.Enabled And f.btRecordNewPath.Enabled And f.btPlayPath.Enabled And f.btCalendarPath.Enabled)
                    Assert.Equal(Ui.Robot.Paths, f.cboPaths.Items.Cast(Of String).ToArray())
+                   Dim Fifteen = Enumerable.Range(1, 15).Select(Function(i) "Path" & i).ToArray()
+                   f.GetPathSrting("|", "Cmd = nav" & vbLf & "responses = 0|" & String.Join("|", Fifteen))
+                   Assert.Equal(Fifteen, f.cboPaths.Items.Cast(Of String).ToArray())
+                   Forms.frmCalendarPath.GetPathSrting2("|", "Cmd = nav" & vbLf & "responses = 0|" & String.Join("|", Fifteen))
+                   Assert.Equal(Fifteen, Forms.frmCalendarPath.cboPaths10.Items.Cast(Of String).ToArray())
+                   f.GetPathStrings()
                End Sub)
     End Sub
 
@@ -67,6 +73,12 @@ Public Class PathTests
                End Sub)
         Assert.Equal({"action=2", "action=10", "action=4&name=Porch", "action=6", "action=2", "action=3"},
                      Ui.Robot.Requests.Where(Function(r) r.Contains("action=") And Not r.EndsWith("action=1")).Select(Function(r) r.Substring(r.IndexOf("action="))).ToArray())
+        Ui.Run(Sub()
+                   Ui.Main.btRecordNewPath.PerformClick()
+                   Forms.frmRecordPath.tbPathName.Text = "Hall & Stairs"
+                   Forms.frmRecordPath.btStopPath.PerformClick()
+                   Assert.Contains("Hall & Stairs", Ui.Robot.Paths)
+               End Sub)
     End Sub
 
     <Fact>

@@ -25,6 +25,9 @@ Public Class StatusTests
                    f.cbStatus.Checked = False
                End Sub)
         Ui.Robot.Charging = 0
+        Ui.Robot.WifiSignal = 170 ' the lowest band's top
+        Assert.True(Ui.PumpUntil(Function() Ui.Main.ProgressBar1WIFI.Value = 1))
+        Ui.Robot.WifiSignal = 200
     End Sub
 
     <Fact>
