@@ -604,7 +604,7 @@ Partial Public Class Rovio
                                     End If
 
                                 Else
-                                    If MYJOYEX.dwButtons = THUMBNAIL_MIN_SIZE Then 'Home
+                                    If MYJOYEX.dwButtons = 64 Then 'Home
                                         Cmd = IP_Address & "/rev.cgi?Cmd=nav&action=13"
                                         frmControl.WowweeRovioRequest(Cmd, "")
 

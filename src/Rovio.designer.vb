@@ -1636,7 +1636,7 @@ Partial Class Rovio
         '
         'Button11SetHome
         '
-        Me.Button11SetHome.BackColor = System.Drawing.Color.FromArgb(CType(CType(THUMBNAIL_MIN_SIZE, Byte), Integer), CType(CType(THUMBNAIL_MIN_SIZE, Byte), Integer), CType(CType(THUMBNAIL_MIN_SIZE, Byte), Integer))
+        Me.Button11SetHome.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Button11SetHome.ForeColor = System.Drawing.Color.White
         resources.ApplyResources(Me.Button11SetHome, "Button11SetHome")
         Me.Button11SetHome.Name = "Button11SetHome"
@@ -1644,7 +1644,7 @@ Partial Class Rovio
         '
         'Button6
         '
-        Me.Button6.BackColor = System.Drawing.Color.FromArgb(CType(CType(THUMBNAIL_MIN_SIZE, Byte), Integer), CType(CType(THUMBNAIL_MIN_SIZE, Byte), Integer), CType(CType(THUMBNAIL_MIN_SIZE, Byte), Integer))
+        Me.Button6.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Button6.ForeColor = System.Drawing.Color.White
         resources.ApplyResources(Me.Button6, "Button6")
         Me.Button6.Name = "Button6"
@@ -1652,7 +1652,7 @@ Partial Class Rovio
         '
         'Button5
         '
-        Me.Button5.BackColor = System.Drawing.Color.FromArgb(CType(CType(THUMBNAIL_MIN_SIZE, Byte), Integer), CType(CType(THUMBNAIL_MIN_SIZE, Byte), Integer), CType(CType(THUMBNAIL_MIN_SIZE, Byte), Integer))
+        Me.Button5.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.Button5.ForeColor = System.Drawing.Color.White
         resources.ApplyResources(Me.Button5, "Button5")
         Me.Button5.Name = "Button5"
