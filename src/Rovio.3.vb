@@ -721,7 +721,7 @@ Partial Public Class Rovio
 
                 Dim shown As Image = pbVideo.Image
                 pbVideo.Image = InvertColors(pbVideo.Image)
-                If Not ReferenceEquals(shown, pbVideo.Image) Then shown.Dispose()
+                shown.Dispose()
 
             End If
             labelTimerMove.Text = "Timer2 Move " & CStr(TimerMove.Interval)
