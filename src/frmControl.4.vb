@@ -595,7 +595,6 @@ Partial Public Class frmControl
       ' ends after one read completes without an exception.
       Try
         retdata = ""
-        i1 = 0
 
         ' Shell runs netstat and waits for it to finish.
         Shell("cmd.exe /C netstat -e> ""C:\Load.tmp""", vbHide, True)

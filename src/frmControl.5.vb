@@ -148,8 +148,8 @@ Partial Public Class frmControl
 
     Public Sub GetPathSrting(ByVal TheField As String, ByVal ThePathString As String)
         Dim PathString As String() = Nothing
-        ' Slots from 1 up are used; the array is resized below to fit every field.
-        Dim PathArray(15) As String
+        ' Slots from 1 up are used; the array is sized below to fit every field.
+        Dim PathArray() As String
         Dim i As Integer
         If Var.UserName = "cam" Then Exit Sub
         PathString = ThePathString.Split("|"c)
