@@ -51,10 +51,8 @@ Partial Public Class frmCalendarPath
         My.Settings.PlayDatecbRecord5 = cbRecord5.Checked
         My.Settings.cbLightOn5 = cbLightOn5.Checked
 
-        ' CInt throws if the box is empty or not a number. Save is then never reached, so nothing
-        ' from this click is written to disk, although the settings set above already hold the new
-        ' values in memory.
-        My.Settings.tbPlayTimeLeft5 = CInt(tbPlayTimeLeft5.Text)
+        ' Val reads an empty or non-numeric box as 0, so Save below is always reached.
+        My.Settings.tbPlayTimeLeft5 = CInt(Val(tbPlayTimeLeft5.Text))
         PathTimeLeft = My.Settings.tbPlayTimeLeft5
         ' The stored value is multiplied by 60 before it goes into PathTimeLeft, so 15 becomes
         ' 900. Str adds a leading space for positive numbers (" 900"), and CInt accepts that.
@@ -102,7 +100,7 @@ Partial Public Class frmCalendarPath
         My.Settings.PlayDatecbRecord6 = cbRecord6.Checked
         My.Settings.cbLightOn6 = cbLightOn6.Checked
 
-        My.Settings.tbPlayTimeLeft6 = CInt(tbPlayTimeLeft6.Text)
+        My.Settings.tbPlayTimeLeft6 = CInt(Val(tbPlayTimeLeft6.Text))
         PathTimeLeft = My.Settings.tbPlayTimeLeft6
         PathTimeLeft = CInt(Str(Val(My.Settings.tbPlayTimeLeft6) * 60))
         My.Settings.Save()
@@ -148,7 +146,7 @@ Partial Public Class frmCalendarPath
         My.Settings.PlayDatecbRecord7 = cbRecord7.Checked
         My.Settings.cbLightOn7 = cbLightOn7.Checked
 
-        My.Settings.tbPlayTimeLeft7 = CInt(tbPlayTimeLeft7.Text)
+        My.Settings.tbPlayTimeLeft7 = CInt(Val(tbPlayTimeLeft7.Text))
         PathTimeLeft = My.Settings.tbPlayTimeLeft7
         PathTimeLeft = CInt(Str(Val(My.Settings.tbPlayTimeLeft7) * 60))
         My.Settings.Save()
@@ -194,7 +192,7 @@ Partial Public Class frmCalendarPath
         My.Settings.cbLightOn8 = cbLightOn8.Checked
 
 
-        My.Settings.tbPlayTimeLeft8 = CInt(tbPlayTimeLeft8.Text)
+        My.Settings.tbPlayTimeLeft8 = CInt(Val(tbPlayTimeLeft8.Text))
         PathTimeLeft = My.Settings.tbPlayTimeLeft8
         PathTimeLeft = CInt(Str(Val(My.Settings.tbPlayTimeLeft8) * 60))
 
@@ -437,9 +435,9 @@ Partial Public Class frmCalendarPath
             My.Settings.cbPlayDays9 = cbPlayDays9.Checked
         End If
 
-        ' Same conversion as slot 5: CInt throws on empty or non-numeric text, and the value times
-        ' 60 goes into PathTimeLeft.
-        My.Settings.tbPlayTimeLeft9 = CInt(tbPlayTimeLeft9.Text)
+        ' Same conversion as slot 5: empty or non-numeric text is 0, and the value times 60 goes
+        ' into PathTimeLeft.
+        My.Settings.tbPlayTimeLeft9 = CInt(Val(tbPlayTimeLeft9.Text))
         PathTimeLeft = My.Settings.tbPlayTimeLeft9
         PathTimeLeft = CInt(Str(Val(My.Settings.tbPlayTimeLeft9) * 60))
         My.Settings.Save()
@@ -473,7 +471,7 @@ Partial Public Class frmCalendarPath
             My.Settings.cbPlayDays10 = cbPlayDays10.Checked
         End If
 
-        My.Settings.tbPlayTimeLeft10 = CInt(tbPlayTimeLeft10.Text)
+        My.Settings.tbPlayTimeLeft10 = CInt(Val(tbPlayTimeLeft10.Text))
         PathTimeLeft = My.Settings.tbPlayTimeLeft10
         PathTimeLeft = CInt(Str(Val(My.Settings.tbPlayTimeLeft10) * 60))
         My.Settings.Save()
@@ -536,9 +534,8 @@ Partial Public Class frmCalendarPath
     End Sub
 
     Private Sub btSetRotateDelay_Click(sender As Object, e As EventArgs) Handles btSetRotateDelay.Click
-        ' CInt throws on empty or non-numeric text, so Save is not reached. Decimal text is
-        ' rounded to a whole number.
-        My.Settings.RotateDelay = CInt(tbRotateDelay.Text)
+        ' Empty or non-numeric text is 0 (no rotation). Decimal text is rounded to a whole number.
+        My.Settings.RotateDelay = CInt(Val(tbRotateDelay.Text))
         My.Settings.Save()
     End Sub
 End Class

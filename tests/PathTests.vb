@@ -173,6 +173,13 @@ Public Class PathTests
                    Assert.Equal(2D, c.numDaysToPlay3.Value)
                    Assert.Equal("Yard", c.cboPaths3.SelectedItem)
                    Assert.True(c.cbPlayDays3.Checked)
+                   ' an empty play-minutes box is no time, and the slot is still kept
+                   c.tbHour5.Text = "8"
+                   c.tbPlayTimeLeft5.Text = ""
+                   c.btDate5.PerformClick()
+                   Settings.Reload()
+                   Assert.Equal("08", Settings.PlayDate5Hour)
+                   Assert.Equal("0", Settings.tbPlayTimeLeft5)
                    c.Close()
                    ClearSlots()
                End Sub)
