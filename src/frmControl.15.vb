@@ -673,8 +673,10 @@ lightslines:
                             ' check at the top.
                             request.Credentials = New System.Net.NetworkCredential(Var.UserName, Var.UserPassword)
                             ' GetResponse blocks the UI thread until the robot answers or the
-                            ' request times out. A non-success HTTP status raises a WebException,
-                            ' which is handled by the Catch below.
+                            ' request times out, here after two seconds. A timeout or a
+                            ' non-success HTTP status raises a WebException, which is handled by
+                            ' the Catch below.
+                            request.Timeout = 2000
                             Dim response As HttpWebResponse = CType(request.GetResponse(), HttpWebResponse)
                             ' The body is not read. Closing the response returns the connection to
                             ' the pool; without it, later requests to the same host would wait for
@@ -697,9 +699,12 @@ lightslines:
                         End If
                     Catch ex As Exception
                         ' Any failure in the send shows this message and ends the tick, including
-                        ' a bad address or an HTTP error status. The timer is not stopped, so the
-                        ' next tick tries again from the counter already advanced on this one.
+                        ' a bad address or an HTTP error status. The timer is off while the message
+                        ' is shown, then follows cbled0 again, so the next tick tries again from
+                        ' the counter already advanced on this one.
+                        timerLights.Enabled = False
                         MsgBox("Lost connection")
+                        timerLights.Enabled = My.Settings.cbled0
                     End Try
 
                 End If

@@ -97,6 +97,42 @@ Public Class SettingsTests
         Assert.True(Off)
     End Sub
 
+    ''' <summary>
+    ''' A robot that takes the request and never answers: the tick gives up soon, one "Lost
+    ''' connection" box stands while later ticks wait, and after OK the lights run on.
+    ''' </summary>
+    <Fact>
+    Public Sub ASilentRobotGetsOneLostConnectionBoxAndTheLightsRunOnAfterOk()
+        LightsReady()
+        Dim Silent As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        Silent.Start()
+        Dim Address = Ui.Run(Function() Var.IP_Address)
+        Dim Boxes = Function() Ui.Run(Function() Application.OpenForms.Cast(Of Form).Count(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.Visible))
+        Ui.Run(Sub()
+                   Raise(Form.cbPrePat3, "OnClick", EventArgs.Empty)
+                   Ui.Main.TimerGadgets.Enabled = False ' the status polls would ask the silent robot too
+                   Project_Rovio.My.MyProject.Forms.Rovio.T2.Enabled = False
+                   Var.IP_Address = "http://127.0.0.1:" & CType(Silent.LocalEndpoint, Net.IPEndPoint).Port & "/"
+               End Sub)
+        Dim Started = Now
+        Dim Shown = Ui.PumpUntil(Function() Boxes() > 0, 10000) AndAlso Now < Started.AddSeconds(10)
+        Ui.Pump(3000)
+        Dim Standing = Boxes()
+        Ui.Run(Sub() Var.IP_Address = Address)
+        Dim Answering = Ui.AnswerMessageBoxes(DialogResult.OK, New Collections.Generic.List(Of String))
+        Dim RunOn = Ui.PumpUntil(Function() Leds().Contains(Led & "120000"))
+        Ui.Run(Sub()
+                   Answering.Stop()
+                   Form.cbLed0.Checked = False
+                   Ui.Main.TimerGadgets.Enabled = True
+                   Project_Rovio.My.MyProject.Forms.Rovio.T2.Enabled = True
+               End Sub)
+        Silent.Stop()
+        Assert.True(Shown)
+        Assert.Equal(1, Standing)
+        Assert.True(RunOn)
+    End Sub
+
     <Fact>
     Public Sub BlueLightsOffAndOnAreSentAndKept()
         LightsReady()
