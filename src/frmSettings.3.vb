@@ -199,8 +199,10 @@ Partial Public Class frmSettings
     End Sub
 
     Private Sub labelBrightness_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles labelBrightness.Click
-        ' Assigning Value does not raise Scroll, so only the controls updated below change here.
+        ' Assigning Value does not raise Scroll, so the brightness and its setting are set to 0 here.
         HScrollBar1.Value = 0
+        frmVideo.brightness = 0
+        Var.brightness = 0
 
         frmControl.tbBrightness.Value = 0
         labelBrightness.Text = "Brightness Off  " & HScrollBar1.Value
@@ -208,6 +210,8 @@ Partial Public Class frmSettings
         If frmControl.ckbVideoMode.Checked = True Then
             frmVideo.vcx.set_VideoProcAmp(VIDEOCAPXLib.VidCapProcAmpProperty.VidProcAmp_Brightness, Var.brightness)
         End If
+        My.Settings.Brightness = 0
+        My.Settings.Save()
 
     End Sub
 

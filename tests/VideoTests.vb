@@ -85,6 +85,25 @@ Public Class VideoTests
     End Sub
 
     <Fact>
+    Public Sub InVideoModeTheSettingsBrightnessBarAndItsOffLabelSetTheCaptureBrightness()
+        Ui.EnsureLoggedIn()
+        Ui.Run(Sub()
+                   Dim s = Forms.frmSettings
+                   Dim Captured = Function() Forms.frmVideo.vcx.get_VideoProcAmp(VIDEOCAPXLib.VidCapProcAmpProperty.VidProcAmp_Brightness)
+                   Ui.Main.ckbVideoMode.Checked = True
+                   s.HScrollBar1.Value = 120
+                   GetType(HScrollBar).GetMethod("OnScroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(s.HScrollBar1, {New ScrollEventArgs(ScrollEventType.EndScroll, 120)})
+                   Assert.Equal(120, Captured())
+                   Ui.Click(s.labelBrightness)
+                   Assert.Equal(0, Captured())
+                   Assert.Equal(0, Forms.frmVideo.brightness)
+                   Project_Rovio.My.MySettings.Default.Reload()
+                   Assert.Equal(0, Project_Rovio.My.MySettings.Default.Brightness)
+                   Ui.Main.ckbVideoMode.Checked = False
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CameraSettingsReachTheRobot()
         Ui.EnsureLoggedIn()
         Ui.Run(Sub()
