@@ -100,9 +100,9 @@ Partial Public Class Rovio
    ByVal e As System.EventArgs) Handles Button1.Click
       'Initializing the picture box image to a local variable in Visual Basic for image processing before it is saved as a jpeg
       Dim pictureBitmap As Image
-      ' If pbVideo has no image yet, pictureBitmap is Nothing and Save throws. Each snapshot
-      ' overwrites the same file.
+      ' With no image shown yet there is nothing to save. Each snapshot overwrites the same file.
       pictureBitmap = pbVideo.Image
+      If pictureBitmap Is Nothing Then Return
 
       'Saving the image that is being captured from the Picture Box to the root drive C:\ as filename.jpg using format Jpeg or MIME format
       pictureBitmap.Save("C:\filename.jpg", System.Drawing.Imaging.ImageFormat.Jpeg)
@@ -152,6 +152,7 @@ Partial Public Class Rovio
       frmControl.tbBrightness.Value = 0
 
       frmControl.lblLevel.Text = "Off" & frmControl.tbBrightness.Value
+      brightness = 0
 
       If ckbVideoMode.Checked Then frmVideo.vcx.VideoProcAmp(100) = brightness
 
@@ -594,11 +595,10 @@ Partial Public Class Rovio
          If rec = True Then
             frmVideo.vcx.VideoCodecIndex = cboVideoCompressor.SelectedIndex
             frmVideo.vcx.AudioCodecIndex = cboAudioCompressor.SelectedIndex
-            frmVideo.vcx.CapFilename = My.Settings.PicDir & "\RecJoy" & Now() & ".avi"
+            frmVideo.vcx.CapFilename = My.Settings.PicDir & "\RecJoy" & Format(Now, "yyyyMMdd_HHmmss") & ".avi"
 
             frmVideo.vcx.Connected = True
             frmVideo.vcx.Preview = True
-            frmVideo.vcx.CapFilename = SaveFileDialog1.FileName
             Dim start As Integer = CInt(frmVideo.vcx.StartCapture)
             If start = -1 Then 'failure
                MsgBox("Capture Failure,Video, Audio Compressor not correct or capture file opening")

@@ -35,6 +35,17 @@ Public Class RovioWindowTests
     End Sub
 
     <Fact>
+    Public Sub CaptureBeforeAPictureIsShownDoesNotFail()
+        Ui.EnsureLoggedIn()
+        Ui.Run(Sub()
+                   Dim Shown = Win.pbVideo.Image
+                   Win.pbVideo.Image = Nothing
+                   Ui.Click(Win.Button1)
+                   Win.pbVideo.Image = Shown
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PadDrivesRotatesAndStops()
         Ui.EnsureLoggedIn()
         Ui.Robot.ClearRequests()
@@ -183,7 +194,7 @@ Public Class RovioWindowTests
 
     ''' <summary>The background (30, 40, 60) is brightened by 150 to about 160, and inverted to 225.</summary>
     <Fact>
-    Public Sub ItsBrightnessBarBrightensAndInvertPictureInvertsThePicture()
+    Public Sub ItsBrightnessBarBrightensItsOffLabelStopsThatAndInvertPictureInvertsThePicture()
         Ui.EnsureLoggedIn()
         Ui.Robot.LightOn = False ' the stand-in draws a lighter background with the light on
         Ui.Run(Sub()
@@ -191,6 +202,8 @@ Public Class RovioWindowTests
                    Raise(Win.HScrollBar1, "OnScroll", New ScrollEventArgs(ScrollEventType.EndScroll, 150))
                End Sub)
         Assert.True(Ui.PumpUntil(Function() PictureRed() >= 140 AndAlso PictureRed() <= 180))
+        Ui.Run(Sub() Ui.Click(Win.labelBrightness))
+        Assert.True(Ui.PumpUntil(Function() PictureRed() < 100))
         Ui.Run(Sub()
                    Win.HScrollBar1.Value = 0
                    Raise(Win.HScrollBar1, "OnScroll", New ScrollEventArgs(ScrollEventType.EndScroll, 0))
