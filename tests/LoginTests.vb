@@ -78,12 +78,16 @@ Public Class RequestErrorTests
         Dim Seen As New Collections.Generic.List(Of String)
         Dim Answering = Ui.AnswerMessageBoxes(DialogResult.Retry, Seen)
         Dim Reply As String = "none"
-        Ui.Run(Sub() Var.UserPassword = "wrong") ' the robot refuses until the password is right again
+        Ui.Run(Sub()
+                   Var.UserPassword = "wrong" ' the robot refuses until the password is right again
+                   Project_Rovio.My.MyProject.Forms.Rovio.TimerVideo.Enabled = False ' its picture timer has no error path
+               End Sub)
         Dim Asking As New Threading.Thread(Sub() Ui.Run(Sub() Ui.Main.WowweeRovioRequest(Var.IP_Address & "/GetMac.cgi", Reply)))
         Asking.Start()
         Ui.PumpUntil(Function() Seen.Count > 0)
         Ui.Run(Sub() Var.UserPassword = Ui.RobotPassword)
         Assert.True(Asking.Join(20000))
+        Ui.Run(Sub() Project_Rovio.My.MyProject.Forms.Rovio.TimerVideo.Enabled = True)
         Ui.Run(Sub() Answering.Stop())
         Assert.Contains(Seen, Function(t) t.Contains("Retry"))
         Assert.Equal("MAC = " & Ui.Robot.Mac, Reply)

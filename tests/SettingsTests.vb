@@ -104,6 +104,7 @@ Public Class SettingsTests
     <Fact>
     Public Sub ASilentRobotGetsOneLostConnectionBoxAndTheLightsRunOnAfterOk()
         LightsReady()
+        Ui.PumpUntil(Function() Application.OpenForms("SplashScreen1") Is Nothing, 6000) ' under Mono a box keeps the login's splash from closing
         Dim Silent As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         Silent.Start()
         Dim Address = Ui.Run(Function() Var.IP_Address)
